@@ -1,0 +1,2 @@
+Partial Class DsClienteInadimplente
+End Class

@@ -1,0 +1,56 @@
+Partial Class MdiPrincipal
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ConsultaContaContabilToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ConsultaPlanoDeContasToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ConsultaPeriodoToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents CadastrarToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents ConsultaToolStripMenuItem5 As ToolStripMenuItem
+    Friend WithEvents DataToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents PeriodoToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents TitulosVencidosToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents BaixaContaToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ConsultaPeriodoToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents Panel1 As Panel
+    Friend WithEvents Panel4 As Panel
+    Friend WithEvents Label1 As Label
+    Friend WithEvents lblPagar As Label
+    Friend WithEvents Label14 As Label
+    Friend WithEvents Panel3 As Panel
+    Friend WithEvents Label2 As Label
+    Friend WithEvents lblReceber As Label
+    Friend WithEvents Label11 As Label
+    Friend WithEvents Panel2 As Panel
+    Friend WithEvents lblsaldo As Label
+    Friend WithEvents Label7 As Label
+    Friend WithEvents Label9 As Label
+    Friend WithEvents PictureBox2 As PictureBox
+    Friend WithEvents CalendárioToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents JogosToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents PaciênciaToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents TipoDeCategoriaDaAgendaToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents GerenciarToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents SodokuToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents TipoDeCategoriaContatosToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents GenreciarToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents CaasToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ConsultaToolStripMenuItem2 As ToolStripMenuItem
+    Friend WithEvents BackupToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents FazerToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents lblData As Label
+    Friend WithEvents Label3 As Label
+    Friend WithEvents TipoCategoriaFornecedorToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents GerenciarToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents HelpToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents VersãoToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents SuporteToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents SitePeldavioToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents BlogPeldavioToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents TbReceberBindingSource As BindingSource
+    Friend WithEvents DsBuscaSaldoReceber As DsBuscaSaldoReceber
+    Friend WithEvents TbReceberTableAdapter As DsBuscaSaldoReceberTableAdapters.TbReceberTableAdapter
+    Friend WithEvents TbContasPagarBindingSource As BindingSource
+    Friend WithEvents BuscaSaldoPagar1 As BuscaSaldoPagar
+    Friend WithEvents TbContasPagarTableAdapter As BuscaSaldoPagarTableAdapters.TbContasPagarTableAdapter
+    Friend WithEvents TbContasPagarBindingSource1 As BindingSource
+End Class
