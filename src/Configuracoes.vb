@@ -19,7 +19,7 @@ Partial Public Class Configuracoes
     Public Sub New()
         Dim endereco1 As String = Application.StartupPath + "\PrideLor.mdb"
         Dim MachineOut As String = My.Computer.Name
-        dados = "Data Source=db.example;Persist Security Info=True;User ID=USERNAME;Password=PASSWORD"
+        dados = My.Settings.peldavioConnectionString
     End Sub
     Public Function VerificaVersao(Sistema As String) As Boolean
         Dim Conn As New SqlConnection(dados)

@@ -122,7 +122,7 @@ Public Class FrmCaixa
         dias = carencia
         ' The receivable falls due carencia days after the cash date. For example, 30 days after
         ' the 10th of a month lands on the 9th or 10th of the next.
-        data = DateAdd(DateInterval.Day, dias, txtdata.Text)
+        data = DateAdd(DateInterval.Day, dias, CDate(txtdata.Text))
         Dim valortaxa As Decimal
         Dim v1 As Decimal = txtValor.Text
         Dim t1 As Decimal = taxa

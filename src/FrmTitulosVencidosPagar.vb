@@ -1,0 +1,4 @@
+' Not written yet: an empty form of this name, so that MdiPrincipal compiles.
+Public Class FrmTitulosVencidosPagar
+    Inherits System.Windows.Forms.Form
+End Class

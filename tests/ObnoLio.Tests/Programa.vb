@@ -1,0 +1,64 @@
+' Test helper: drives the program as a person does, through its own start, its forms and the
+' message boxes it shows.
+Imports System.Reflection
+
+<Assembly: Apartment(Threading.ApartmentState.STA)>
+
+Friend Module Programa
+    Private Class Inicio
+        Inherits ObnoLio.My.MyApplication
+
+        Public Function FormularioInicial() As Form
+            OnCreateMainForm()
+            Return MainForm
+        End Function
+    End Class
+
+    ' The program's default form instances (My.Forms), as its own code reaches them.
+    Public ReadOnly Property Telas As ObnoLio.My.MyProject.MyForms
+        Get
+            Return ObnoLio.My.MyProject.Forms
+        End Get
+    End Property
+
+    ' Opens the form that My.Application starts with.
+    Public Function Iniciar() As Form
+        Dim f = New Inicio().FormularioInicial()
+        f.Show()
+        Application.DoEvents()
+        Return f
+    End Function
+
+    ' Runs acao while every message box it opens is read and answered with its first button
+    ' (OK or Sim); returns the messages' texts.
+    Public Function Mensagens(acao As Action) As List(Of String)
+        Dim textos As New List(Of String)
+        Dim t As New Timer With {.Interval = 50}
+        AddHandler t.Tick, Sub()
+                               For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                   If f.GetType().Name = "MessageBoxForm" AndAlso f.Visible Then
+                                       Dim campo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                                       textos.Add(CStr(campo.GetValue(f)))
+                                       f.Controls.OfType(Of Button)().OrderBy(Function(b) b.Left).First().PerformClick()
+                                   End If
+                               Next
+                           End Sub
+        t.Start()
+        Try
+            acao()
+            Application.DoEvents()
+        Finally
+            t.Stop()
+            t.Dispose()
+        End Try
+        Return textos
+    End Function
+
+    ' Closes every window the program left open, so that the next test starts as the program does.
+    Public Sub Fechar()
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            f.Dispose()
+        Next
+        Application.DoEvents()
+    End Sub
+End Module
