@@ -203,7 +203,7 @@ Partial Public Class Configuracoes
     ''' arrives or the request times out.
     ''' </summary>
     Function ExisteConexaoInternet() As Boolean
-        Dim myUri As New Uri("http://www.verificacao.example")
+        Dim myUri As New Uri(My.Settings.VerificaConexaoUrl)
         Dim myWebRequest As WebRequest = WebRequest.Create(myUri)
         Try
             Dim myWebResponse As WebResponse = myWebRequest.GetResponse()

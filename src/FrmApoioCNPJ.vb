@@ -23,7 +23,7 @@ Public Class FrmApoioCNPJ
     Public Shared Function BuscaEmpresa(ByVal CNPJ As String) As RootObject
 
         Dim wc As New WebClient
-        Dim url As String = "https://www.receitaws.com.br/v1/cnpj/" & CNPJ.Trim
+        Dim url As String = My.Settings.ConsultaCNPJUrl & CNPJ.Trim
 
         Try
             Dim json As String = wc.DownloadString(New Uri(url))

@@ -175,7 +175,7 @@ Public Class FrmCadastraMKT
         Dim Endereco As String
         Dim Bairro As String
         Dim Nome As String
-        Dim cnpjs As String = "https://www.receitaws.com.br/v1/cnpj/" + CNPJ.Trim()
+        Dim cnpjs As String = My.Settings.ConsultaCNPJUrl + CNPJ.Trim()
         Try
             'Baixamos o resultado da API Consulta CNPJ 
             Dim resultadoJson As String = cliente.DownloadString(New Uri(cnpjs))

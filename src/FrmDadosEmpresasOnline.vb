@@ -14,7 +14,7 @@ Public Class FrmDadosEmpresasOnline
 
         ' Only surrounding spaces are removed, so any dots, slashes or dashes typed stay in the
         ' request path.
-        url = "https://www.receitaws.com.br/v1/cnpj/" & CNPJ.Trim
+        url = My.Settings.ConsultaCNPJUrl & CNPJ.Trim
 
         Try
             Dim resultado = webClient.DownloadString(New Uri(url))

@@ -138,7 +138,7 @@ Public Class frmDemostrativoContasPagar
                 "</table>" &
                 "</body>" & "</html>"
                 Dim SmtpMail As New SmtpClient
-                SmtpMail.Host = "Smtp.sistema.example"
+                SmtpMail.Host = My.Settings.SmtpDemonstrativo
                 SmtpMail.Port = 25
                 SmtpMail.UseDefaultCredentials = True
                 Dim login As New System.Net.NetworkCredential("pridelor@sistema.example", "SMTP_PASSWORD")

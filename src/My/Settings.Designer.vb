@@ -23,6 +23,33 @@ Namespace My
                 Return CType(Me("peldavioConnectionString"),String)
             End Get
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("https://www.receitaws.com.br/v1/cnpj/")>  _
+        Public ReadOnly Property ConsultaCNPJUrl() As String
+            Get
+                Return CType(Me("ConsultaCNPJUrl"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://www.verificacao.example")>  _
+        Public ReadOnly Property VerificaConexaoUrl() As String
+            Get
+                Return CType(Me("VerificaConexaoUrl"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Smtp.sistema.example")>  _
+        Public ReadOnly Property SmtpDemonstrativo() As String
+            Get
+                Return CType(Me("SmtpDemonstrativo"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 

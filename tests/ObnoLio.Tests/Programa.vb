@@ -21,8 +21,19 @@ Friend Module Programa
         End Get
     End Property
 
+    ' Under Mono, My.Settings reads the entry program's .config, which here is the test runner's:
+    ' the program's own .config is read into them instead, as Mono does when the program runs.
+    Public Sub LerConfiguracao()
+        Dim exe = GetType(ObnoLio.login).Assembly.Location
+        Dim secao = CType(Configuration.ConfigurationManager.OpenExeConfiguration(exe).GetSection("applicationSettings/ObnoLio.My.MySettings"), Configuration.ClientSettingsSection)
+        For Each s As Configuration.SettingElement In secao.Settings
+            ObnoLio.My.MySettings.Default(s.Name) = s.Value.ValueXml.InnerText
+        Next
+    End Sub
+
     ' Opens the form that My.Application starts with.
     Public Function Iniciar() As Form
+        LerConfiguracao()
         Dim f = New Inicio().FormularioInicial()
         f.Show()
         Application.DoEvents()
