@@ -1,4 +1,39 @@
-# Sourced by run-tests.sh and start.sh: starts the stand-ins for the program's outside hosts
-# (README, "Stand-ins") and stops what it started when the calling script ends.
-standins_stop() { :; }
+# Sourced by run-tests.sh and start.sh from the repository root: starts the stand-ins for the
+# program's outside hosts (README, "Stand-ins") and stops what it started when the calling script
+# ends. OBNOLIO_NOVO=1 starts from an empty database.
+export OBNOLIO_HOSTS=/tmp/obnolio-hosts
+export OBNOLIO_PG="Host=127.0.0.1;Username=postgres;Password=postgres;Database=obnolio"
+standins_pids=()
+standins_stop() { [ ${#standins_pids[@]} -gt 0 ] && kill "${standins_pids[@]}" 2>/dev/null; wait 2>/dev/null; }
 trap standins_stop EXIT
+
+dotnet build stubs/SqlServer -c Release -nologo -v q > /dev/null || exit 1
+dotnet build stubs/Hosts -c Release -nologo -v q > /dev/null || exit 1
+
+# PostgreSQL does the SQL work behind the SQL Server stand-in.
+pg_ctlcluster 15 main start 2>/dev/null
+su postgres -c "psql -q -c \"ALTER ROLE postgres PASSWORD 'postgres'\"" > /dev/null
+[ "${OBNOLIO_NOVO:-0}" = 1 ] && su postgres -c "dropdb --if-exists obnolio"
+dotnet stubs/SqlServer/bin/Release/net10.0/SqlServer.dll & standins_pids+=($!)
+
+# SMTP, the CNPJ web service and the GSM modem; what they receive lands in $OBNOLIO_HOSTS.
+rm -rf "$OBNOLIO_HOSTS"
+dotnet stubs/Hosts/bin/Release/net10.0/Hosts.dll "$OBNOLIO_HOSTS" > /dev/null & standins_pids+=($!)
+export MONO_CONFIG=$OBNOLIO_HOSTS/mono-pty.config
+
+# Printing: CUPS with a PDF queue as the default printer.
+pgrep -x cupsd > /dev/null || cupsd
+lpadmin -p PDF -E -v cups-pdf:/ -m lsb/usr/cups-pdf/CUPS-PDF_opt.ppd && lpadmin -d PDF
+
+for i in $(seq 60); do
+    (exec 3<>/dev/tcp/127.0.0.1/1433) 2>/dev/null && [ -f "$MONO_CONFIG" ] && break
+    sleep 1
+done
+
+# The firm's own images, opened at fixed Windows paths: under Mono each such path is a file name
+# in the working folder.
+imagens_da_empresa() {
+    for f in 'C:\LogoSYS\logo.jpg' 'C:\LogoSYS\selo1.jpg' 'C:\LogoSYS\recibo1.jpg' 'C:\DropBox\Logo\Recibo.jpg'; do
+        cp src/Resources/Blank.jpg "$1/$f"
+    done
+}

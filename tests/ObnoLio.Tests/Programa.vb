@@ -40,6 +40,15 @@ Friend Module Programa
         Return f
     End Function
 
+    ' Starts the program and signs in with the stand-in data's firm account (README).
+    Public Sub Entrar(Optional login As String = "admin", Optional senha As String = "admin123")
+        Iniciar()
+        Telas.login.txtlogin.Text = login
+        Telas.login.txtsenha.Text = senha
+        Telas.login.Button1.PerformClick()
+        Application.DoEvents()
+    End Sub
+
     ' Runs acao while every message box it opens is read and answered with its first button
     ' (OK or Sim); returns the messages' texts.
     Public Function Mensagens(acao As Action) As List(Of String)
