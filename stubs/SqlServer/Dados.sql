@@ -7,3 +7,4 @@ INSERT INTO [dbo].[tbConfiguracaoMail] ([idadmin], [Mailaddress], [smtp], [crede
 INSERT INTO [dbo].[tbcor] ([Cor]) VALUES (N'Control'), (N'LightBlue'), (N'LightGreen'), (N'LightYellow'), (N'White')
 INSERT INTO [dbo].[TbTipoLogradouro] ([descTipoLogradouro], [IdAdmin]) VALUES (N'Rua', 1), (N'Avenida', 1), (N'Travessa', 1)
 INSERT INTO [dbo].[Tbuf] ([UF]) VALUES (N'AC'), (N'AL'), (N'AM'), (N'AP'), (N'BA'), (N'CE'), (N'DF'), (N'ES'), (N'GO'), (N'MA'), (N'MG'), (N'MS'), (N'MT'), (N'PA'), (N'PB'), (N'PE'), (N'PI'), (N'PR'), (N'RJ'), (N'RN'), (N'RO'), (N'RR'), (N'RS'), (N'SC'), (N'SE'), (N'SP'), (N'TO')
+INSERT INTO [dbo].[tbConfSMS] ([IdAdmin], [Porta]) VALUES (1, N'/tmp/obnolio-gsm')
