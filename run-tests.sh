@@ -1,6 +1,7 @@
 #!/usr/bin/env bash
 # Builds the program and its tests, starts the stand-ins they need, runs the tests under Xvfb and
-# the pt-BR culture, and ends with a line "N passed, N failed".
+# the pt-BR culture, and ends with a line "N passed, N failed". Arguments go to the NUnit console
+# runner, e.g. --where "class=~Login".
 set -u
 cd "$(dirname "$0")"
 dotnet build tests/ObnoLio.Tests -nologo -v q || exit 1
@@ -9,7 +10,7 @@ imagens_da_empresa tests/ObnoLio.Tests/bin/Debug/net48
 runner=$(dotnet nuget locals global-packages --list | sed 's/^global-packages: //')nunit.consolerunner/3.16.3/tools/nunit3-console.exe
 out=$(mktemp)
 (cd tests/ObnoLio.Tests/bin/Debug/net48 && LANG=pt_BR.UTF-8 MONO_IOMAP=all xvfb-run -a -s "-screen 0 1280x1024x24" \
-    mono "$runner" ObnoLio.Tests.dll --inprocess --noresult) 2>&1 | tee "$out"
+    mono "$runner" ObnoLio.Tests.dll --inprocess --noresult "$@") 2>&1 | tee "$out"
 summary=$(grep -m1 'Test Count:' "$out")
 passed=$(sed -n 's/.*Passed: \([0-9]*\).*/\1/p' <<<"$summary")
 failed=$(sed -n 's/.*Failed: \([0-9]*\).*/\1/p' <<<"$summary")

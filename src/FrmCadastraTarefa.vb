@@ -184,10 +184,6 @@ Public Class FrmCadastraTarefa
         smtp.Port = 587
 
         'configuração de credenciais 
-        smtp.UseDefaultCredentials = True
-
-        ' Setting UseDefaultCredentials to True replaces the credentials, so these explicit ones
-        ' must be assigned after it or they are lost.
         Dim credenciais As New System.Net.NetworkCredential(credencialnome, credencialsenha)
         smtp.Credentials = credenciais
 

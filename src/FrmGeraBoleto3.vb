@@ -280,9 +280,6 @@ Public Class FrmGeraBoleto3
 
         'porta
         objSMailClientSmpt.Port = porta
-        ' Setting UseDefaultCredentials resets Credentials. It has to come before the assignment
-        ' below, or the configured user and password are discarded.
-        objSMailClientSmpt.UseDefaultCredentials = True
         'identificação do usuário e senha (precisa de acadastro do smtp)
         Dim Basicauthenticationinfo As New System.Net.NetworkCredential(credencialnome, credencialsenha)
         objSMailClientSmpt.Credentials = Basicauthenticationinfo

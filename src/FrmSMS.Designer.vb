@@ -84,7 +84,6 @@ Partial Class FrmSMS
         '
         Me.SerialPort1.DtrEnable = True
         Me.SerialPort1.Handshake = System.IO.Ports.Handshake.RequestToSend
-        Me.SerialPort1.ParityReplace = CType(13, Byte)
         Me.SerialPort1.PortName = "COM8"
         Me.SerialPort1.RtsEnable = True
         '

@@ -271,11 +271,6 @@ Public Class FrmTarefasSolucionadas
         Dim smtp As System.Net.Mail.SmtpClient = New System.Net.Mail.SmtpClient()
         smtp.Host = STRsmtp
         smtp.Port = 587
-        ' Setting UseDefaultCredentials to True loads the current Windows logon credentials, and
-        ' the Credentials assignment below replaces them. These two steps must keep this order for
-        ' the configured account to be used.
-        smtp.UseDefaultCredentials = True
-
         Dim credentials As System.Net.NetworkCredential = New System.Net.NetworkCredential(credencialnome, credencialsenha)
 
         smtp.Credentials = credentials
@@ -331,8 +326,6 @@ Public Class FrmTarefasSolucionadas
         Dim smtp As System.Net.Mail.SmtpClient = New System.Net.Mail.SmtpClient()
         smtp.Host = STRsmtp
         smtp.Port = 587
-        smtp.UseDefaultCredentials = True
-
         Dim credentials As System.Net.NetworkCredential = New System.Net.NetworkCredential(credencialnome, credencialsenha)
 
         smtp.Credentials = credentials
@@ -377,8 +370,6 @@ Public Class FrmTarefasSolucionadas
         Dim smtp As System.Net.Mail.SmtpClient = New System.Net.Mail.SmtpClient()
         smtp.Host = STRsmtp
         smtp.Port = 587
-        smtp.UseDefaultCredentials = True
-
         Dim credentials As System.Net.NetworkCredential = New System.Net.NetworkCredential(credencialnome, credencialsenha)
 
         smtp.Credentials = credentials

@@ -298,11 +298,6 @@ Public Class frmConsultaTarefasPendentes
         'SMTP
         client.Port = 587
 
-        ' Keep this line before the Credentials assignment. Setting UseDefaultCredentials to True
-        ' loads the Windows logon credentials, and only the later assignment replaces them with
-        ' the configured name and password.
-        client.UseDefaultCredentials = True
-
 
         'Infirma a credecial de Login do servidor de email. 
         'Neste caso a credencial será a mesma que a de envio
@@ -383,8 +378,6 @@ Public Class frmConsultaTarefasPendentes
         'Se for utilizar Gmail, certifique-se de cadastra a porta TCP 587 do Google
         'SMTP
         client.Port = 587
-
-        client.UseDefaultCredentials = True
 
 
         'Infirma a credecial de Login do servidor de email. 

@@ -140,10 +140,7 @@ Public Class frmDemostrativoContasPagar
                 Dim SmtpMail As New SmtpClient
                 SmtpMail.Host = My.Settings.SmtpDemonstrativo
                 SmtpMail.Port = 25
-                SmtpMail.UseDefaultCredentials = True
                 Dim login As New System.Net.NetworkCredential("pridelor@sistema.example", "SMTP_PASSWORD")
-                ' Assigned after UseDefaultCredentials, so these explicit credentials are the ones
-                ' sent.
                 SmtpMail.Credentials = login
                 Dim Conectado As Boolean
                 ' Checked once per recipient. Offline, the warning shows once per valid address,

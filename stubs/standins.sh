@@ -1,8 +1,8 @@
 # Sourced by run-tests.sh and start.sh from the repository root: starts the stand-ins for the
 # program's outside hosts (README, "Stand-ins") and stops what it started when the calling script
-# ends. OBNOLIO_NOVO=1 starts from an empty database.
+# ends. OBNOLIO_NOVO=1 starts from an empty database; OBNOLIO_BANCO names the PostgreSQL database.
 export OBNOLIO_HOSTS=/tmp/obnolio-hosts
-export OBNOLIO_PG="Host=127.0.0.1;Username=postgres;Password=postgres;Database=obnolio"
+banco=${OBNOLIO_BANCO:-obnolio}
 standins_pids=()
 standins_stop() { [ ${#standins_pids[@]} -gt 0 ] && kill "${standins_pids[@]}" 2>/dev/null; wait 2>/dev/null; }
 trap standins_stop EXIT
@@ -11,10 +11,12 @@ dotnet build stubs/SqlServer -c Release -nologo -v q > /dev/null || exit 1
 dotnet build stubs/Hosts -c Release -nologo -v q > /dev/null || exit 1
 
 # PostgreSQL does the SQL work behind the SQL Server stand-in.
+# The stand-in runs as the postgres user, which reaches it through its socket.
 pg_ctlcluster 15 main start 2>/dev/null
-su postgres -c "psql -q -c \"ALTER ROLE postgres PASSWORD 'postgres'\"" > /dev/null
-[ "${OBNOLIO_NOVO:-0}" = 1 ] && su postgres -c "dropdb --if-exists obnolio"
-dotnet stubs/SqlServer/bin/Release/net10.0/SqlServer.dll & standins_pids+=($!)
+[ "${OBNOLIO_NOVO:-0}" = 1 ] && su postgres -c "dropdb --if-exists $banco"
+OBNOLIO_PG="Host=/var/run/postgresql;Username=postgres;Database=$banco" HOME=/var/lib/postgresql \
+    setpriv --reuid=postgres --regid=postgres --init-groups dotnet stubs/SqlServer/bin/Release/net10.0/SqlServer.dll &
+standins_pids+=($!)
 
 # SMTP, the CNPJ web service and the GSM modem; what they receive lands in $OBNOLIO_HOSTS.
 rm -rf "$OBNOLIO_HOSTS"

@@ -1,7 +1,22 @@
-' Test helper: empties the tables a test writes, through the program's own connection setting.
+' Test helper: reads and empties the tables a test writes, through the program's own connection
+' setting.
 Imports System.Data.SqlClient
 
 Friend Module Banco
+    ' Runs a SELECT, its values bound as @p0, @p1 …, and returns its rows.
+    Public Function Ler(sql As String, ParamArray valores() As Object) As DataTable
+        Programa.LerConfiguracao()
+        Dim tabela As New DataTable
+        Using con As New SqlConnection(ObnoLio.My.MySettings.Default.peldavioConnectionString)
+            Dim cmd As New SqlCommand(sql, con)
+            For i = 0 To valores.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, valores(i))
+            Next
+            Call New SqlDataAdapter(cmd).Fill(tabela)
+        End Using
+        Return tabela
+    End Function
+
     Public Sub Limpar(ParamArray tabelas() As String)
         Programa.LerConfiguracao()
         Using con As New SqlConnection(ObnoLio.My.MySettings.Default.peldavioConnectionString)

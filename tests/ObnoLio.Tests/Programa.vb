@@ -49,6 +49,13 @@ Friend Module Programa
         Application.DoEvents()
     End Sub
 
+    ' Clicks a menu item of the main window and returns the newest open form of type T.
+    Public Function Abrir(Of T As Form)(item As ToolStripMenuItem) As T
+        item.PerformClick()
+        Application.DoEvents()
+        Return Application.OpenForms.OfType(Of T)().Last()
+    End Function
+
     ' Runs acao while every message box it opens is read and answered with its first button
     ' (OK or Sim); returns the messages' texts.
     Public Function Mensagens(acao As Action) As List(Of String)
