@@ -56,17 +56,30 @@ Friend Module Programa
         Return Application.OpenForms.OfType(Of T)().Last()
     End Function
 
-    ' Runs acao while every message box it opens is read and answered with its first button
-    ' (OK or Sim); returns the messages' texts.
-    Public Function Mensagens(acao As Action) As List(Of String)
+    ' Runs acao while a timer answers every dialog it opens: a message box with its button number
+    ' botao (from the left: 0 is OK or Sim), an input box with the next of respostas, a print
+    ' preview by closing it. Returns what each dialog showed: the message box's text, the input
+    ' box's prompt, "Visualizar: " and the preview's title.
+    Public Function Mensagens(acao As Action, Optional botao As Integer = 0, Optional respostas As String() = Nothing) As List(Of String)
         Dim textos As New List(Of String)
+        Dim resposta = 0
         Dim t As New Timer With {.Interval = 50}
         AddHandler t.Tick, Sub()
                                For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                   If f.GetType().Name = "MessageBoxForm" AndAlso f.Visible Then
-                                       Dim campo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-                                       textos.Add(CStr(campo.GetValue(f)))
-                                       f.Controls.OfType(Of Button)().OrderBy(Function(b) b.Left).First().PerformClick()
+                                   If Not f.Visible OrElse Not f.Modal Then Continue For
+                                   Dim botoes = f.Controls.OfType(Of Button)().OrderBy(Function(b) b.Left).ToList()
+                                   If f.GetType().Name = "MessageBoxForm" Then
+                                       textos.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
+                                       botoes(botao).PerformClick()
+                                   ElseIf TypeOf f Is PrintPreviewDialog Then
+                                       textos.Add("Visualizar: " & f.Text)
+                                       f.Close()
+                                   Else
+                                       Dim caixa = f.Controls.OfType(Of TextBox)().First()
+                                       textos.Add(String.Join(" ", f.Controls.OfType(Of Label)().Select(Function(l) l.Text)))
+                                       caixa.Text = respostas(resposta)
+                                       resposta += 1
+                                       botoes.First().PerformClick()
                                    End If
                                Next
                            End Sub
