@@ -24,7 +24,7 @@ dotnet stubs/Hosts/bin/Release/net10.0/Hosts.dll "$OBNOLIO_HOSTS" > /dev/null & 
 export MONO_CONFIG=$OBNOLIO_HOSTS/mono-pty.config
 
 # Printing: CUPS with a PDF queue as the default printer.
-pgrep -x cupsd > /dev/null || cupsd
+pgrep -x cupsd > /dev/null || cupsd < /dev/null > /dev/null 2>&1
 lpadmin -p PDF -E -v cups-pdf:/ -m lsb/usr/cups-pdf/CUPS-PDF_opt.ppd && lpadmin -d PDF
 
 for i in $(seq 60); do
