@@ -14,14 +14,17 @@ Public Class FrmAdicionaHistoricoTarefa
             "______________________________________________________ " & vbCrLf & vbCrLf
         ' Appends the note to the task form's description before the status update and e-mails, so
         ' both see the new history text.
+        ' The solved notice goes before the update: its reload lists pending tasks only, so the solved
+        ' one leaves the fields the notice reads.
+        If frmConsultaTarefasPendentes.cboStatus.Text = "Solucionado" Then
+            frmConsultaTarefasPendentes.disparaEmaiSolucionado()
+        End If
         frmConsultaTarefasPendentes.atualizaStatus()
         ' Exact, case-sensitive status text match. Any other status sends no e-mail.
         If frmConsultaTarefasPendentes.cboStatus.Text = "Pendente" Then
             If frmConsultaTarefasPendentes.CheckBox1.Checked = True Then
                 frmConsultaTarefasPendentes.disparaEmaiPendete()
             End If
-        ElseIf frmConsultaTarefasPendentes.cboStatus.Text = "Solucionado" Then
-            frmConsultaTarefasPendentes.disparaEmaiSolucionado()
         End If
         Me.Dispose()
         Me.Close()

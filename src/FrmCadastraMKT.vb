@@ -94,6 +94,9 @@ Public Class FrmCadastraMKT
         If rd1.Checked = True Then
             tipocliente = "Contato"
         End If
+        If rd3.Checked = True Then
+            tipocliente = "Leads"
+        End If
         Dim cliente As String = cboCliente.Text
         Dim responsavel As String = txtResponsavel.Text
         Dim obs As String = txtobs.Text
