@@ -48,9 +48,15 @@ Public Class MarketingTests
         Dim f = Programa.Abrir(Of ObnoLio.FrmDadosEmpresasOnline)(Telas.MdiPrincipal.ConsultaEmpresaToolStripMenuItem)
         f.txtCnpj.Focus()
         f.txtCnpj.Text = "12345678000195"
+        Dim erros As New List(Of Exception)
+        Dim anota As Threading.ThreadExceptionEventHandler = Sub(s, e) erros.Add(e.Exception)
+        AddHandler Application.ThreadException, anota
 
         Dim msgs = Programa.Mensagens(Sub() Telas.MdiPrincipal.Activate())
 
+        RemoveHandler Application.ThreadException, anota
+        Assert.IsFalse(f.txtCnpj.Focused)
+        CollectionAssert.IsEmpty(erros)
         CollectionAssert.IsEmpty(msgs)
         Assert.AreEqual("Padaria Exemplo Ltda", ObnoLio.FrmDadosEmpresasOnline.BuscaEmpresa(f.txtCnpj.Text).nome)
     End Sub
