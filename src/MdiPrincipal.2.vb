@@ -517,14 +517,14 @@ Partial Public Class MdiPrincipal
     End Sub
 
     Private Sub CadastrarToolStripMenuItem7_Click(sender As Object, e As EventArgs)
-        Dim ChildForm As New FrmCadastroAgenda
+        Dim ChildForm As New FrmAgenda
         'Make it a child of this MDI form before showing it.
         ChildForm.MdiParent = Me
         ChildForm.Show()
     End Sub
 
     Private Sub ConsultaToolStripMenuItem6_Click(sender As Object, e As EventArgs)
-        Dim ChildForm As New FrmConsultaAgendamento
+        Dim ChildForm As New FrmConsultaAgenda
         'Make it a child of this MDI form before showing it.
         ChildForm.MdiParent = Me
         ChildForm.Show()

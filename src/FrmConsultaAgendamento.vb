@@ -1,4 +1,0 @@
-' Not written yet: an empty form of this name, so that MdiPrincipal compiles.
-Public Class FrmConsultaAgendamento
-    Inherits System.Windows.Forms.Form
-End Class
