@@ -154,15 +154,16 @@ CREATE TABLE [dbo].[tbConfSMS] (
     [Porta] nvarchar(max) NULL
 )
 CREATE TABLE [dbo].[TbContasPagar] (
-    [IdNumero] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
-    [empresa] nvarchar(max) NULL,
     [DataVencimento] datetime NULL,
     [DescricaoConta] nvarchar(max) NULL,
     [PlanodeContas] nvarchar(max) NULL,
-    [ValorConta] decimal(18,2) NULL,
-    [DataCadastramento] datetime NULL,
-    [StatusConta] nvarchar(max) NULL,
     [ContaContabil] nvarchar(max) NULL,
+    [ValorConta] decimal(18,2) NULL,
+    [Lancamento] nvarchar(max) NULL,
+    [StatusConta] nvarchar(max) NULL,
+    [IdNumero] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    [empresa] nvarchar(max) NULL,
+    [DataCadastramento] datetime NULL,
     [CodPlanoContas] nvarchar(max) NULL,
     [TipoPagamento] nvarchar(max) NULL,
     [IdAdmin] int NULL,
@@ -171,7 +172,6 @@ CREATE TABLE [dbo].[TbContasPagar] (
     [ContaCorrente] nvarchar(max) NULL,
     [banco] nvarchar(max) NULL,
     [agencia] nvarchar(max) NULL,
-    [Lancamento] nvarchar(max) NULL,
     [Nch] nvarchar(max) NULL,
     [CodigoBarras] nvarchar(max) NULL
 )
