@@ -101,9 +101,8 @@ Public Class FrmConsultaContasPagasPeriodoDescricao
 
         idcli = MdiPrincipal.lblIdCliente.Text
         With gv
-            ' This reload filters by period and client only, without the description, and sets
-            ' fewer column headers than the search button does.
-            .DataSource = cr.BuscaContasaPagarPeriodo((d1), (d2), (idcli)).TbContasPagar
+            ' This reload sets fewer column headers than the search button does.
+            .DataSource = cr.BuscaContasaPagarPeriodoDescricao((d1), (d2), (txtDesc.Text), (idcli)).TbContasPagar
 
             .Columns(0).Width = 90
             .Columns(0).HeaderText = "Vencimento"

@@ -122,9 +122,9 @@ Public Class FrmContasaPagarPeriodoDEscricao
         Dim Idcliente As String = MdiPrincipal.lblIdCliente.Text
         'Realiza a consulta na classe Configuracoes com as datas e o resultado é utilizado para preencher o DTGdados'
         With gv
-            ' This reload filters by period and client only, without txtDesc, and labels six
-            ' columns. The column indexes differ from those set in Button1_Click.
-            .DataSource = cr.BuscaContasaPagarPeriodo(Datainicial, Datafinal, Idcliente).TbContasPagar
+            ' This reload labels six columns. The column indexes differ from those set in
+            ' Button1_Click.
+            .DataSource = cr.BuscaContasaPagarPeriodoDescricaoPAGO(Datainicial, Datafinal, txtDesc.Text, Idcliente).TbContasPagar
             .Columns(0).Width = 90
             .Columns(0).HeaderText = "Vencimento"
             .Columns(1).Width = 210
