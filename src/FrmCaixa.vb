@@ -272,9 +272,9 @@ Public Class FrmCaixa
     Sub deleta()
         If MsgBox("Deseja Excluir este item ?", MsgBoxStyle.YesNo, "Excluir") = MsgBoxResult.Yes Then
             Dim sr As New Configuracoes
-            Dim ID As String = gv.CurrentRow.Cells(6).Value.ToString
+            Dim ID As String = gv.CurrentRow.Cells(0).Value.ToString
 
-            Dim resultado As Boolean = sr.DeletaContasPagas(ID)
+            Dim resultado As Boolean = sr.DeletaItensCAIXA(ID)
             If resultado = True Then
                 MsgBox("Cadastro Excluido com Sucesso", MsgBoxStyle.Exclamation, "Excluir")
                 CarregaGV()

@@ -36,7 +36,7 @@ Public Class FrmConsultaContasReceberPagas
             With gv
                 ' The dates are read back from the pickers' text with CDate in the current
                 ' culture. Columns are set by position, so the order of TbReceber's columns must
-                ' stay as it is; Button5 also reads the id from column 6.
+                ' stay as it is; Button5 also reads the id from column 7.
                 .DataSource = cr.BuscaRecebidasPeriodoContaContabil(CDate(datadigitada), CDate(datadigitada1), banco, idloja).TbReceber
                 .Columns(0).Width = 90
                 .Columns(0).HeaderText = "Vencimento"
@@ -101,7 +101,7 @@ Public Class FrmConsultaContasReceberPagas
         Dim total As Boolean
 
         ' With no row selected, CurrentRow is Nothing and this line throws.
-        Dim idcontas = CInt(gv.CurrentRow.Cells(6).Value.ToString)
+        Dim idcontas = CInt(gv.CurrentRow.Cells(7).Value.ToString)
         Dim status = "Aberto"
         usr = MdiPrincipal.lblIdCliente.Text
 

@@ -365,23 +365,23 @@ CREATE TABLE [dbo].[TbPreCliente] (
     [obs] nvarchar(max) NULL
 )
 CREATE TABLE [dbo].[TbReceber] (
-    [IdNumero] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
     [Data] datetime NULL,
     [Descricao] nvarchar(max) NULL,
-    [Origem] nvarchar(max) NULL,
     [PlanoReceber] nvarchar(max) NULL,
-    [FormaRecebimento] nvarchar(max) NULL,
     [Valor] decimal(18,2) NULL,
-    [StatusConta] nvarchar(max) NULL,
     [ContaContabil] nvarchar(max) NULL,
+    [lancamento] nvarchar(max) NULL,
+    [StatusConta] nvarchar(max) NULL,
+    [IdNumero] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    [Origem] nvarchar(max) NULL,
+    [FormaRecebimento] nvarchar(max) NULL,
     [CodPlanodeContas] nvarchar(max) NULL,
     [IdAdmin] int NULL,
     [DataPagamento] datetime NULL,
     [valorRecebido] decimal(18,2) NULL,
     [ContaCorrente] nvarchar(max) NULL,
     [banco] nvarchar(max) NULL,
-    [agencia] nvarchar(max) NULL,
-    [lancamento] nvarchar(max) NULL
+    [agencia] nvarchar(max) NULL
 )
 CREATE TABLE [dbo].[TbRecibo] (
     [IdNumero] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
