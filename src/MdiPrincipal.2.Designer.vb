@@ -101,6 +101,7 @@ Partial Class MdiPrincipal
         Me.CadastroToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.SaldoInicialToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.BalanceteToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.PorBancosToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ExtratoPagamentosToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ExtratoDeRecebiveisToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.FerramentasToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -798,7 +799,7 @@ Partial Class MdiPrincipal
         '
         'AdministrativoToolStripMenuItem
         '
-        Me.AdministrativoToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BancosToolStripMenuItem, Me.SaldoInicialToolStripMenuItem, Me.BalanceteToolStripMenuItem, Me.ExtratoPagamentosToolStripMenuItem, Me.ExtratoDeRecebiveisToolStripMenuItem})
+        Me.AdministrativoToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BancosToolStripMenuItem, Me.SaldoInicialToolStripMenuItem, Me.BalanceteToolStripMenuItem, Me.ExtratoPagamentosToolStripMenuItem, Me.ExtratoDeRecebiveisToolStripMenuItem, Me.PorBancosToolStripMenuItem})
         Me.AdministrativoToolStripMenuItem.Image = My.Resources.Resources.cifrao1
         Me.AdministrativoToolStripMenuItem.Name = "AdministrativoToolStripMenuItem"
         Me.AdministrativoToolStripMenuItem.Size = New System.Drawing.Size(77, 24)
@@ -841,6 +842,12 @@ Partial Class MdiPrincipal
         Me.ExtratoDeRecebiveisToolStripMenuItem.Name = "ExtratoDeRecebiveisToolStripMenuItem"
         Me.ExtratoDeRecebiveisToolStripMenuItem.Size = New System.Drawing.Size(210, 22)
         Me.ExtratoDeRecebiveisToolStripMenuItem.Text = "Extrato de Recebiveis"
+        '
+        'PorBancosToolStripMenuItem
+        '
+        Me.PorBancosToolStripMenuItem.Name = "PorBancosToolStripMenuItem"
+        Me.PorBancosToolStripMenuItem.Size = New System.Drawing.Size(210, 22)
+        Me.PorBancosToolStripMenuItem.Text = "Por Bancos"
         '
         'FerramentasToolStripMenuItem
         '

@@ -547,7 +547,7 @@ Partial Public Class MdiPrincipal
     Private Sub ExtratoToolStripMenuItem1_Click(sender As Object, e As EventArgs)
     End Sub
 
-    Private Sub PorBancosToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub PorBancosToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PorBancosToolStripMenuItem.Click
         Dim ChildForm As New FrmExtratoPeriodoBanco
         'Make it a child of this MDI form before showing it.
         ChildForm.MdiParent = Me

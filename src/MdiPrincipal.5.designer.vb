@@ -33,6 +33,7 @@ Partial Class MdiPrincipal
     Friend WithEvents SaldoInicialToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ExtratoPagamentosToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ExtratoDeRecebiveisToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PorBancosToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DescriçãoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ConsultaPeriodoDescriçãoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ConsultaPeriodoPlanoDeContasToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
