@@ -507,7 +507,7 @@ Public Class FrmFaturaMensal
 
 
         ' The next document number is the client's last receipt number plus one.
-        Dim numero As Integer = c.UltimoRegistroRecibo(idCliente)
+        Dim numero As Integer = Val(c.UltimoRegistroRecibo(idCliente))
 
         txtNumeroDocumento.Text = numero + 1
     End Sub

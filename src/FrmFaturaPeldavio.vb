@@ -77,7 +77,7 @@ Public Class FrmFaturaPeldavio
     Sub CarregaCodigo()
         Dim DaoRecibo As New Configuracoes
         Dim idcliente As String = MdiPrincipal.lblIdCliente.Text
-        Dim ver As Integer = DaoRecibo.UltimoRegistroRecibo(idcliente)
+        Dim ver As Integer = Val(DaoRecibo.UltimoRegistroRecibo(idcliente))
         txtNumeroDocumento.Text = ver + 1
     End Sub
     ''' <summary>

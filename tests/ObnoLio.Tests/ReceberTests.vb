@@ -12,7 +12,7 @@ Public Class ReceberTests
     ' Signs in, empties the tables the jobs write and registers, through Configuracoes, the ledger
     ' account Receitas > Serviços (code 101), the payment type Boleto and the bank Banco Teste.
     Private Shared Function Preparar() As Configuracoes
-        Banco.Limpar("TbReceber", "TbPlanodeContas", "TbSubPlanodeContas", "TbPagamento", "TbBanco", "TbCaixa", "TbExtratoBanco", "TbOnlineBalancete")
+        Banco.Limpar("TbReceber", "TbPlanodeContas", "TbSubPlanodeContas", "TbPagamento", "TbBanco", "TbCaixa", "TbExtratoBanco", "TbOnlineBalancete", "TbOnlineSaldoInicial")
         Programa.Entrar()
         Dim cr As New Configuracoes
         cr.CadastroPlanodeConta("Receitas", "1")
