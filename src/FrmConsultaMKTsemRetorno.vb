@@ -1,4 +1,40 @@
-' Not written yet: an empty form of this name, so that MdiPrincipal compiles.
 Public Class FrmConsultaMKTsemRetorno
-    Inherits System.Windows.Forms.Form
+    Dim cr As New Configuracoes
+
+    Private Sub FrmConsultaMKTsemRetorno_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        carregagv(cr.BuscaMKTsemRetorno())
+    End Sub
+
+    Sub carregagv(ByVal ds As DsMkt)
+        gv.DataSource = ds.TbMkt
+        lbltotal.Text = gv.Rows.Count.ToString
+    End Sub
+
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        ' The picker's short text, the format FrmCadastraMKT stores DataRetorno in.
+        carregagv(cr.BuscaMKTsemRetorno(data1.Text))
+    End Sub
+
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
+        carregagv(cr.BuscaMKTporClienteSemRetorno(txtCliente.Text, MdiPrincipal.lblIdCliente.Text))
+    End Sub
+
+    Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
+        carregagv(cr.BuscaMKTsemRetorno())
+    End Sub
+
+    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
+        If MsgBox("Deseja Excluir este item ?", MsgBoxStyle.YesNo, "Excluir") = MsgBoxResult.Yes Then
+            Dim idmkt As String = gv.CurrentRow.Cells(0).Value.ToString
+            If cr.Deletamkt(idmkt) = True Then
+                MsgBox("Cadastro Excluido com Sucesso", MsgBoxStyle.Exclamation, "Excluir")
+                carregagv(cr.BuscaMKTsemRetorno())
+            End If
+        End If
+    End Sub
+
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        Dispose()
+        Me.Close()
+    End Sub
 End Class
