@@ -329,6 +329,10 @@ Partial Public Class MdiPrincipal
 
         Id_Cliente = lblIdCliente.Text
 
+        If objConf.SelecionaCor(Id_Cliente) = True Then
+            MyBase.BackColor = Color.FromName(objConf.gbackcolor)
+        End If
+
         For Each ctl As Control In Me.Controls
 
             If TypeOf ctl Is MdiClient Then
