@@ -1,4 +1,10 @@
-' Not written yet: an empty form of this name, so that MdiPrincipal compiles.
 Public Class FrmBackup
-    Inherits System.Windows.Forms.Form
+
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        MdiPrincipal.FazerBackup()
+    End Sub
+
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        MdiPrincipal.RestaurarBackup()
+    End Sub
 End Class

@@ -1,4 +1,3 @@
-' Not written yet: an empty form of this name, so that MdiPrincipal compiles.
 Public Class FrmCalendario
-    Inherits System.Windows.Forms.Form
+
 End Class
