@@ -1,0 +1,115 @@
+' Jobs #56, #57 (marketing call lists), #72 (background colour), #74 (calendar), #75 (backup).
+Imports System.IO
+
+<TestFixture>
+Public Class FerramentasMktTests
+    <TearDown>
+    Public Sub Fechar()
+        Programa.Fechar()
+    End Sub
+
+    ' Logs a marketing call through Mkt > Cadastrar, with a return date when one is given.
+    Private Sub Registrar(cliente As String, Optional retorno As Date? = Nothing)
+        Dim f = Programa.Abrir(Of ObnoLio.FrmCadastraMKT)(Telas.MdiPrincipal.CadastrarToolStripMenuItem7)
+        f.cboCliente.Text = cliente
+        If retorno.HasValue Then
+            f.chRetorno.Checked = True
+            f.data1.Value = retorno.Value
+        End If
+        Programa.Mensagens(Sub() f.btosalvar.PerformClick())
+    End Sub
+
+    <Test>
+    Public Sub ChamadasSemRetornoListamTodasPorDataEExcluem()
+        Banco.Limpar("TbMkt")
+        Programa.Entrar()
+        Registrar("Ana Souza")
+        Registrar("Bruno Lima", Today.AddDays(3))
+
+        Dim f = Programa.Abrir(Of ObnoLio.FrmConsultaMKTsemRetorno)(Telas.MdiPrincipal.ConsultaSemRetornosToolStripMenuItem1)
+        Assert.AreEqual(1, f.gv.Rows.Count)
+        f.data1.Value = Today.AddDays(1)
+        f.Button1.PerformClick()
+        Assert.AreEqual("0", f.lbltotal.Text)
+        f.data1.Value = Today
+        f.Button1.PerformClick()
+        Assert.AreEqual("Ana Souza", f.gv.Rows(0).Cells("Cliente").Value)
+
+        Dim msgs = Programa.Mensagens(Sub() f.Button4.PerformClick())
+
+        CollectionAssert.AreEqual({"Deseja Excluir este item ?", "Cadastro Excluido com Sucesso"}, msgs)
+        Assert.AreEqual(0, f.gv.Rows.Count)
+        Assert.AreEqual(1, Banco.Ler("SELECT * FROM TbMkt").Rows.Count)
+    End Sub
+
+    <Test>
+    Public Sub ChamadasComRetornoListamPorDataEExcluem()
+        Banco.Limpar("TbMkt")
+        Programa.Entrar()
+        Registrar("Ana Souza")
+        Registrar("Bruno Lima", Today.AddDays(3))
+        Registrar("Carla Dias", Today.AddDays(5))
+
+        Dim f = Programa.Abrir(Of ObnoLio.FrmConsultaMKTporRetorno)(Telas.MdiPrincipal.ConsultarComRetornoToolStripMenuItem)
+        Assert.AreEqual(2, f.gv.Rows.Count)
+        f.data1.Value = Today.AddDays(5)
+        f.Button1.PerformClick()
+        Assert.AreEqual("1", f.lbltotal.Text)
+        Assert.AreEqual("Carla Dias", f.gv.Rows(0).Cells("Cliente").Value)
+
+        Programa.Mensagens(Sub() f.Button4.PerformClick())
+
+        Assert.AreEqual(1, f.gv.Rows.Count)
+        Assert.AreEqual("Bruno Lima", Banco.Ler("SELECT Cliente FROM TbMkt WHERE CkRetorno='true'").Rows(0)(0))
+    End Sub
+
+    <Test>
+    Public Sub PapelDeParedeMudaOFundoEOGuardaParaAEmpresa()
+        Programa.Entrar()
+        Dim f = Programa.Abrir(Of ObnoLio.frmPapeldeParede)(Telas.MdiPrincipal.PapelDeParedeToolStripMenuItem)
+        f.cboCor.SelectedValue = "LightBlue"
+
+        Dim msgs = Programa.Mensagens(Sub() f.Button1.PerformClick())
+
+        CollectionAssert.AreEqual({"Cor alterada com Sucesso!"}, msgs)
+        Dim fundo = Telas.MdiPrincipal.Controls.OfType(Of MdiClient)().First()
+        Assert.AreEqual(Color.LightBlue.ToArgb(), fundo.BackColor.ToArgb())
+        Assert.AreEqual("LightBlue", Banco.Ler("SELECT Backcolor FROM TbPainel WHERE IdAdmin=@p0", 1).Rows(0)(0))
+        Programa.Fechar()
+        Programa.Entrar()
+        Assert.AreEqual(Color.LightBlue.ToArgb(), Telas.MdiPrincipal.BackColor.ToArgb())
+        Call New ObnoLio.Configuracoes().AlterarCor("1", "Control")
+    End Sub
+
+    <Test>
+    Public Sub CalendarioMostraOMesEscolhido()
+        Programa.Entrar()
+        Dim f = Programa.Abrir(Of ObnoLio.FrmCalendario)(Telas.MdiPrincipal.CalendárioToolStripMenuItem)
+        Assert.AreEqual(Today, f.MonthCalendar1.SelectionStart)
+
+        f.MonthCalendar1.SetDate(#12/25/2030#)
+
+        Assert.AreEqual(#12/25/2030#, f.MonthCalendar1.SelectionStart)
+    End Sub
+
+    <Test>
+    Public Sub BackupCopiaOArquivoERestaurarPedeConfirmacao()
+        Programa.Entrar()
+        ' The file FazerBackup copies and the folder it copies to, at the Windows paths it names,
+        ' which Mono's FileCopy reads with "/" for "\" (the drive as a folder of the working one).
+        Dim pasta = ObnoLio.My.MyProject.Application.Info.DirectoryPath & "/Information Sources"
+        Directory.CreateDirectory(pasta)
+        File.WriteAllText(pasta & "/portfolioDB.mdb", "dados")
+        Directory.CreateDirectory("C:/Program Files/PortfolioGen2.0")
+        Dim destino = "C:/Program Files/PortfolioGen2.0/DBBACKUP.mdb"
+        File.Delete(destino)
+        Dim f = Programa.Abrir(Of ObnoLio.FrmBackup)(Telas.MdiPrincipal.FazerToolStripMenuItem)
+
+        Dim msgs = Programa.Mensagens(Sub() f.Button1.PerformClick())
+        msgs.AddRange(Programa.Mensagens(Sub() f.Button2.PerformClick(), botao:=1))
+
+        Assert.AreEqual("Backup Successful", msgs(0))
+        StringAssert.StartsWith("Restoring the database will erase", msgs(1))
+        Assert.AreEqual("dados", File.ReadAllText(destino))
+    End Sub
+End Class
