@@ -116,6 +116,7 @@ Partial Class MdiPrincipal
         Me.GerenciarToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.TipoDeCategoriaContatosToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.GenreciarToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.CadastrarToolStripMenuItem9 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem3 = New System.Windows.Forms.ToolStripSeparator()
         Me.JogosToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.PaciênciaToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -844,7 +845,7 @@ Partial Class MdiPrincipal
         '
         'FerramentasToolStripMenuItem
         '
-        Me.FerramentasToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem1, Me.TipoDePagamentosToolStripMenuItem, Me.TipoDeCategoriaDaAgendaToolStripMenuItem, Me.TipoCategoriaFornecedorToolStripMenuItem, Me.TipoDeCategoriaContatosToolStripMenuItem, Me.ToolStripMenuItem3, Me.JogosToolStripMenuItem, Me.ConfiguraçãoToolStripMenuItem, Me.CalculadoraToolStripMenuItem, Me.CalendárioToolStripMenuItem, Me.BackupToolStripMenuItem, Me.ToolStripMenuItem2})
+        Me.FerramentasToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem1, Me.TipoDePagamentosToolStripMenuItem, Me.TipoDeCategoriaDaAgendaToolStripMenuItem, Me.TipoCategoriaFornecedorToolStripMenuItem, Me.TipoDeCategoriaContatosToolStripMenuItem, Me.CadastrarToolStripMenuItem9, Me.ToolStripMenuItem3, Me.JogosToolStripMenuItem, Me.ConfiguraçãoToolStripMenuItem, Me.CalculadoraToolStripMenuItem, Me.CalendárioToolStripMenuItem, Me.BackupToolStripMenuItem, Me.ToolStripMenuItem2})
         Me.FerramentasToolStripMenuItem.Image = My.Resources.Resources.ferramenta2_menu
         Me.FerramentasToolStripMenuItem.Name = "FerramentasToolStripMenuItem"
         Me.FerramentasToolStripMenuItem.Size = New System.Drawing.Size(119, 24)
@@ -932,6 +933,13 @@ Partial Class MdiPrincipal
         Me.GenreciarToolStripMenuItem.Name = "GenreciarToolStripMenuItem"
         Me.GenreciarToolStripMenuItem.Size = New System.Drawing.Size(138, 26)
         Me.GenreciarToolStripMenuItem.Text = "Gerenciar"
+        '
+        'CadastrarToolStripMenuItem9
+        '
+        Me.CadastrarToolStripMenuItem9.Image = My.Resources.Resources.salvar_2020
+        Me.CadastrarToolStripMenuItem9.Name = "CadastrarToolStripMenuItem9"
+        Me.CadastrarToolStripMenuItem9.Size = New System.Drawing.Size(262, 26)
+        Me.CadastrarToolStripMenuItem9.Text = "Cadastrar Funcionário"
         '
         'ToolStripMenuItem3
         '

@@ -570,7 +570,7 @@ Partial Public Class MdiPrincipal
         ChildForm.Show()
     End Sub
 
-    Private Sub CadastrarToolStripMenuItem9_Click(sender As Object, e As EventArgs)
+    Private Sub CadastrarToolStripMenuItem9_Click(sender As Object, e As EventArgs) Handles CadastrarToolStripMenuItem9.Click
         Dim ChildForm As New FrmFuncionario
         'Make it a child of this MDI form before showing it.
         ChildForm.MdiParent = Me

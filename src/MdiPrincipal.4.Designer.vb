@@ -33,6 +33,7 @@ Partial Class MdiPrincipal
     Friend WithEvents SodokuToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents TipoDeCategoriaContatosToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents GenreciarToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents CadastrarToolStripMenuItem9 As ToolStripMenuItem
     Friend WithEvents CaasToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents ConsultaToolStripMenuItem2 As ToolStripMenuItem
     Friend WithEvents BackupToolStripMenuItem As ToolStripMenuItem
