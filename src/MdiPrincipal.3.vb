@@ -155,7 +155,7 @@ Partial Public Class MdiPrincipal
         Shell("shutdown -l -f")
     End Sub
 
-    Private Sub SairToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles SairToolStripMenuItem1.Click
+    Private Sub SairToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles SairToolStripMenuItem1.Click, sai_app.Click
         ' End stops the process at once without raising form closing events, so the tray icon is
         ' disposed first. Otherwise it can linger in the notification area.
         Me.NotifyIcon1.Dispose()
