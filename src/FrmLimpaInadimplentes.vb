@@ -47,7 +47,7 @@ Public Class FrmLimpaInadimplentes
         cnpj = MdiPrincipal.lblIdCliente.Text
         flag = Cliente.AlteraParaListaLimpa(Idcliente, statusClientel, cnpj)
         If flag = True Then
-            MsgBox("Este Cliente estará bloqueado para realização de contratos", vbExclamation, "Inadimplentes")
+            MsgBox("Este Cliente estará liberado para realização de contratos", vbExclamation, "Inadimplentes")
             CarregaClienteRuim()
         Else
             MsgBox("Erro no Cadastro", vbExclamation, "Cadastro")
