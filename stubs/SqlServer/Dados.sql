@@ -8,3 +8,4 @@ INSERT INTO [dbo].[tbcor] ([Cor]) VALUES (N'Control'), (N'LightBlue'), (N'LightG
 INSERT INTO [dbo].[TbTipoLogradouro] ([descTipoLogradouro], [IdAdmin]) VALUES (N'Rua', 1), (N'Avenida', 1), (N'Travessa', 1)
 INSERT INTO [dbo].[Tbuf] ([UF]) VALUES (N'AC'), (N'AL'), (N'AM'), (N'AP'), (N'BA'), (N'CE'), (N'DF'), (N'ES'), (N'GO'), (N'MA'), (N'MG'), (N'MS'), (N'MT'), (N'PA'), (N'PB'), (N'PE'), (N'PI'), (N'PR'), (N'RJ'), (N'RN'), (N'RO'), (N'RR'), (N'RS'), (N'SC'), (N'SE'), (N'SP'), (N'TO')
 INSERT INTO [dbo].[tbConfSMS] ([IdAdmin], [Porta]) VALUES (1, N'/tmp/obnolio-gsm')
+INSERT INTO [dbo].[TbRelacaoBancosNacional] ([Banco], [NumeroBanco]) VALUES (N'Banco do Brasil S.A.', N'001'), (N'Banco Santander (Brasil) S.A.', N'033'), (N'Caixa Econômica Federal', N'104'), (N'Banco Bradesco S.A.', N'237'), (N'Itaú Unibanco S.A.', N'341')
