@@ -12,6 +12,9 @@ Public Class FrmSubPlanodeContas
         cboPlano.DataSource = cr.ConsultaPlano(idcliente).TbPlanodeContas
         cboPlano.DisplayMember = "PlanodeContas"
         cboPlano.ValueMember = "PlanodeContas"
+        ' Mono raises no SelectedValueChanged when the members are set, so the first account is
+        ' loaded here.
+        CarregaIdPlano()
 
     End Sub
 
