@@ -6,7 +6,7 @@ Imports System.Reflection
 Imports ObnoLio
 
 <TestFixture>
-Public Class CadastrosTests
+Public Class ClientesFornecedoresTests
     <TearDown>
     Public Sub Fechar()
         Programa.Fechar()
