@@ -23,8 +23,6 @@ Public Class FrmApoioCNPJ
     Public Shared Function BuscaEmpresa(ByVal CNPJ As String) As RootObject
 
         Dim wc As New WebClient
-        ' The service answers in UTF-8; Mono's WebClient ignores the charset it names.
-        wc.Encoding = System.Text.Encoding.UTF8
         Dim url As String = My.Settings.ConsultaCNPJUrl & CNPJ.Trim
 
         Try
