@@ -502,7 +502,7 @@ Public Class FrmCalculoFundoPromocao
         '----------------------
         For Each r As DataGridViewRow In gvCliente.Rows
 
-            If Not r.Cells(0).Value Is Nothing Then
+            If r.Cells(0).Value = True Then
 
                 ' Column 0 is the designer's checkbox column, and the bound TbCliente columns
                 ' follow it, with 1 to 3 hidden at load. Index 4 is read as the client name used
