@@ -5,7 +5,6 @@ Imports System.Data.SqlClient
 Friend Module Banco
     ' Runs a SELECT, its values bound as @p0, @p1 …, and returns its rows.
     Public Function Ler(sql As String, ParamArray valores() As Object) As DataTable
-        Programa.LerConfiguracao()
         Dim tabela As New DataTable
         Using con As New SqlConnection(ObnoLio.My.MySettings.Default.peldavioConnectionString)
             Dim cmd As New SqlCommand(sql, con)
@@ -18,7 +17,6 @@ Friend Module Banco
     End Function
 
     Public Sub Limpar(ParamArray tabelas() As String)
-        Programa.LerConfiguracao()
         Using con As New SqlConnection(ObnoLio.My.MySettings.Default.peldavioConnectionString)
             con.Open()
             For Each t In tabelas

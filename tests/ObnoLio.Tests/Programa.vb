@@ -4,6 +4,14 @@ Imports System.Reflection
 
 <Assembly: Apartment(Threading.ApartmentState.STA)>
 
+<SetUpFixture>
+Public Class Configuracao
+    <OneTimeSetUp>
+    Public Sub Ler()
+        Programa.LerConfiguracao()
+    End Sub
+End Class
+
 Friend Module Programa
     Private Class Inicio
         Inherits ObnoLio.My.MyApplication
@@ -33,7 +41,6 @@ Friend Module Programa
 
     ' Opens the form that My.Application starts with.
     Public Function Iniciar() As Form
-        LerConfiguracao()
         Dim f = New Inicio().FormularioInicial()
         f.Show()
         Application.DoEvents()
