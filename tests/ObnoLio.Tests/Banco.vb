@@ -16,6 +16,18 @@ Friend Module Banco
         Return tabela
     End Function
 
+    ' Runs an INSERT or UPDATE that no screen of the program writes, its values bound as @p0, @p1 ….
+    Public Sub Executar(sql As String, ParamArray valores() As Object)
+        Using con As New SqlConnection(ObnoLio.My.MySettings.Default.peldavioConnectionString)
+            con.Open()
+            Dim cmd As New SqlCommand(sql, con)
+            For i = 0 To valores.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, valores(i))
+            Next
+            cmd.ExecuteNonQuery()
+        End Using
+    End Sub
+
     Public Sub Limpar(ParamArray tabelas() As String)
         Using con As New SqlConnection(ObnoLio.My.MySettings.Default.peldavioConnectionString)
             con.Open()

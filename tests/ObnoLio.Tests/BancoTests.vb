@@ -1,22 +1,10 @@
 ' The bank ledger (#61), the bank statement by period (#64) and the daily payables digest (#83).
-Imports System.Data.SqlClient
 
 <TestFixture>
 Public Class BancoTests
     <TearDown>
     Public Sub Fechar()
         Programa.Fechar()
-    End Sub
-
-    Private Shared Sub Executar(sql As String, ParamArray valores() As Object)
-        Using con As New SqlConnection(ObnoLio.My.MySettings.Default.peldavioConnectionString)
-            con.Open()
-            Dim cmd As New SqlCommand(sql, con)
-            For i = 0 To valores.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, valores(i))
-            Next
-            cmd.ExecuteNonQuery()
-        End Using
     End Sub
 
     <Test>
@@ -26,7 +14,7 @@ Public Class BancoTests
         Dim cr As New Configuracoes
         cr.ModuloCadastroBanco("341", "Banco Teste", "12345", "0001", "", "", "False", "1")
         ' No screen or Configuracoes function inserts an opening balance (FrmSaldoInicial only updates it).
-        Executar("INSERT INTO TbOnlineSaldoInicial (SaldoInicial, data, Banco, IdAdmin) VALUES (@p0, @p1, @p2, @p3)", 1000D, #1/1/2027#, "Banco Teste", 1)
+        Banco.Executar("INSERT INTO TbOnlineSaldoInicial (SaldoInicial, data, Banco, IdAdmin) VALUES (@p0, @p1, @p2, @p3)", 1000D, #1/1/2027#, "Banco Teste", 1)
         cr.CadastraBalancete(#3/1/2027#, "Mensalidade", 0D, 200D, 1200D, "1", "CRED", "Banco Teste")
         cr.CadastraBalancete(#3/2/2027#, "Aluguel", 500D, 0D, 700D, "1", "DEB", "Banco Teste")
         cr.CadastraBalancete(#3/3/2027#, "Consultoria", 0D, 50D, 750D, "1", "CRED", "Banco Teste")
@@ -75,8 +63,8 @@ Public Class BancoTests
         Dim cr As New Configuracoes
         cr.CadastroContasaPagar("Fornecedor", dia, "Conta de luz", "Despesas", 87.5D, Format(Today, "dd/MM/yyyy"), "Aberto", "Energia", "201", "Boleto", "1")
         ' No screen or Configuracoes function writes the digest's recipients.
-        Executar("INSERT INTO TbContatosEmail (Destinatario, IdAdmin) VALUES (@p0, @p1)", "financeiro@empresa.example", 1)
-        Executar("INSERT INTO TbContatosEmail (Destinatario, IdAdmin) VALUES (@p0, @p1)", "gerente@empresa.example", 1)
+        Banco.Executar("INSERT INTO TbContatosEmail (Destinatario, IdAdmin) VALUES (@p0, @p1)", "financeiro@empresa.example", 1)
+        Banco.Executar("INSERT INTO TbContatosEmail (Destinatario, IdAdmin) VALUES (@p0, @p1)", "gerente@empresa.example", 1)
         Dim antes = Hosts.Emails().Count
 
         ' What DespertaContas runs at 11:00:00 and 17:00:00.

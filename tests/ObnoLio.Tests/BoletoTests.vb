@@ -1,5 +1,4 @@
 ' Boletos in bulk (#40, "Massa") and the boleto printed, e-mailed and sent by SMS (#41).
-Imports System.Data.SqlClient
 Imports System.Reflection
 
 <TestFixture>
@@ -7,17 +6,6 @@ Public Class BoletoTests
     <TearDown>
     Public Sub Fechar()
         Programa.Fechar()
-    End Sub
-
-    Private Shared Sub Executar(sql As String, ParamArray valores() As Object)
-        Using con As New SqlConnection(ObnoLio.My.MySettings.Default.peldavioConnectionString)
-            con.Open()
-            Dim cmd As New SqlCommand(sql, con)
-            For i = 0 To valores.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, valores(i))
-            Next
-            cmd.ExecuteNonQuery()
-        End Using
     End Sub
 
     ' Signs in and registers, through Configuracoes, the ledger account Receitas > Serviços (101),
@@ -39,12 +27,12 @@ Public Class BoletoTests
     Public Sub GeraBoletosEmMassaSoParaOsClientesMarcados()
         Preparar({"Cliente Dois", ""}, {"Cliente Um", ""})
         ' No screen or Configuracoes function writes a customer's monthly fee and due day.
-        Executar("UPDATE TbCliente SET Valor=@p0, Vencimento=@p1 WHERE Nome=@p2", 120D, 10, "Cliente Um")
-        Executar("UPDATE TbCliente SET Valor=@p0, Vencimento=@p1 WHERE Nome=@p2", 90D, 20, "Cliente Dois")
+        Banco.Executar("UPDATE TbCliente SET Valor=@p0, Vencimento=@p1 WHERE Nome=@p2", 120D, 10, "Cliente Um")
+        Banco.Executar("UPDATE TbCliente SET Valor=@p0, Vencimento=@p1 WHERE Nome=@p2", 90D, 20, "Cliente Dois")
         Telas.MdiPrincipal.GerarBoletoToolStripMenuItem1.PerformClick()
         Dim f = Telas.FrmCalculoFundoPromocao
         ' The "Massa" box, as a click on it (it enables the bulk panel).
-        GetType(CheckBox).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.CheckBox2, {EventArgs.Empty})
+        Programa.Clicar(f.CheckBox2)
         f.cbomes.Text = "07"
         ' Ticks everyone ("+"), then unticks Cliente Dois.
         f.Button6.PerformClick()
@@ -65,7 +53,7 @@ Public Class BoletoTests
     Public Sub BoletoImpressoVaiPorEmailESms()
         Preparar({"Cliente Um", "(13)9123-4567"})
         ' No screen or Configuracoes function writes a bank's check digits and wallet.
-        Executar("UPDATE TbBanco SET DigAg=@p0, DigCC=@p1, Carteira=@p2", "0", "5", "109")
+        Banco.Executar("UPDATE TbBanco SET DigAg=@p0, DigCC=@p1, Carteira=@p2", "0", "5", "109")
         Telas.MdiPrincipal.GerarBoletoToolStripMenuItem1.PerformClick()
         Dim f = Telas.FrmCalculoFundoPromocao
         f.cboCliente.Text = "Cliente Um"

@@ -1,6 +1,5 @@
 ' Customers, defaulters, envelopes, the CNPJ look-up, suppliers, employees, banks and the setup
 ' screens (jobs #5-#12, #59, #60, #66, #67, #70, #81, #84), each opened from its menu.
-Imports System.Data.SqlClient
 Imports System.IO
 Imports System.Reflection
 Imports ObnoLio
@@ -39,8 +38,7 @@ Public Class ClientesFornecedoresTests
 
     ' The user clicks row linha of the grid.
     Private Sub Clicar(gv As DataGridView, linha As Integer)
-        gv.CurrentCell = gv.Rows(linha).Cells(gv.Columns.Count - 1)
-        GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(gv, {New DataGridViewCellEventArgs(gv.Columns.Count - 1, linha)})
+        Programa.Clicar(gv, linha, gv.Columns.Count - 1)
     End Sub
 
     ' The text of the PDF that the CUPS PDF queue (default printer) writes after antes and that
@@ -324,15 +322,7 @@ Public Class ClientesFornecedoresTests
         Call New Configuracoes().ModuloCadastroBanco("104", "Caixa Econômica Federal", "12345-6", "0001", "00.000.000/0001-91", "Empresa Demonstração", "True", "1")
         ' No screen or Configuracoes function adds a bank's opening-balance row; the screen only
         ' updates it, so the row is put in here.
-        Using con As New SqlConnection(ObnoLio.My.MySettings.Default.peldavioConnectionString)
-            con.Open()
-            Dim cmd As New SqlCommand("INSERT INTO TbOnlineSaldoInicial(SaldoInicial,data,Banco,IdAdmin) VALUES(@s,@d,@b,@i)", con)
-            cmd.Parameters.AddWithValue("@s", 0D)
-            cmd.Parameters.AddWithValue("@d", New Date(2026, 1, 1))
-            cmd.Parameters.AddWithValue("@b", "Caixa Econômica Federal")
-            cmd.Parameters.AddWithValue("@i", 1)
-            cmd.ExecuteNonQuery()
-        End Using
+        Banco.Executar("INSERT INTO TbOnlineSaldoInicial(SaldoInicial,data,Banco,IdAdmin) VALUES(@p0,@p1,@p2,@p3)", 0D, New Date(2026, 1, 1), "Caixa Econômica Federal", 1)
         Programa.Entrar()
         Dim f = Programa.Abrir(Of FrmSaldoInicial)(Telas.MdiPrincipal.SaldoInicialToolStripMenuItem)
         Assert.AreEqual(1, f.Gv.Rows.Count)

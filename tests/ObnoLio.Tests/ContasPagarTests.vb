@@ -38,15 +38,6 @@ Public Class ContasPagarTests
     End Function
 
     ' A click of the mouse on a check box or a grid cell (they have no PerformClick).
-    Private Sub Clicar(c As Control)
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
-    End Sub
-
-    Private Sub Clicar(gv As DataGridView, linha As Integer, coluna As Integer)
-        gv.CurrentCell = gv.Rows(linha).Cells(coluna)
-        GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(gv, {New DataGridViewCellEventArgs(coluna, linha)})
-    End Sub
-
     Private Function Linha(gv As DataGridView, descricao As String) As DataGridViewRow
         Return gv.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(1).Value.ToString = descricao)
     End Function

@@ -63,6 +63,19 @@ Friend Module Programa
         Return Application.OpenForms.OfType(Of T)().Last()
     End Function
 
+    ' Clicks a control that has no PerformClick (a check box), as the mouse does.
+    Public Sub Clicar(c As Control)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+        Application.DoEvents()
+    End Sub
+
+    ' Clicks the cell (linha, coluna) of a grid, as the mouse does.
+    Public Sub Clicar(gv As DataGridView, linha As Integer, coluna As Integer)
+        gv.CurrentCell = gv.Rows(linha).Cells(coluna)
+        GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(gv, {New DataGridViewCellEventArgs(coluna, linha)})
+        Application.DoEvents()
+    End Sub
+
     ' Runs acao while a timer answers every dialog it opens: a message box with its button number
     ' botao (from the left: 0 is OK or Sim), an input box with the next of respostas, a print
     ' preview by closing it. Returns what each dialog showed: the message box's text, the input

@@ -1,6 +1,4 @@
 ' Receivables (#31-#35, #37-#39) and the cash entry (#49), through the program's own forms.
-Imports System.Data.SqlClient
-Imports System.Reflection
 
 <TestFixture>
 Public Class ReceberTests
@@ -34,15 +32,10 @@ Public Class ReceberTests
     ' Puts the grid's current cell on row i, as a click on that row does.
     Private Shared Sub Linha(gv As DataGridView, i As Integer, Optional clique As Boolean = False)
         gv.CurrentCell = gv.Rows(i).Cells.Cast(Of DataGridViewCell).First(Function(c) c.Visible)
-        If clique Then GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(gv, {New DataGridViewCellEventArgs(gv.CurrentCell.ColumnIndex, i)})
+        If clique Then Programa.Clicar(gv, i, gv.CurrentCell.ColumnIndex)
         Application.DoEvents()
     End Sub
 
-    ' Clicks a control that has no PerformClick (a check box), as the mouse does.
-    Private Shared Sub Clicar(c As Control)
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
-        Application.DoEvents()
-    End Sub
 
     <Test>
     Public Sub CadastraContaAReceberComParcelas()
@@ -242,7 +235,7 @@ Public Class ReceberTests
         Dim cr As New Configuracoes
         cr.ModuloCadastroTipodePamento("Cartão", "2", "1")
         ' No screen or Configuracoes function writes a payment type's fee.
-        Executar("UPDATE TbPagamento SET Taxa=@p0 WHERE Nome=@p1", 2.5D, "Cartão")
+        Banco.Executar("UPDATE TbPagamento SET Taxa=@p0 WHERE Nome=@p1", 2.5D, "Cartão")
         Dim f = Programa.Abrir(Of FrmCaixa)(Telas.MdiPrincipal.CadastrarToolStripMenuItem2)
         f.txtdata.Value = #9/10/2027#
         f.cboPagamento.Text = "Cartão"
@@ -264,14 +257,4 @@ Public Class ReceberTests
         Assert.AreEqual(0, f.gv.Rows.Count)
     End Sub
 
-    Private Shared Sub Executar(sql As String, ParamArray valores() As Object)
-        Using con As New SqlConnection(ObnoLio.My.MySettings.Default.peldavioConnectionString)
-            con.Open()
-            Dim cmd As New SqlCommand(sql, con)
-            For i = 0 To valores.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, valores(i))
-            Next
-            cmd.ExecuteNonQuery()
-        End Using
-    End Sub
 End Class

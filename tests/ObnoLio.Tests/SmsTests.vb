@@ -1,6 +1,4 @@
 ' SMS through the GSM modem (job #46 of shared/jobs.md).
-Imports System.Data.SqlClient
-Imports System.Reflection
 
 <TestFixture>
 Public Class SmsTests
@@ -12,13 +10,7 @@ Public Class SmsTests
     ' No Configuracoes function writes the ready-made texts.
     Private Sub MensagemPronta(titulo As String, mensagem As String)
         Banco.Limpar("TbMensagemPronta")
-        Using con As New SqlConnection(ObnoLio.My.MySettings.Default.peldavioConnectionString)
-            con.Open()
-            Dim cmd As New SqlCommand("INSERT INTO TbMensagemPronta (titulo, Mensagem, IdAdmin) VALUES (@p0, @p1, 1)", con)
-            cmd.Parameters.AddWithValue("@p0", titulo)
-            cmd.Parameters.AddWithValue("@p1", mensagem)
-            cmd.ExecuteNonQuery()
-        End Using
+        Banco.Executar("INSERT INTO TbMensagemPronta (titulo, Mensagem, IdAdmin) VALUES (@p0, @p1, 1)", titulo, mensagem)
     End Sub
 
     <Test>
@@ -30,7 +22,7 @@ Public Class SmsTests
         Dim f = Programa.Abrir(Of ObnoLio.FrmSMS)(Telas.MdiPrincipal.SMSToolStripMenuItem)
         Assert.AreEqual("Seu boleto vence amanha", f.TextBoxMensagem.Text)
         f.gv2.CurrentCell = f.gv2.Rows(0).Cells(3)
-        GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.gv2, {New DataGridViewCellEventArgs(3, 0)})
+        Programa.Clicar(f.gv2, 0, 3)
         Assert.AreEqual("13", f.txtddd.Text)
         Assert.AreEqual("91234567", f.txtnumero.Text)
 
