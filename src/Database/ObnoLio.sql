@@ -22,9 +22,9 @@ CREATE TABLE [dbo].[TbBanco] (
     [RazaoSocial] nvarchar(max) NULL,
     [boleto] bit NULL,
     [IdAdmin] int NULL,
-    [DigAg] nvarchar(max) NULL,
-    [DigCC] nvarchar(max) NULL,
-    [Carteira] nvarchar(max) NULL
+    [DigAg] nvarchar(max) NULL DEFAULT N'0',
+    [DigCC] nvarchar(max) NULL DEFAULT N'',
+    [Carteira] nvarchar(max) NULL DEFAULT N''
 )
 CREATE TABLE [dbo].[TbBoletoFundoPromocao] (
     [IdNumero] int IDENTITY(1,1) NOT NULL PRIMARY KEY,

@@ -16,25 +16,19 @@ Friend Module Banco
         Return tabela
     End Function
 
-    ' Runs an INSERT or UPDATE that no screen of the program writes, its values bound as @p0, @p1 ….
-    Public Sub Executar(sql As String, ParamArray valores() As Object)
-        Using con As New SqlConnection(ObnoLio.My.MySettings.Default.peldavioConnectionString)
-            con.Open()
-            Dim cmd As New SqlCommand(sql, con)
-            For i = 0 To valores.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, valores(i))
-            Next
-            cmd.ExecuteNonQuery()
-        End Using
-    End Sub
-
+    ' Returns the tables to what a new database holds: empties them, then puts back their rows of
+    ' the stand-in data (stubs/SqlServer/Dados.sql, one INSERT a table).
     Public Sub Limpar(ParamArray tabelas() As String)
+        Dim dados = IO.Path.Combine(IO.Path.GetDirectoryName(GetType(Banco).Assembly.Location), "../../../../../stubs/SqlServer/Dados.sql")
+        Dim insercoes = Text.RegularExpressions.Regex.Split(IO.File.ReadAllText(dados), "\n(?=INSERT )")
         Using con As New SqlConnection(ObnoLio.My.MySettings.Default.peldavioConnectionString)
             con.Open()
             For Each t In tabelas
-                Using cmd As New SqlCommand("DELETE FROM " & t, con)
-                    cmd.ExecuteNonQuery()
-                End Using
+                For Each comando In {"DELETE FROM " & t}.Concat(insercoes.Where(Function(i) i.StartsWith("INSERT INTO [dbo].[" & t & "]", StringComparison.OrdinalIgnoreCase)))
+                    Using cmd As New SqlCommand(comando, con)
+                        cmd.ExecuteNonQuery()
+                    End Using
+                Next
             Next
         End Using
     End Sub

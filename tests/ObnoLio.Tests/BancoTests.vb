@@ -13,8 +13,8 @@ Public Class BancoTests
         Programa.Entrar()
         Dim cr As New Configuracoes
         cr.ModuloCadastroBanco("341", "Banco Teste", "12345", "0001", "", "", "False", "1")
-        ' No screen or Configuracoes function inserts an opening balance (FrmSaldoInicial only updates it).
-        Banco.Executar("INSERT INTO TbOnlineSaldoInicial (SaldoInicial, data, Banco, IdAdmin) VALUES (@p0, @p1, @p2, @p3)", 1000D, #1/1/2027#, "Banco Teste", 1)
+        ' The opening balance, set on one of the stand-in data's rows as FrmSaldoInicial sets it.
+        cr.AtualizaSaldoIncial(1000D, #1/1/2027#, "1", "Banco Teste", Banco.Ler("SELECT idnumero FROM TbOnlineSaldoInicial").Rows(0)(0).ToString())
         cr.CadastraBalancete(#3/1/2027#, "Mensalidade", 0D, 200D, 1200D, "1", "CRED", "Banco Teste")
         cr.CadastraBalancete(#3/2/2027#, "Aluguel", 500D, 0D, 700D, "1", "DEB", "Banco Teste")
         cr.CadastraBalancete(#3/3/2027#, "Consultoria", 0D, 50D, 750D, "1", "CRED", "Banco Teste")
@@ -62,9 +62,6 @@ Public Class BancoTests
         Dim dia = If(TimeOfDay < #7:50:00 PM#, Today, Today.AddDays(1))
         Dim cr As New Configuracoes
         cr.CadastroContasaPagar("Fornecedor", dia, "Conta de luz", "Despesas", 87.5D, Format(Today, "dd/MM/yyyy"), "Aberto", "Energia", "201", "Boleto", "1")
-        ' No screen or Configuracoes function writes the digest's recipients.
-        Banco.Executar("INSERT INTO TbContatosEmail (Destinatario, IdAdmin) VALUES (@p0, @p1)", "financeiro@empresa.example", 1)
-        Banco.Executar("INSERT INTO TbContatosEmail (Destinatario, IdAdmin) VALUES (@p0, @p1)", "gerente@empresa.example", 1)
         Dim antes = Hosts.Emails().Count
 
         ' What DespertaContas runs at 11:00:00 and 17:00:00.
@@ -72,9 +69,9 @@ Public Class BancoTests
         Telas.frmDemostrativoContasPagar.CarregaDATASETEMAILCliente()
 
         Dim novos = Hosts.Emails().Skip(antes).ToList()
-        Assert.AreEqual(2, novos.Count)
-        Assert.IsTrue(novos.Any(Function(m) m.Contains("financeiro@empresa.example")))
-        Assert.IsTrue(novos.Any(Function(m) m.Contains("gerente@empresa.example")))
+        ' The stand-in data's one recipient.
+        Assert.AreEqual(1, novos.Count)
+        StringAssert.Contains("To: financeiro@empresa.example", novos(0))
         Dim corpo = String.Join("", novos(0).Split({vbCrLf, vbLf}, StringSplitOptions.None).Select(Function(l) l.TrimEnd("="c)))
         StringAssert.Contains("Contas a Pagar Diario", novos(0))
         StringAssert.Contains("Conta de luz", corpo)

@@ -8,16 +8,22 @@ Public Class BoletoTests
         Programa.Fechar()
     End Sub
 
-    ' Signs in and registers, through Configuracoes, the ledger account Receitas > Serviços (101),
-    ' a bank 341 that issues boletos and the customers (name, mobile phone).
+    ' Signs in, registers through Banco > Bancos > Cadastro the firm's bank 341 that issues
+    ' boletos, and through Configuracoes the ledger account Receitas > Serviços (101) and the
+    ' customers (name, mobile phone) beside the stand-in data's.
     Private Shared Sub Preparar(ParamArray clientes()() As String)
         Banco.Limpar("TbReceber", "TbPlanodeContas", "TbSubPlanodeContas", "TbBanco", "TbCliente", "TbBoletoFundoPromocao", "TbMensagemGravadas")
         Programa.Entrar()
+        Dim b = Programa.Abrir(Of FrmCadastroBanco)(Telas.MdiPrincipal.CadastroToolStripMenuItem1)
+        b.txtbanco.SelectedValue = "Itaú Unibanco S.A."
+        b.txtagencia.Text = "0001"
+        b.txtContaCorrente.Text = "12345"
+        b.ck1.Checked = True
+        Programa.Mensagens(Sub() b.Button1.PerformClick())
         Dim cr As New Configuracoes
         cr.CadastroPlanodeConta("Receitas", "1")
         cr.CarregaIDPlanoContas("Receitas", "1")
         cr.CadastroSubPlanodeConta("Serviços", cr.gIdPlanoContas, "101", "Receitas", "1")
-        cr.ModuloCadastroBanco("341", "Banco Teste", "12345", "0001", "12.345.678/0001-90", "Empresa Demonstração", "True", "1")
         For Each c In clientes
             cr.CadastroCliente("11144477735", "", c(0), "01/01/1980", "Rua A, 1", "Centro", "São Paulo", "SP", "1133334444", c(1), "cliente@empresa.example", "01000000", "", "", "", "", "admin", "admin", "False", "1", "Sim", "PJ")
         Next
@@ -25,35 +31,31 @@ Public Class BoletoTests
 
     <Test>
     Public Sub GeraBoletosEmMassaSoParaOsClientesMarcados()
-        Preparar({"Cliente Dois", ""}, {"Cliente Um", ""})
-        ' No screen or Configuracoes function writes a customer's monthly fee and due day.
-        Banco.Executar("UPDATE TbCliente SET Valor=@p0, Vencimento=@p1 WHERE Nome=@p2", 120D, 10, "Cliente Um")
-        Banco.Executar("UPDATE TbCliente SET Valor=@p0, Vencimento=@p1 WHERE Nome=@p2", 90D, 20, "Cliente Dois")
+        ' The stand-in data's two customers, with their monthly fee and due day.
+        Preparar()
         Telas.MdiPrincipal.GerarBoletoToolStripMenuItem1.PerformClick()
         Dim f = Telas.FrmCalculoFundoPromocao
         ' The "Massa" box, as a click on it (it enables the bulk panel).
         Programa.Clicar(f.CheckBox2)
         f.cbomes.Text = "07"
-        ' Ticks everyone ("+"), then unticks Cliente Dois.
+        ' Ticks everyone ("+"), then unticks Ana Paula Ferreira.
         f.Button6.PerformClick()
-        f.gvCliente.Rows.Cast(Of DataGridViewRow).Single(Function(r) Equals(r.Cells(4).Value, "Cliente Dois")).Cells(0).Value = False
+        f.gvCliente.Rows.Cast(Of DataGridViewRow).Single(Function(r) Equals(r.Cells(4).Value, "Ana Paula Ferreira")).Cells(0).Value = False
         f.Button5.PerformClick()
 
         Dim vence = New Date(Now.Year, 7, 10)
         Dim boleto = Banco.Ler("SELECT Sacado, Valor, Status, Data FROM TbBoletoFundoPromocao WHERE IdAdmin=@p0", 1)
         Assert.AreEqual(1, boleto.Rows.Count)
-        Assert.AreEqual(New Object() {"Cliente Um", "123,50", "Pendente", vence}, boleto.Rows(0).ItemArray)
+        Assert.AreEqual(New Object() {"Mercado Bom Preço Ltda", "123,50", "Pendente", vence}, boleto.Rows(0).ItemArray)
         Dim receber = Banco.Ler("SELECT Data, Descricao, Valor, StatusConta FROM TbReceber WHERE IdAdmin=@p0", 1)
         Assert.AreEqual(1, receber.Rows.Count)
-        Assert.AreEqual(New Object() {vence, "Cobr. Banc.- Cliente Um", 123.5D, "Aberto"}, receber.Rows(0).ItemArray)
+        Assert.AreEqual(New Object() {vence, "Cobr. Banc.- Mercado Bom Preço Ltda", 123.5D, "Aberto"}, receber.Rows(0).ItemArray)
         Assert.AreEqual(1, f.gv.Rows.Count)
     End Sub
 
     <Test>
     Public Sub BoletoImpressoVaiPorEmailESms()
         Preparar({"Cliente Um", "(13)9123-4567"})
-        ' No screen or Configuracoes function writes a bank's check digits and wallet.
-        Banco.Executar("UPDATE TbBanco SET DigAg=@p0, DigCC=@p1, Carteira=@p2", "0", "5", "109")
         Telas.MdiPrincipal.GerarBoletoToolStripMenuItem1.PerformClick()
         Dim f = Telas.FrmCalculoFundoPromocao
         f.cboCliente.Text = "Cliente Um"
@@ -68,8 +70,8 @@ Public Class BoletoTests
         Application.DoEvents()
 
         Dim b = Telas.FrmGeraBoleto3
-        StringAssert.StartsWith("http://www.empresa.example/boletos/Bancos/bc.aspx?vncdia=15&vncMes=06&ano=2027&CNPJ=12.345.678%2F0001-90&RazaoSocial=Empresa%20Demonstra%C3%A7%C3%A3o&Agencia=0001&DigAg=&Conta=12345&DigCC=5&sSacadoCpf=11144477735&sSacado=Cliente%20Um&", Url(b))
-        StringAssert.EndsWith("&sValorBoleto=203%2C50&StrCarteira=109&sdescricao=Boleto%20Cobran%C3%A7a%20Servi%C3%A7os", Url(b))
+        StringAssert.StartsWith("http://www.empresa.example/boletos/Bancos/bc.aspx?vncdia=15&vncMes=06&ano=2027&CNPJ=00.000.000%2F0001-91&RazaoSocial=Empresa%20Demonstra%C3%A7%C3%A3o&Agencia=0001&DigAg=&Conta=12345&DigCC=&sSacadoCpf=11144477735&sSacado=Cliente%20Um&", Url(b))
+        StringAssert.EndsWith("&sValorBoleto=203%2C50&StrCarteira=&sdescricao=Boleto%20Cobran%C3%A7a%20Servi%C3%A7os", Url(b))
 
         Dim emails = Hosts.Emails().Count
         b.CKBOX.Checked = True

@@ -58,7 +58,7 @@ Public Class CadastrosTests
             Call New ObnoLio.Configuracoes().CadastroCliente("11122233344", "0", nome, "01/01/1990", "Rua A", "Centro", "Recife", "PE", "8133334444", "81999998888", "a@b.com", "50000-000", "Contato", "1", "2", "", "admin", "Resp", "False", "1", "Sim", "Clientes")
         Next
         Dim f = Programa.Abrir(Of ObnoLio.FrmConsultaCliente)(Telas.MdiPrincipal.ConsultaToolStripMenuItem3)
-        f.txtnome.Text = "Ana"
+        f.txtnome.Text = "Ana L"
         f.Button1.PerformClick()
         Assert.AreEqual(1, f.gv.Rows.Count)
         Dim id = f.gv.Rows(0).Cells(0).Value.ToString
@@ -78,7 +78,7 @@ Public Class CadastrosTests
         Dim excluido = Programa.Mensagens(Sub() f.Button3.PerformClick())
         CollectionAssert.AreEqual({"Deseja Excluir este item ?", "Cadastro Excluido com Sucesso"}, excluido)
         Dim t = Banco.Ler("SELECT Nome FROM TbCliente WHERE IdAdmin=@p0", 1)
-        CollectionAssert.AreEqual({"Ana Lima"}, t.Rows.Cast(Of DataRow)().Select(Function(r) r(0)))
+        CollectionAssert.AreEquivalent({"Ana Lima", "Ana Paula Ferreira", "Mercado Bom Preço Ltda"}, t.Rows.Cast(Of DataRow)().Select(Function(r) r(0)))
     End Sub
 
     <Test>

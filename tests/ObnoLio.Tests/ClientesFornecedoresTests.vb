@@ -79,7 +79,7 @@ Public Class ClientesFornecedoresTests
 
         Assert.AreEqual("CNPJ VÁLIDO", f.lblmsg.Text)
         CollectionAssert.AreEqual({"Cadastrado Realizado com sucesso"}, msgs)
-        Dim t = Banco.Ler("SELECT cpf, Nome, contato, Inadimplente, Status, Operador FROM TbCliente WHERE IdAdmin=@p0", 1)
+        Dim t = Banco.Ler("SELECT cpf, Nome, contato, Inadimplente, Status, Operador FROM TbCliente WHERE IdAdmin=@p0 AND cpf=@p1", 1, "12.345.678/0001-95")
         Assert.AreEqual(1, t.Rows.Count)
         CollectionAssert.AreEqual({"12.345.678/0001-95", "Padaria Exemplo Ltda", "Padaria Pão Quente", False, "Sim", "admin"}, t.Rows(0).ItemArray)
     End Sub
@@ -102,7 +102,7 @@ Public Class ClientesFornecedoresTests
         Dim msgs = Programa.Mensagens(Sub() f.Button1.PerformClick())
 
         CollectionAssert.AreEqual({"Cliente Já esta Cadastrado"}, msgs)
-        Assert.AreEqual(1, Banco.Ler("SELECT IdNumero FROM TbCliente WHERE IdAdmin=@p0", 1).Rows.Count)
+        Assert.AreEqual(1, Banco.Ler("SELECT IdNumero FROM TbCliente WHERE IdAdmin=@p0 AND cpf=@p1", 1, "111.444.777-35").Rows.Count)
     End Sub
 
     <Test>
@@ -138,7 +138,7 @@ Public Class ClientesFornecedoresTests
         Dim msgs = Programa.Mensagens(Sub() f.btosalvar.PerformClick())
 
         CollectionAssert.AreEqual({"Cliente Alterado com sucesso"}, msgs)
-        Dim t = Banco.Ler("SELECT Nome, Bairro, cidade FROM TbCliente WHERE IdAdmin=@p0", 1)
+        Dim t = Banco.Ler("SELECT Nome, Bairro, cidade FROM TbCliente WHERE IdNumero=@p0", CInt(id))
         Assert.AreEqual(1, t.Rows.Count)
         CollectionAssert.AreEqual({"Padaria Exemplo Ltda", "Gonzaga", "Santos"}, t.Rows(0).ItemArray)
     End Sub
@@ -150,7 +150,7 @@ Public Class ClientesFornecedoresTests
         Dim id = Cliente("Bruno Lima", "529.982.247-25")
         Programa.Entrar()
         Dim f = Programa.Abrir(Of FrmInadimplentes)(Telas.MdiPrincipal.CadastroToolStripMenuItem3)
-        Assert.AreEqual(2, f.txtRelacaoCliente.Rows.Count)
+        Assert.AreEqual(4, f.txtRelacaoCliente.Rows.Count)
         f.txtCpf.Text = "111"
         f.Button3.PerformClick()
         Assert.AreEqual(1, f.txtRelacaoCliente.Rows.Count)
@@ -164,8 +164,7 @@ Public Class ClientesFornecedoresTests
 
         CollectionAssert.AreEqual({"Este Cliente estará bloqueado para realização de contratos"}, msgs)
         Assert.AreEqual(True, Banco.Ler("SELECT Inadimplente FROM TbCliente WHERE IdNumero=@p0", CInt(id)).Rows(0)(0))
-        Assert.AreEqual(1, f.txtRelacaoCliente.Rows.Count)
-        Assert.AreEqual("Ana Souza", f.txtRelacaoCliente.Rows(0).Cells(2).Value)
+        CollectionAssert.AreEquivalent({"Ana Souza", "Ana Paula Ferreira", "Mercado Bom Preço Ltda"}, f.txtRelacaoCliente.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(2).Value))
     End Sub
 
     <Test>
@@ -193,7 +192,7 @@ Public Class ClientesFornecedoresTests
         Telas.MdiPrincipal.EToolStripMenuItem.PerformClick()
         Application.DoEvents()
         Dim f = Telas.FrmEvelope
-        Assert.AreEqual(1, f.gvCliente.Rows.Count)
+        Assert.AreEqual(3, f.gvCliente.Rows.Count)
         f.Button6.PerformClick()
         Dim antes = DateTime.UtcNow
 
@@ -318,15 +317,14 @@ Public Class ClientesFornecedoresTests
 
     <Test>
     Public Sub SaldoInicialDoBancoAtualizado()
+        ' The screen only updates a row: the stand-in data's three rows, with no bank yet.
         Banco.Limpar("TbBanco", "TbOnlineSaldoInicial")
         Call New Configuracoes().ModuloCadastroBanco("104", "Caixa Econômica Federal", "12345-6", "0001", "00.000.000/0001-91", "Empresa Demonstração", "True", "1")
-        ' No screen or Configuracoes function adds a bank's opening-balance row; the screen only
-        ' updates it, so the row is put in here.
-        Banco.Executar("INSERT INTO TbOnlineSaldoInicial(SaldoInicial,data,Banco,IdAdmin) VALUES(@p0,@p1,@p2,@p3)", 0D, New Date(2026, 1, 1), "Caixa Econômica Federal", 1)
         Programa.Entrar()
         Dim f = Programa.Abrir(Of FrmSaldoInicial)(Telas.MdiPrincipal.SaldoInicialToolStripMenuItem)
-        Assert.AreEqual(1, f.Gv.Rows.Count)
+        Assert.AreEqual(3, f.Gv.Rows.Count)
         Clicar(f.Gv, 0)
+        Dim id = f.Gv.Rows(0).Cells(0).Value
         f.cboBanco.Text = "Caixa Econômica Federal"
         f.TextBox1.Text = "1.500,00"
         f.txtdataRec.Value = New Date(2026, 2, 1)
@@ -334,8 +332,10 @@ Public Class ClientesFornecedoresTests
         Dim msgs = Programa.Mensagens(Sub() f.Button1.PerformClick())
 
         CollectionAssert.AreEqual({"Conta Baixa com sucesso!"}, msgs)
-        Dim t = Banco.Ler("SELECT SaldoInicial, data, Banco FROM TbOnlineSaldoInicial WHERE IdAdmin=@p0", 1)
+        Dim t = Banco.Ler("SELECT SaldoInicial, data, Banco FROM TbOnlineSaldoInicial WHERE idnumero=@p0", id)
         CollectionAssert.AreEqual(New Object() {1500D, New Date(2026, 2, 1), "Caixa Econômica Federal"}, t.Rows(0).ItemArray)
+        ' The bank's ledger starts from it.
+        Assert.AreEqual("1500,00", Programa.Abrir(Of FrmBalancete)(Telas.MdiPrincipal.BalanceteToolStripMenuItem).txtsaldoInicial.Text)
     End Sub
 
     <Test>
@@ -368,8 +368,8 @@ Public Class ClientesFornecedoresTests
         Dim msgs = Programa.Mensagens(Sub() f.Button1.PerformClick())
 
         CollectionAssert.AreEqual({"Cadastrado Realizado com sucesso"}, msgs)
-        Dim t = Banco.Ler("SELECT nome, carencia FROM TbPagamento WHERE IdAdmin=@p0", 1)
-        CollectionAssert.AreEqual({"Cartão", "0"}, t.Rows(0).ItemArray.Select(Function(v) v.ToString()))
+        Dim t = Banco.Ler("SELECT nome, carencia FROM TbPagamento WHERE IdAdmin=@p0 ORDER BY IdNumero", 1)
+        CollectionAssert.AreEqual({"Cartão", "0"}, t.Rows(1).ItemArray.Select(Function(v) v.ToString()))
     End Sub
 
     <Test>

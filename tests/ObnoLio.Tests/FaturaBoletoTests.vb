@@ -24,6 +24,7 @@ Public Class FaturaBoletoTests
     Public Sub FaturaSimplesRegistraReciboEContaEImprime()
         Preparar()
         Dim f = Programa.Abrir(Of FrmFaturaMensal)(Telas.MdiPrincipal.FaturaToolStripMenuItem1)
+        f.cboCliente.SelectedValue = "Cliente Um"
         f.cboMes.Text = "Março"
         f.txtDescrição.Text = "Serviços de março"
         f.txtData.Value = #4/10/2027#
@@ -41,6 +42,7 @@ Public Class FaturaBoletoTests
         Preparar()
         Telas.MdiPrincipal.FaturaComRelarioDeProduçãoToolStripMenuItem.PerformClick()
         Dim f = Telas.FrmFaturaPeldavio
+        f.cboCliente.SelectedValue = "Cliente Um"
         f.txtData.Value = #5/10/2027#
         f.txtDescrição.Text = "Suporte"
         f.txtVALOR.Text = "800,00"
@@ -57,8 +59,8 @@ Public Class FaturaBoletoTests
         Preparar()
         Telas.MdiPrincipal.FaturaEmMassaToolStripMenuItem.PerformClick()
         Dim f = Telas.FrmFaturaMassa
-        Assert.AreEqual(1, f.gvCliente.Rows.Count)
-        Assert.IsTrue(f.gvCliente.Rows(0).Cells.Cast(Of DataGridViewCell).Any(Function(c) Equals(c.Value, "Cliente Um")))
+        Assert.AreEqual(3, f.gvCliente.Rows.Count)
+        Assert.IsTrue(f.gvCliente.Rows.Cast(Of DataGridViewRow).Any(Function(r) r.Cells.Cast(Of DataGridViewCell).Any(Function(c) Equals(c.Value, "Cliente Um"))))
     End Sub
 
     <Test>

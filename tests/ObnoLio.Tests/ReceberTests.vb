@@ -232,20 +232,17 @@ Public Class ReceberTests
     <Test>
     Public Sub CaixaRegistraRecebivelLiquidoListaImprimeExclui()
         Preparar()
-        Dim cr As New Configuracoes
-        cr.ModuloCadastroTipodePamento("Cartão", "2", "1")
-        ' No screen or Configuracoes function writes a payment type's fee.
-        Banco.Executar("UPDATE TbPagamento SET Taxa=@p0 WHERE Nome=@p1", 2.5D, "Cartão")
         Dim f = Programa.Abrir(Of FrmCaixa)(Telas.MdiPrincipal.CadastrarToolStripMenuItem2)
         f.txtdata.Value = #9/10/2027#
-        f.cboPagamento.Text = "Cartão"
+        ' The stand-in data's payment type: 30 days' grace, a 2,50% fee.
+        f.cboPagamento.Text = "Cartão de Crédito"
         f.txtValor.Text = "100,00"
 
         Assert.Contains("Cadastro Realizado com Sucesso!", Programa.Mensagens(Sub() f.Button1.PerformClick()))
 
-        Assert.AreEqual(New Object() {#9/10/2027#, "Cartão", 100D}, Banco.Ler("SELECT Data, TipoPagamento, Valor FROM TbCaixa WHERE IdAdmin=@p0", 1).Rows(0).ItemArray)
+        Assert.AreEqual(New Object() {#9/10/2027#, "Cartão de Crédito", 100D}, Banco.Ler("SELECT Data, TipoPagamento, Valor FROM TbCaixa WHERE IdAdmin=@p0", 1).Rows(0).ItemArray)
         Dim r = Banco.Ler("SELECT Data, Valor, StatusConta, Descricao FROM TbReceber WHERE IdAdmin=@p0", 1).Rows(0)
-        Assert.AreEqual(New Object() {#9/12/2027#, 97.5D, "Aberto", "Caixa - 10/09/2027 - dia da Receita 12/09/2027"}, r.ItemArray)
+        Assert.AreEqual(New Object() {#10/10/2027#, 97.5D, "Aberto", "Caixa - 10/09/2027 - dia da Receita 10/10/2027"}, r.ItemArray)
         Assert.AreEqual(1, f.gv.Rows.Count)
         Assert.AreEqual("100,00", f.TextBox1.Text)
 

@@ -7,28 +7,22 @@ Public Class SmsTests
         Programa.Fechar()
     End Sub
 
-    ' No Configuracoes function writes the ready-made texts.
-    Private Sub MensagemPronta(titulo As String, mensagem As String)
-        Banco.Limpar("TbMensagemPronta")
-        Banco.Executar("INSERT INTO TbMensagemPronta (titulo, Mensagem, IdAdmin) VALUES (@p0, @p1, 1)", titulo, mensagem)
-    End Sub
-
     <Test>
     Public Sub OTextoProntoVaiAoTelefoneDoClienteEFicaRegistrado()
-        Banco.Limpar("TbMensagemGravadas", "TbCliente")
-        MensagemPronta("Boleto", "Seu boleto vence amanha")
+        ' The stand-in data's ready-made texts, the first of them ("Boleto") chosen.
+        Banco.Limpar("TbMensagemGravadas", "TbCliente", "TbMensagemPronta")
         Call New ObnoLio.Configuracoes().CadastroCliente("111.111.111-11", "1", "Padaria Exemplo", "01/01/1980", "Rua A", "Centro", "Santos", "SP", "(13)3222-1000", "(13)9123-4567", "padaria@cliente.example", "11010-000", "Maria", "2", "222.222.222-22", "", "admin", "Carlos", "False", "1", "Sim", "Cliente")
         Programa.Entrar()
         Dim f = Programa.Abrir(Of ObnoLio.FrmSMS)(Telas.MdiPrincipal.SMSToolStripMenuItem)
-        Assert.AreEqual("Seu boleto vence amanha", f.TextBoxMensagem.Text)
-        f.gv2.CurrentCell = f.gv2.Rows(0).Cells(3)
-        Programa.Clicar(f.gv2, 0, 3)
+        Assert.AreEqual("Seu boleto vence amanha. Se ja pagou, desconsidere.", f.TextBoxMensagem.Text)
+        Dim linha = f.gv2.Rows.Cast(Of DataGridViewRow).Single(Function(l) Equals(l.Cells(3).Value, "Padaria Exemplo")).Index
+        Programa.Clicar(f.gv2, linha, 3)
         Assert.AreEqual("13", f.txtddd.Text)
         Assert.AreEqual("91234567", f.txtnumero.Text)
 
         f.Button1.PerformClick()
 
-        CollectionAssert.AreEqual({"551391234567" & vbTab & "Seu boleto vence amanha"}, Hosts.Sms().Skip(Hosts.Sms().Length - 1))
+        CollectionAssert.AreEqual({"551391234567" & vbTab & "Seu boleto vence amanha. Se ja pagou, desconsidere."}, Hosts.Sms().Skip(Hosts.Sms().Length - 1))
         Dim r = Banco.Ler("SELECT Nome, Telefone FROM TbMensagemGravadas").Rows(0)
         CollectionAssert.AreEqual({"Boleto", "551391234567"}, r.ItemArray)
         Assert.AreEqual("", f.txtnumero.Text)
