@@ -2,9 +2,9 @@ Public Class FrmContatos
 
     Private Sub FrmContatos_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim obj As New Configuracoes
-        cbotservico.DataSource = obj.BuscaTipoServiço().TbSolberexTipoServico
-        cbotservico.DisplayMember = "TipoServico"
-        cbotservico.ValueMember = "TipoServico"
+        cbotservico.DataSource = obj.CarregaCategoriaContatos(MdiPrincipal.lblIdCliente.Text).TbCategoriaContatos
+        cbotservico.DisplayMember = "Categoria"
+        cbotservico.ValueMember = "Categoria"
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click

@@ -12,13 +12,16 @@ Public Class CadastrosTests
     End Sub
 
     <Test>
-    Public Sub UmContatoECadastrado()
-        Banco.Limpar("TbContato")
+    Public Sub UmContatoECadastradoNumaCategoriaDeContatos()
+        Banco.Limpar("TbContato", "TbCategoriaContatos")
         Programa.Entrar()
+        Dim c = Programa.Abrir(Of ObnoLio.FrmCadastroCategoriaContatos)(Telas.MdiPrincipal.GenreciarToolStripMenuItem)
+        c.txttipopagamento.Text = "Internet"
+        Programa.Mensagens(Sub() c.Button1.PerformClick())
         Dim f = Programa.Abrir(Of ObnoLio.FrmContatos)(Telas.MdiPrincipal.CadastroToolStripMenuItem)
         f.txtcliente.Text = "Ana Souza"
         f.txttelefone.Text = "8133334444"
-        f.cbotservico.Text = "Internet"
+        f.cbotservico.SelectedValue = "Internet"
 
         Dim msgs = Programa.Mensagens(Sub() f.Button1.PerformClick())
 
@@ -30,13 +33,14 @@ Public Class CadastrosTests
     End Sub
 
     <Test>
-    Public Sub UmContatoEPesquisadoEExcluido()
-        Banco.Limpar("TbContato")
+    Public Sub UmContatoEPesquisadoPelaCategoriaEExcluido()
+        Banco.Limpar("TbContato", "TbCategoriaContatos")
         Programa.Entrar()
+        Call New ObnoLio.Configuracoes().cadastrarCATEGORIAContatos("Internet", "1")
         Contato("Ana Souza", "Internet")
         Contato("Bruno Lima", "Internet")
         Dim f = Programa.Abrir(Of ObnoLio.FrmConsultaContatoAdm)(Telas.MdiPrincipal.ConsultaToolStripMenuItem)
-        f.cbotservico.Text = "Internet"
+        f.cbotservico.SelectedValue = "Internet"
         f.txtcliente.Text = "Ana"
         f.Button1.PerformClick()
         Assert.AreEqual(1, f.gv.Rows.Count)
