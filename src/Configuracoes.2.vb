@@ -414,6 +414,8 @@ Partial Public Class Configuracoes
                 Me.preclientetxtobs = dr("obs")
                 Me.preclienteresponsavel = dr("Responsavel")
                 Me.preclienteIdAdmin = dr("IdAdmin")
+                Me.preclienteStatus = dr("Status")
+                Me.preclientetipoCliente = dr("tipoCliente")
                 Return True
             End If
         Catch ex As Exception

@@ -8,7 +8,7 @@ Partial Public Class Configuracoes
     Public VerificaClienteExistenteCPF, gIdPlanoContas, BuscaCodigoPlanodeContasCodigoSubPlano, BuscaCodigoPlanodeContasPlano, BuscaCodigoPlanodeContasSubPlano, BuscaCodigoPlanodeContasSubPlanoIdPlano As String
     Public BuscaAgenciaeContaAGENCIA, BuscaAgenciaeContaCONTA, gIdSubPlanoContas, gMailaddress, gsmtp, gcredencialnome, gcredencialsenha, gDataRetorno, gtelCliente, gtelCliente2 As String
     Public gtelPreCliente, gtelPreCliente2, gInadimplente, gCidadeFeira, gdataFeira, genderecoFeira, geventoFeira, gdataFinal, GversaoSistema, gchave, gIdClienteEmpresa As String
-    Public GnivelEmpresa, gAtivaEmpresa, preclienteIdAdmin, preclienteValor, preclienteVencimento As String
+    Public GnivelEmpresa, gAtivaEmpresa, preclienteIdAdmin, preclienteValor, preclienteVencimento, preclienteStatus, preclientetipoCliente As String
     Public Contratoclientecpf, Contratoclientenome, Contratoclientedatanascimento, Contratoclienteendereco, Contratoclientebairro As String
     Public Contratoclientecidade, Contratoclienteuf, Contratoclientetelefone1, Contratoclientetelefone2, Contratoclienteemail As String
     Public Contratoclientecep, Contratoclientecontato, Contratoclientergcontato, contratoClientInscricaoEstadual, contratoClienteFantasia, Contratoclientetxtcpfcontato, Contratoclientetxtobs, Contratoclienteresponsavel, ContratoCpfResponsavel As String

@@ -62,6 +62,11 @@ Public Class FrmConsultaCliente
             FormCliente.txtcpfcontato.Text = obj.preclientetxtcpfcontato
             FormCliente.txtobs.Text = obj.preclientetxtobs
             FormCliente.txtResponsavel.Text = obj.preclienteresponsavel
+            FormCliente.cboStatus.Text = obj.preclienteStatus
+            FormCliente.cboTipoCliente.Text = obj.preclientetipoCliente
+            ' A CPF has 11 digits, a CNPJ 14.
+            FormCliente.ChecaCNPJ.Checked = obj.preclientecpf.Replace(".", "").Replace("-", "").Length <> 11
+            FormCliente.ChecaCPF.Checked = Not FormCliente.ChecaCNPJ.Checked
             FormCliente.MdiParent = MdiPrincipal
             FormCliente.Show()
         Else

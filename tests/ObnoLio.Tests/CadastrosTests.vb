@@ -59,7 +59,7 @@ Public Class CadastrosTests
         Banco.Limpar("TbCliente")
         Programa.Entrar()
         For Each nome In {"Ana Lima", "Bruno Costa"}
-            Call New ObnoLio.Configuracoes().CadastroCliente("11122233344", "0", nome, "01/01/1990", "Rua A", "Centro", "Recife", "PE", "8133334444", "81999998888", "a@b.com", "50000-000", "Contato", "1", "2", "", "admin", "Resp", "False", "1", "Sim", "Clientes")
+            Call New ObnoLio.Configuracoes().CadastroCliente("11122233344", "0", nome, "01/01/1990", "Rua A", "Centro", "Recife", "PE", "8133334444", "81999998888", "a@b.com", "50000-000", "Contato", "1", "2", "", "admin", "Resp", "False", "1", "Nao", "Leads")
         Next
         Dim f = Programa.Abrir(Of ObnoLio.FrmConsultaCliente)(Telas.MdiPrincipal.ConsultaToolStripMenuItem3)
         f.txtnome.Text = "Ana L"
@@ -72,10 +72,12 @@ Public Class CadastrosTests
         Dim c = Application.OpenForms.OfType(Of ObnoLio.FrmCliente)().Last()
         Assert.AreEqual(id, c.lblidnumero.Text)
         Assert.AreEqual("Ana Lima", c.txtnome.Text)
+        Assert.IsTrue(c.ChecaCPF.Checked)
+        Assert.IsFalse(c.ChecaCNPJ.Checked)
         c.txtcidade.Text = "Olinda"
         Dim alterado = Programa.Mensagens(Sub() c.btosalvar.PerformClick())
         CollectionAssert.AreEqual({"Cliente Alterado com sucesso"}, alterado)
-        Assert.AreEqual("Olinda", Banco.Ler("SELECT Cidade FROM TbCliente WHERE IdNumero=@p0", CInt(id)).Rows(0)(0))
+        CollectionAssert.AreEqual({"Olinda", "Nao", "Leads"}, Banco.Ler("SELECT Cidade, Status, tipoCliente FROM TbCliente WHERE IdNumero=@p0", CInt(id)).Rows(0).ItemArray)
 
         f.txtnome.Text = "Bruno"
         f.Button1.PerformClick()

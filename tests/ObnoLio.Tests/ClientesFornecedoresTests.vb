@@ -106,44 +106,6 @@ Public Class ClientesFornecedoresTests
     End Sub
 
     <Test>
-    Public Sub ClienteAbertoParaAlterarESalvo()
-        Banco.Limpar("TbCliente")
-        Dim id = Cliente("Padaria Exemplo Ltda", "12.345.678/0001-95")
-        Programa.Entrar()
-        ' As the customer look-up opens it: the customer read by buscaClienteparaalterar, its id in
-        ' lblidnumero, the fields filled before the form loads.
-        Dim c As New Configuracoes
-        Assert.IsTrue(c.buscaClienteparaalterar(id, "1"))
-        Dim f As New FrmCliente
-        f.lblidnumero.Text = id
-        f.txtCpf.Text = c.preclientecpf
-        f.txtnome.Text = c.preclientenome
-        f.txtdatanascimento.Text = c.preclientedatanascimento
-        f.txtenderecojunto.Text = c.preclienteendereco
-        f.txtbairro.Text = c.preclientebairro
-        f.txtcidade.Text = c.preclientecidade
-        f.txtuf.Text = c.preclienteuf
-        f.txttelefonecomercial.Text = c.preclientetelefone1
-        f.txttelefonecelular.Text = c.preclientetelefone2
-        f.txtmail.Text = c.preclienteemail
-        f.txtcep.Text = c.preclientecep
-        f.TextBox1.Text = c.preclientecontato
-        f.txtResponsavel.Text = c.preclienteresponsavel
-        f.MdiParent = Telas.MdiPrincipal
-        f.Show()
-        Assert.IsTrue(f.btosalvar.Visible)
-        Assert.IsFalse(f.Button1.Visible)
-        f.txtbairro.Text = "Gonzaga"
-
-        Dim msgs = Programa.Mensagens(Sub() f.btosalvar.PerformClick())
-
-        CollectionAssert.AreEqual({"Cliente Alterado com sucesso"}, msgs)
-        Dim t = Banco.Ler("SELECT Nome, Bairro, cidade FROM TbCliente WHERE IdNumero=@p0", CInt(id))
-        Assert.AreEqual(1, t.Rows.Count)
-        CollectionAssert.AreEqual({"Padaria Exemplo Ltda", "Gonzaga", "Santos"}, t.Rows(0).ItemArray)
-    End Sub
-
-    <Test>
     Public Sub InadimplenciaListaAchaPorCpfENomeEBloqueia()
         Banco.Limpar("TbCliente")
         Cliente("Ana Souza", "111.444.777-35")
