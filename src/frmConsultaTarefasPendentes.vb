@@ -274,17 +274,13 @@ Public Class frmConsultaTarefasPendentes
         mail.IsBodyHtml = True
 
         'Cria toda a mensagem.
-        txtDescricao.Text = txtDescricao.Text.Replace(vbNewLine, "<br>")
-
-        ' The Replace just above rewrites the text box itself, so the screen keeps showing <br>
-        ' after sending. atualizaStatus then saves that altered text if it runs afterwards.
         mail.Body = "<table width=790 border=0 bordercolor=black cellpadding=0 cellspacing=0><tr><td>" &
         "<img src=http://www.peldavio.com.br/logo/logo.jpg>" & "<br>" & "</td>" & "<td>" &
         "<font face=Verdana, Arial, Helvetica, sans-serif size=3>" & "<center>" & "<strong>" & "Sistema de Ordem Serviços Peldavio Solution" & "<BR><BR>" & "</strong>" & "Cliente: " & "<strong>" & txtcliente.Text & "</strong>" & "</center>" & "</font>" & "<br>" & "</td>" &
         "</tr></table>" &
         "<table width=790 border=0 bordercolor=black cellpadding=0 cellspacing=0><tr><td >" & "</tr>" &
         " <tr><td width=200 height=30 bgcolor=#990000><font face=Verdana, Arial, Helvetica, sans-serif size=2 color=white><b>" & "Data:" & "</b>" & txtdata.Text & "</font>" & "</td>" & "<td width=150 height=30 bgcolor=#990000><font face=Verdana size=2 color=white>" & "</font>" & "</td>" & "<td width=150 bgcolor=#990000><font face=Verdana, Arial, Helvetica, sans-serif size=2>" & "</font>" & "</td><tr>" & " <tr><td width=510>" &
-        "<font face=Verdana, Arial, Helvetica, sans-serif size=2>" & "<b>" & "Assunto: " & "</b>" & Assunto & "</font>" & "</td>" & "<td width=200> <font face=Verdana size=2><b> Categoria:</b> " & txtcategoria.Text & "</font></td></tr></table>" & "<table width=790 border=0 bordercolor=black cellpadding=0 cellspacing=0><tr>" & "<td bgcolor=#CCCCCC>" & " <font face=Verdana, Arial, Helvetica, sans-serif size=2>" & "<br>" & "Descricao:" & "</font><font face=Verdana, Arial, Helvetica, sans-serif size=2>" & "<br>" & txtDescricao.Text & "<br>" & "</font></td></tr></table><table width=790 border=0 bordercolor=black cellpadding=0 cellspacing=0><tr>" & "<td bgcolor=Black><font face=Verdana, Arial, Helvetica, sans-serif size=1 color=white>" & "<center>" & "<strong>" & "Sistema de Ordem Serviços Peldavio Solution" & "</strong>" & "</center>" & "</font>" & "</td></tr></table></body></html>"
+        "<font face=Verdana, Arial, Helvetica, sans-serif size=2>" & "<b>" & "Assunto: " & "</b>" & Assunto & "</font>" & "</td>" & "<td width=200> <font face=Verdana size=2><b> Categoria:</b> " & txtcategoria.Text & "</font></td></tr></table>" & "<table width=790 border=0 bordercolor=black cellpadding=0 cellspacing=0><tr>" & "<td bgcolor=#CCCCCC>" & " <font face=Verdana, Arial, Helvetica, sans-serif size=2>" & "<br>" & "Descricao:" & "</font><font face=Verdana, Arial, Helvetica, sans-serif size=2>" & "<br>" & txtDescricao.Text.Replace(vbNewLine, "<br>") & "<br>" & "</font></td></tr></table><table width=790 border=0 bordercolor=black cellpadding=0 cellspacing=0><tr>" & "<td bgcolor=Black><font face=Verdana, Arial, Helvetica, sans-serif size=1 color=white>" & "<center>" & "<strong>" & "Sistema de Ordem Serviços Peldavio Solution" & "</strong>" & "</center>" & "</font>" & "</td></tr></table></body></html>"
 
         'Declaração do objeto SmpClient com as propriedades necessárias para 
         'envio do email
@@ -355,8 +351,6 @@ Public Class frmConsultaTarefasPendentes
         mail.IsBodyHtml = True
 
         'Cria toda a mensagem.
-        txtDescricao.Text = txtDescricao.Text.Replace(vbNewLine, "<br>")
-
         ' Same layout as the pending notice except the header cells are Green instead of #990000.
         ' Change both routines together.
         mail.Body = "<table width=790 border=0 bordercolor=black cellpadding=0 cellspacing=0><tr><td>" &
@@ -365,7 +359,7 @@ Public Class frmConsultaTarefasPendentes
         "</tr></table>" &
         "<table width=790 border=0 bordercolor=black cellpadding=0 cellspacing=0><tr><td >" & "</tr>" &
         " <tr><td width=200 height=30 bgcolor=Green><font face=Verdana, Arial, Helvetica, sans-serif size=2 color=white><b>" & "Data:" & "</b>" & txtdata.Text & "</font>" & "</td>" & "<td width=150 height=30 bgcolor=Green><font face=Verdana size=2 color=white>" & "</font>" & "</td>" & "<td width=150 bgcolor=Green><font face=Verdana, Arial, Helvetica, sans-serif size=2>" & "</font>" & "</td><tr>" & " <tr><td width=510>" &
-        "<font face=Verdana, Arial, Helvetica, sans-serif size=2>" & "<b>" & "Assunto: " & "</b>" & Assunto & "</font>" & "</td>" & "<td width=200> <font face=Verdana size=2><b> Categoria:</b> " & txtcategoria.Text & "</font></td></tr></table>" & "<table width=790 border=0 bordercolor=black cellpadding=0 cellspacing=0><tr>" & "<td bgcolor=#CCCCCC>" & " <font face=Verdana, Arial, Helvetica, sans-serif size=2>" & "<br>" & "Descricao:" & "</font><font face=Verdana, Arial, Helvetica, sans-serif size=2>" & "<br>" & txtDescricao.Text & "<br>" & "</font></td></tr></table><table width=790 border=0 bordercolor=black cellpadding=0 cellspacing=0><tr>" & "<td bgcolor=Black><font face=Verdana, Arial, Helvetica, sans-serif size=1 color=white>" & "<center>" & "<strong>" & "Sistema de Ordem Serviços Peldavio Solution" & "</strong>" & "</center>" & "</font>" & "</td></tr></table></body></html>"
+        "<font face=Verdana, Arial, Helvetica, sans-serif size=2>" & "<b>" & "Assunto: " & "</b>" & Assunto & "</font>" & "</td>" & "<td width=200> <font face=Verdana size=2><b> Categoria:</b> " & txtcategoria.Text & "</font></td></tr></table>" & "<table width=790 border=0 bordercolor=black cellpadding=0 cellspacing=0><tr>" & "<td bgcolor=#CCCCCC>" & " <font face=Verdana, Arial, Helvetica, sans-serif size=2>" & "<br>" & "Descricao:" & "</font><font face=Verdana, Arial, Helvetica, sans-serif size=2>" & "<br>" & txtDescricao.Text.Replace(vbNewLine, "<br>") & "<br>" & "</font></td></tr></table><table width=790 border=0 bordercolor=black cellpadding=0 cellspacing=0><tr>" & "<td bgcolor=Black><font face=Verdana, Arial, Helvetica, sans-serif size=1 color=white>" & "<center>" & "<strong>" & "Sistema de Ordem Serviços Peldavio Solution" & "</strong>" & "</center>" & "</font>" & "</td></tr></table></body></html>"
 
         'Declaração do objeto SmpClient com as propriedades necessárias para 
         'envio do email

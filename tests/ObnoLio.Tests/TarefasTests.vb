@@ -81,6 +81,7 @@ Public Class TarefasTests
         Dim t = Banco.Ler("SELECT status, descricao FROM TbChatTarefa").Rows(0)
         Assert.AreEqual("Solucionado", t(0))
         StringAssert.Contains("Troquei o cabo", t(1))
+        StringAssert.DoesNotContain("<br>", t(1))
         Dim emails = Hosts.Emails()
         Assert.AreEqual(antes + 1, emails.Count)
         StringAssert.Contains("To: contato@peldavio.com.br", emails.Last())
