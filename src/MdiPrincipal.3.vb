@@ -470,6 +470,6 @@ Partial Public Class MdiPrincipal
     End Sub
 
     Private Sub ConsultaEmpresaToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ConsultaEmpresaToolStripMenuItem.Click
-        FrmDadosEmpresasOnline.Show()
+        FrmApoioCNPJ.Show()
     End Sub
 End Class

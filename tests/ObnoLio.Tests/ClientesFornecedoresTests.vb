@@ -1,5 +1,5 @@
 ' Customers, defaulters, envelopes, the CNPJ look-up, suppliers, employees, banks and the setup
-' screens (jobs #5-#12, #59, #60, #66, #67, #70, #81, #84), each opened from its menu.
+' screens (jobs #5-#12, #58, #59, #60, #66, #67, #70, #81, #84), each opened from its menu.
 Imports System.IO
 Imports System.Reflection
 Imports ObnoLio
@@ -184,11 +184,9 @@ Public Class ClientesFornecedoresTests
     End Sub
 
     <Test>
-    Public Sub ApoioCNPJAbreOClientePreenchidoPeloServico()
+    Public Sub ConsultaEmpresaAbreOClientePreenchidoPeloServico()
         Programa.Entrar()
-        Programa.Abrir(Of FrmCadastraMKT)(Telas.MdiPrincipal.CadastrarToolStripMenuItem7).Button1.PerformClick()
-        Application.DoEvents()
-        Dim f = Telas.FrmApoioCNPJ
+        Dim f = Programa.Abrir(Of FrmApoioCNPJ)(Telas.MdiPrincipal.ConsultaEmpresaToolStripMenuItem)
         f.txtCpf.Text = "12345678000195"
 
         f.btosalvar.PerformClick()

@@ -1,4 +1,4 @@
-' Marketing calls and the company look-up (jobs #55 and #58 of shared/jobs.md).
+' Marketing calls (job #55 of shared/jobs.md).
 <TestFixture>
 Public Class MarketingTests
     <TearDown>
@@ -40,24 +40,5 @@ Public Class MarketingTests
         CollectionAssert.AreEqual({"Cadastro realizado com Sucesso!"}, msgs)
         Dim m = Banco.Ler("SELECT CktipoCliente, Cliente, CkRetorno, Telefone1 FROM TbMkt").Rows(0)
         CollectionAssert.AreEqual({"Leads", "Oficina Nova", "False", "(13)3000-2000"}, m.ItemArray)
-    End Sub
-
-    <Test>
-    Public Sub OCnpjDigitadoEConsultadoAoSairDoCampo()
-        Programa.Entrar()
-        Dim f = Programa.Abrir(Of ObnoLio.FrmDadosEmpresasOnline)(Telas.MdiPrincipal.ConsultaEmpresaToolStripMenuItem)
-        f.txtCnpj.Focus()
-        f.txtCnpj.Text = "12345678000195"
-        Dim erros As New List(Of Exception)
-        Dim anota As Threading.ThreadExceptionEventHandler = Sub(s, e) erros.Add(e.Exception)
-        AddHandler Application.ThreadException, anota
-
-        Dim msgs = Programa.Mensagens(Sub() Telas.MdiPrincipal.Activate())
-
-        RemoveHandler Application.ThreadException, anota
-        Assert.IsFalse(f.txtCnpj.Focused)
-        CollectionAssert.IsEmpty(erros)
-        CollectionAssert.IsEmpty(msgs)
-        Assert.AreEqual("Padaria Exemplo Ltda", ObnoLio.FrmDadosEmpresasOnline.BuscaEmpresa(f.txtCnpj.Text).nome)
     End Sub
 End Class
