@@ -430,7 +430,7 @@ Partial Public Class MdiPrincipal
     End Sub
 
     Private Sub FaturaEmMassaToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles FaturaEmMassaToolStripMenuItem.Click
-        FrmFaturaMassa.Show()
+        FrmCalculoFundoPromocao.Show()
     End Sub
 
 

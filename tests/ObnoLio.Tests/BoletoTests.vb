@@ -1,4 +1,4 @@
-' Boletos in bulk (#40, "Massa") and the boleto printed, e-mailed and sent by SMS (#41).
+' Boletos in bulk (Fatura em Massa, #48) and the boleto printed, e-mailed and sent by SMS (#41).
 Imports System.Reflection
 
 <TestFixture>
@@ -33,7 +33,7 @@ Public Class BoletoTests
     Public Sub GeraBoletosEmMassaSoParaOsClientesMarcados()
         ' The stand-in data's two customers, with their monthly fee and due day.
         Preparar()
-        Telas.MdiPrincipal.GerarBoletoToolStripMenuItem1.PerformClick()
+        Telas.MdiPrincipal.FaturaEmMassaToolStripMenuItem.PerformClick()
         Dim f = Telas.FrmCalculoFundoPromocao
         ' The "Massa" box, as a click on it (it enables the bulk panel).
         Programa.Clicar(f.CheckBox2)

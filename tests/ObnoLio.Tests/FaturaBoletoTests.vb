@@ -1,4 +1,4 @@
-' Invoices (#43, #45, #48) and boletos (#40), through the program's own forms.
+' Invoices (#43, #45) and boletos (#40), through the program's own forms.
 
 <TestFixture>
 Public Class FaturaBoletoTests
@@ -52,15 +52,6 @@ Public Class FaturaBoletoTests
         Assert.AreEqual(New Object() {#5/10/2027#, "Recibo - Cliente Um", 800D, "Aberto"}, Banco.Ler("SELECT Data, Descricao, Valor, StatusConta FROM TbReceber WHERE IdAdmin=@p0", 1).Rows(0).ItemArray)
 
         Assert.AreEqual(1, Programa.Mensagens(Sub() f.Button1.PerformClick()).Where(Function(t) t.StartsWith("Visualizar")).Count())
-    End Sub
-
-    <Test>
-    Public Sub FaturaEmMassaListaOsClientes()
-        Preparar()
-        Telas.MdiPrincipal.FaturaEmMassaToolStripMenuItem.PerformClick()
-        Dim f = Telas.FrmFaturaMassa
-        Assert.AreEqual(3, f.gvCliente.Rows.Count)
-        Assert.IsTrue(f.gvCliente.Rows.Cast(Of DataGridViewRow).Any(Function(r) r.Cells.Cast(Of DataGridViewCell).Any(Function(c) Equals(c.Value, "Cliente Um"))))
     End Sub
 
     <Test>
