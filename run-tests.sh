@@ -7,6 +7,7 @@ cd "$(dirname "$0")"
 dotnet build tests/ObnoLio.Tests -nologo -v q || exit 1
 OBNOLIO_NOVO=1 . stubs/standins.sh
 imagens_da_empresa tests/ObnoLio.Tests/bin/Debug/net48
+backup_da_empresa tests/ObnoLio.Tests/bin/Debug/net48
 runner=$(dotnet nuget locals global-packages --list | sed 's/^global-packages: //')nunit.consolerunner/3.16.3/tools/nunit3-console.exe
 out=$(mktemp)
 (cd tests/ObnoLio.Tests/bin/Debug/net48 && LANG=pt_BR.UTF-8 MONO_IOMAP=all xvfb-run -a -s "-screen 0 1280x1024x24" \

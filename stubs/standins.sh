@@ -39,3 +39,13 @@ imagens_da_empresa() {
         cp src/Resources/Blank.jpg "$1/$f"
     done
 }
+
+# The firm's database file that Ferramentas > Backup copies, "<exe folder>\Information Sources\
+# portfolioDB.mdb" (a blank placeholder), and the folder it copies to, "C:\Program Files\
+# PortfolioGen2.0". With MONO_IOMAP=all Mono reads each "\" as "/" and keeps "C:" as a relative
+# folder name: the file is under the program's folder, the folder under the working one (here the
+# same).
+backup_da_empresa() {
+    mkdir -p "$1/Information Sources" "$1/C:/Program Files/PortfolioGen2.0"
+    : > "$1/Information Sources/portfolioDB.mdb"
+}
