@@ -17,6 +17,7 @@ Public Class FrmBaixarConta
         cboPagamento.DataSource = cr.CarregaPagamentos(idcliente).TbPagamento
         cboPagamento.DisplayMember = "Nome"
         cboPagamento.ValueMember = "Nome"
+        cboPagamento_SelectedValueChanged(cboPagamento, e)
 
         CarregaGVTodos()
 
@@ -426,7 +427,7 @@ Public Class FrmBaixarConta
     Sub CarregaExtrato()
 
         Dim cr As New Configuracoes
-        Dim data As String = data1.Text
+        Dim data As String = DateTimePicker1.Text
         Dim banco As String = cboBanco.Text
         Dim Lanc As String = txtNumeroLancamento.Text
         Dim valor As Decimal = txtvalorPago.Text
@@ -468,10 +469,11 @@ Public Class FrmBaixarConta
 
             MsgBox("Conta Baixa com sucesso!", vbExclamation, "Baixar Conta")
 
-            ' Runs only after BaixaContaPagar succeeds. Both calls read Gv.CurrentRow, so they
+            ' Runs only after BaixaContaPagar succeeds. These calls read Gv.CurrentRow, so they
             ' must come before any grid reload.
             CadastraExtrato()
             CadastraBalancete()
+            CarregaExtrato()
 
         Else
             MsgBox("Operação não Realizada", vbExclamation, "Baixar Conta")
@@ -535,6 +537,7 @@ Public Class FrmBaixarConta
         AgenciaTextBox1.Text = ""
         txtNumeroLancamento.Text = ""
         txtvalorPago.Text = ""
+        TXTNumeroCheque.Text = ""
         cboBanco.Text = ""
     End Sub
     Private Sub txtvalorPago_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtvalorPago.LostFocus

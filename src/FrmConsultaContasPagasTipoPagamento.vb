@@ -13,6 +13,7 @@ Public Class FrmConsultaContasPagasTipoPagamento
         cboPagamento.DataSource = cr.CarregaPagamentos(cod).TbPagamento
         cboPagamento.DisplayMember = "Nome"
         cboPagamento.ValueMember = "Carencia"
+        cboPagamento_SelectedValueChanged(cboPagamento, e)
     End Sub
     Public Sub CarregaGrid()
         Dim cod As String
@@ -130,8 +131,8 @@ Public Class FrmConsultaContasPagasTipoPagamento
             If confirmado Then
                 MsgBox("Cadastro Excluido com Sucesso", MsgBoxStyle.Exclamation, "Excluir")
 
-                ' The reload goes through CarregaGrid, which ignores txtNch.
-                CarregaGrid()
+                ' The reload filters as the search did, by txtNch too for Cheque.
+                Button1_Click(Button1, EventArgs.Empty)
             End If
 
         End If
@@ -305,8 +306,7 @@ Public Class FrmConsultaContasPagasTipoPagamento
         If confirmado Then
             MsgBox("Retorno de conta realizado com Sucesso!", MsgBoxStyle.Exclamation, "Baixar Conta")
 
-            ' The reload goes through CarregaGrid even when Cheque is selected.
-            CarregaGrid()
+            Button1_Click(Button1, e)
         End If
     End Sub
 

@@ -34,6 +34,7 @@ Partial Class FrmExtratoPeriodoBanco
         Me.txtReceber = New System.Windows.Forms.TextBox()
         Me.gvPagar = New System.Windows.Forms.DataGridView()
         Me.Button2 = New System.Windows.Forms.Button()
+        Me.Button3 = New System.Windows.Forms.Button()
         Me.Panel1 = New System.Windows.Forms.Panel()
         Me.txtsaldo = New System.Windows.Forms.TextBox()
         Me.txtpagar = New System.Windows.Forms.TextBox()
@@ -155,6 +156,17 @@ Partial Class FrmExtratoPeriodoBanco
         Me.Button2.TabIndex = 33
         Me.Button2.UseVisualStyleBackColor = True
         '
+        'Button3
+        '
+        Me.Button3.Font = New System.Drawing.Font("Verdana", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Button3.Image = My.Resources.Resources.impressora
+        Me.Button3.Location = New System.Drawing.Point(489, 477)
+        Me.Button3.Margin = New System.Windows.Forms.Padding(6, 3, 6, 3)
+        Me.Button3.Name = "Button3"
+        Me.Button3.Size = New System.Drawing.Size(130, 53)
+        Me.Button3.TabIndex = 39
+        Me.Button3.UseVisualStyleBackColor = True
+        '
         'Panel1
         '
         Me.Panel1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
@@ -232,6 +244,7 @@ Partial Class FrmExtratoPeriodoBanco
         Me.Controls.Add(Me.Label2)
         Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.Button2)
+        Me.Controls.Add(Me.Button3)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.cboBanco)
         Me.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -262,6 +275,7 @@ Partial Class FrmExtratoPeriodoBanco
     Friend WithEvents txtReceber As System.Windows.Forms.TextBox
     Friend WithEvents gvPagar As System.Windows.Forms.DataGridView
     Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents Button3 As System.Windows.Forms.Button
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
     Friend WithEvents txtpagar As System.Windows.Forms.TextBox
     Friend WithEvents Label6 As System.Windows.Forms.Label

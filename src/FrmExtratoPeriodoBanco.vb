@@ -266,4 +266,8 @@ Public NotInheritable Class FrmExtratoPeriodoBanco
         Me.Close()
     End Sub
 
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
+        Imprimir_Fornecedores()
+    End Sub
+
 End Class

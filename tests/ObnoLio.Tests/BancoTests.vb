@@ -52,6 +52,9 @@ Public Class BancoTests
         Assert.AreEqual("Luz", f.gvPagar.Rows(0).Cells(0).Value)
         Assert.AreEqual("Mensalidade", f.gvReceber.Rows(0).Cells(0).Value)
         Assert.AreEqual({"120,00", "300,00", "180,00"}, {f.txtpagar.Text, f.txtReceber.Text, f.txtsaldo.Text})
+
+        ' The print button opens the statement's print preview.
+        CollectionAssert.AreEqual({"Visualizar: "}, Programa.Mensagens(Sub() f.Button3.PerformClick()))
     End Sub
 
     <Test>

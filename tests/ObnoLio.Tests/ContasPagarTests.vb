@@ -12,7 +12,7 @@ Public Class ContasPagarTests
     ' Ledger account "Despesas" with sub-account "Aluguel" (code 1.1), payment types, one bank;
     ' then the given bills, open, due on Venc.
     Private Sub Preparar(ParamArray contas() As String)
-        Banco.Limpar("TbContasPagar", "TbPlanodeContas", "TbSubPlanodeContas", "TbPagamento", "TbBanco", "TbChequeEmitidos", "tbExtrato", "TbOnlineBalancete")
+        Banco.Limpar("TbContasPagar", "TbPlanodeContas", "TbSubPlanodeContas", "TbPagamento", "TbBanco", "TbChequeEmitidos", "tbExtrato", "TbOnlineBalancete", "TbExtratoBanco")
         Dim c As New ObnoLio.Configuracoes
         c.CadastroPlanodeConta("Despesas", "1")
         c.CadastroSubPlanodeConta("Aluguel", "1", "1.1", "Despesas", "1")
@@ -58,7 +58,7 @@ Public Class ContasPagarTests
         msgs.AddRange(Programa.Mensagens(Sub() excluir.PerformClick()))
         msgs.AddRange(Programa.Mensagens(Sub() imprimir.PerformClick()))
         CollectionAssert.AreEqual({"Internet"}, Contas("Aberto"))
-        CollectionAssert.IsEmpty(Contas("Pago"))
+        CollectionAssert.DoesNotContain(Contas("Pago"), "Luz")
         Return msgs
     End Function
 
@@ -201,6 +201,7 @@ Public Class ContasPagarTests
     <Test>
     Public Sub BaixarContasMarcadasPorChequeGravaOPagamentoOExtratoEOCheque()
         Preparar("Internet", "Luz", "Agua")
+        Call New ObnoLio.Configuracoes().ModuloCadastroTipodePamento("Dinheiro", "0", "1")
         Programa.Entrar()
         Dim f = Programa.Abrir(Of ObnoLio.FrmBaixarConta)(Telas.MdiPrincipal.BaixaToolStripMenuItem)
         ' The list holds the bills due up to today; Buscar por Datas lists those of one day.
@@ -231,6 +232,26 @@ Public Class ContasPagarTests
         CollectionAssert.AreEqual({"Internet", "Luz"}, Banco.Ler("SELECT descricao FROM tbExtrato WHERE IdAdmin=@p0 ORDER BY descricao", 1).Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString))
         CollectionAssert.AreEqual({"Internet", "Luz"}, Banco.Ler("SELECT Descrição FROM TbOnlineBalancete WHERE IdAdmin=@p0 AND banco=@p1 ORDER BY Descrição", 1, "Banco do Brasil").Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString))
         CollectionAssert.AreEqual({"200,00"}, Banco.Ler("SELECT ValorCheque FROM TbChequeEmitidos WHERE NumeroCheque='555' AND IdAdmin=@p0", 1).Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString))
+
+        ' The payments extract (#62) and the statement's paid side (#64) show them on the payment date.
+        Telas.MdiPrincipal.ExtratoPagamentosToolStripMenuItem.PerformClick()
+        Dim x = Telas.FrmExtratoPagamentos
+        x.data1.Value = Pago
+        x.data2.Value = Pago
+        x.Button1.PerformClick()
+        CollectionAssert.AreEqual({Pago, Pago}, x.gv.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(1).Value))
+        Dim s = Programa.Abrir(Of ObnoLio.FrmExtratoPeriodoBanco)(Telas.MdiPrincipal.PorBancosToolStripMenuItem)
+        s.data1.Value = Pago
+        s.data2.Value = Pago
+        s.Button1.PerformClick()
+        Assert.AreEqual("200,00", s.txtpagar.Text)
+
+        ' The bill left, paid next in Dinheiro, carries no cheque number.
+        f.Gv.Rows(0).Cells(0).Value = True
+        Clicar(f.Gv, 0, 0)
+        f.cboPagamento.Text = "Dinheiro"
+        Programa.Mensagens(Sub() f.Button4.PerformClick())
+        Assert.AreEqual("9999999", Banco.Ler("SELECT Nch FROM TbContasPagar WHERE DescricaoConta='Agua' AND StatusConta='Pago'").Rows(0)(0))
     End Sub
 
     <Test>
@@ -296,8 +317,11 @@ Public Class ContasPagarTests
 
     <Test>
     Public Sub ContasPagasPorTipoDePagamentoEChequeListaReabreExcluiEImprime()
-        Preparar("Internet", "Luz")
+        Preparar("Internet", "Luz", "Agua")
         Pagar("Internet", "Luz")
+        ' Another cheque's bill, which the reloads after reopen and delete leave out too.
+        Dim id = Banco.Ler("SELECT IdNumero FROM TbContasPagar WHERE DescricaoConta='Agua'").Rows(0)(0).ToString
+        Call New ObnoLio.Configuracoes().BaixaContaPagar(id, "5678-9", "Banco do Brasil", "1234", "L" & id, 100D, "Pago", "Cheque", Pago, "1", "456")
         Programa.Entrar()
         Dim f = Programa.Abrir(Of ObnoLio.FrmConsultaContasPagasTipoPagamento)(Telas.MdiPrincipal.ConsultaTipoPagamentoToolStripMenuItem)
         f.data1.Value = Pago
@@ -309,6 +333,7 @@ Public Class ContasPagarTests
 
         CollectionAssert.AreEqual({"Retorno de conta realizado com Sucesso!", "Deseja Excluir este item ?", "Cadastro Excluido com Sucesso"}, msgs.Take(3))
         StringAssert.StartsWith("Visualizar: ", msgs(3))
+        CollectionAssert.IsEmpty(Descricoes(f.gv))
     End Sub
 
     <Test>
