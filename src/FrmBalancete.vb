@@ -18,6 +18,7 @@ Public Class FrmBalancete
         txtsaldoInicial.Text = SaldoInicial
 
         CarregaBanco()
+        cboBanco_SelectedValueChanged(cboBanco, e)
 
 
     End Sub

@@ -33,6 +33,7 @@ Public Class FrmCadastraMKT
         cboCliente.Text = ""
 
         Call CarregaCliente()
+        cboCliente_SelectedValueChanged(cboCliente, e)
     End Sub
     ''' <summary>
     ''' The three radio buttons share Panel3, so only one branch runs. The display and value members

@@ -15,6 +15,7 @@ Public Class FrmCadastroBanco
 
         CarregaGrid()
         CarregaBanco()
+        txtbanco_SelectedValueChanged(txtbanco, e)
         CarregaEmpresa()
 
     End Sub

@@ -261,13 +261,13 @@ Public Class FrmCadastroChequeEmitidos
         Dim idCliente = MdiPrincipal.lblIdCliente.Text
 
 
-        ' Binding the data source can raise SelectedValueChanged, which already reloads the
-        ' sub-plans; the call below keeps them loaded for the first plan in either case.
+        ' Mono raises no SelectedValueChanged when the members are set, so the handler runs below
+        ' for the first plan.
         cboplano.DataSource = cr.CarregaPlanoContas(idCliente).TbPlanodeContas
         cboplano.DisplayMember = "PlanodeContas"
         cboplano.ValueMember = "PlanodeContas"
 
-        carregacomboPlano()
+        cboplano_SelectedValueChanged(cboplano, e)
     End Sub
     Sub carregacomboPlano()
 

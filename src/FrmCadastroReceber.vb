@@ -64,8 +64,9 @@ Public Class FrmCadastroReceber
         Me.cboRecebimento.DataSource = configuracao.CarregaPagamentos(IdCliente).TbPagamento
         Me.cboRecebimento.DisplayMember = "Nome"
         Me.cboRecebimento.ValueMember = "Carencia"
-        ' Loads the sub-accounts for whichever group is selected once the list is bound.
-        carregacomboPlano()
+        ' Loads the sub-accounts and code for whichever group is selected once the list is bound
+        ' (Mono raises no SelectedValueChanged when the members are set).
+        cboplano_SelectedValueChanged(cboplano, e)
     End Sub
     Public Sub carregacomboPlano()
         Dim configuracao As New Configuracoes

@@ -24,7 +24,7 @@ Public Class FrmCaixa
         cboplano.ValueMember = "PlanodeContas"
         ' This must run after cboplano is bound, since the sub-plan list is filtered by
         ' cboplano.Text.
-        carregacomboPlano()
+        cboplano_SelectedValueChanged(cboplano, e)
     End Sub
     Sub carregaCodPlano()
         Dim cr As New Configuracoes

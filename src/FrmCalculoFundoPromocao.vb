@@ -32,13 +32,14 @@ Public Class FrmCalculoFundoPromocao
         cboplano.ValueMember = "PlanodeContas"
 
         'carrega o combobox subplano de acordo com o plano
-        carregacomboPlano()
+        cboplano_SelectedValueChanged(cboplano, e)
 
         'carrega grid
         CarregaGV()
 
         'carrega banco boletos
         CarregaBanco()
+        txtbanco_SelectedValueChanged(txtbanco, e)
 
         ' The comma decimal separator means the default fees parse only under a culture that uses
         ' a comma for decimals.

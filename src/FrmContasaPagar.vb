@@ -103,7 +103,7 @@ Public Class FrmContasaPagar
         ' The save reads the displayed Nome, not this value.
         cboPagamento.ValueMember = "Carencia"
 
-        carregacomboPlano()
+        cboplano_SelectedValueChanged(cboplano, e)
 
     End Sub
 

@@ -496,9 +496,11 @@ Public Class FrmFaturaMensal
 
     Private Sub FrmFaturaMensal_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         txtDesconto.Text = "0,00"
-        ' Binding the combo data sources can raise SelectedValueChanged, which fills the CPF box
-        ' and the sub-plan list before the form shows.
+        ' Mono raises no SelectedValueChanged when the members are set, so the CPF box and the
+        ' sub-plan list are filled here.
         cARREGA()
+        cboCliente_SelectedValueChanged(cboCliente, e)
+        cboplano_SelectedValueChanged(cboplano, e)
         CarregaCodigo()
     End Sub
     Sub CarregaCodigo()

@@ -22,6 +22,8 @@ Public Class FrmFaturaPeldavio
     Private Sub FrmFaturaPeldavio_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim mesReferencia As String
         CarregaComboCliente()
+        cboCliente_SelectedValueChanged(cboCliente, e)
+        cboplano_SelectedValueChanged(cboplano, e)
         CarregaCodigo()
         Dim d As Date
         ' The picker text is parsed with the current culture.

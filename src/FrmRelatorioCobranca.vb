@@ -8,6 +8,7 @@ Public Class FrmRelatorioCobranca
 
     Private Sub FrmRelatorioCobranca_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         CarregaBanco()
+        cboBanco_SelectedValueChanged(cboBanco, e)
     End Sub
 
     Public Sub CarregaBanco()

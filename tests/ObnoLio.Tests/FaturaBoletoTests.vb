@@ -32,7 +32,7 @@ Public Class FaturaBoletoTests
 
         Assert.Contains("Cadastro Realizado com Sucesso!", Programa.Mensagens(Sub() f.Button3.PerformClick()))
         Assert.AreEqual(New Object() {"Cliente Um", "Março", 500D}, Banco.Ler("SELECT Cliente, MesReferencia, Valor FROM TbRecibo WHERE IdAdmin=@p0", 1).Rows(0).ItemArray)
-        Assert.AreEqual(New Object() {#4/10/2027#, "Recibo - Cliente Um", 500D, "Aberto"}, Banco.Ler("SELECT Data, Descricao, Valor, StatusConta FROM TbReceber WHERE IdAdmin=@p0", 1).Rows(0).ItemArray)
+        Assert.AreEqual(New Object() {#4/10/2027#, "Recibo - Cliente Um", 500D, "Aberto", "101"}, Banco.Ler("SELECT Data, Descricao, Valor, StatusConta, CodPlanodeContas FROM TbReceber WHERE IdAdmin=@p0", 1).Rows(0).ItemArray)
 
         Assert.AreEqual(1, Programa.Mensagens(Sub() f.Button1.PerformClick()).Where(Function(t) t.StartsWith("Visualizar")).Count())
     End Sub

@@ -49,10 +49,10 @@ Public Class ReceberTests
         Dim textos = Programa.Mensagens(Sub() f.Button1.PerformClick(), respostas:={"2"})
 
         Assert.Contains("Cadastro de Parcelas com Sucesso!", textos)
-        Dim rows = Banco.Ler("SELECT Data, Valor, PlanoReceber, ContaContabil, FormaRecebimento, StatusConta FROM TbReceber WHERE IdAdmin=@p0 ORDER BY Data", 1)
+        Dim rows = Banco.Ler("SELECT Data, Valor, PlanoReceber, ContaContabil, FormaRecebimento, StatusConta, CodPlanodeContas FROM TbReceber WHERE IdAdmin=@p0 ORDER BY Data", 1)
         Assert.AreEqual({#1/10/2027#, #2/10/2027#, #3/10/2027#}, rows.Rows.Cast(Of DataRow).Select(Function(r) CDate(r(0))).ToArray())
         Assert.AreEqual(150D, rows.Rows(2)(1))
-        Assert.AreEqual({"Serviços", "Receitas", "Boleto", "Aberto"}, {rows.Rows(0)(2), rows.Rows(0)(3), rows.Rows(0)(4), rows.Rows(0)(5)})
+        Assert.AreEqual({"Serviços", "Receitas", "Boleto", "Aberto", "101"}, {rows.Rows(0)(2), rows.Rows(0)(3), rows.Rows(0)(4), rows.Rows(0)(5), rows.Rows(0)(6)})
     End Sub
 
     <Test>
