@@ -16,15 +16,16 @@ Friend Module Banco
         Return tabela
     End Function
 
+    ' The stand-in data's INSERTs (stubs/SqlServer/Dados.sql, one a table), read once.
+    Private ReadOnly Insercoes As String() = Text.RegularExpressions.Regex.Split(IO.File.ReadAllText(IO.Path.Combine(IO.Path.GetDirectoryName(GetType(Banco).Assembly.Location), "../../../../../stubs/SqlServer/Dados.sql")), "\n(?=INSERT )")
+
     ' Returns the tables to what a new database holds: empties them, then puts back their rows of
-    ' the stand-in data (stubs/SqlServer/Dados.sql, one INSERT a table).
+    ' the stand-in data.
     Public Sub Limpar(ParamArray tabelas() As String)
-        Dim dados = IO.Path.Combine(IO.Path.GetDirectoryName(GetType(Banco).Assembly.Location), "../../../../../stubs/SqlServer/Dados.sql")
-        Dim insercoes = Text.RegularExpressions.Regex.Split(IO.File.ReadAllText(dados), "\n(?=INSERT )")
         Using con As New SqlConnection(ObnoLio.My.MySettings.Default.peldavioConnectionString)
             con.Open()
             For Each t In tabelas
-                For Each comando In {"DELETE FROM " & t}.Concat(insercoes.Where(Function(i) i.StartsWith("INSERT INTO [dbo].[" & t & "]", StringComparison.OrdinalIgnoreCase)))
+                For Each comando In {"DELETE FROM " & t}.Concat(Insercoes.Where(Function(i) i.StartsWith("INSERT INTO [dbo].[" & t & "]", StringComparison.OrdinalIgnoreCase)))
                     Using cmd As New SqlCommand(comando, con)
                         cmd.ExecuteNonQuery()
                     End Using
