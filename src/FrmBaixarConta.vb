@@ -539,6 +539,7 @@ Public Class FrmBaixarConta
         txtvalorPago.Text = ""
         TXTNumeroCheque.Text = ""
         cboBanco.Text = ""
+        cboBanco.SelectedIndex = -1
     End Sub
     Private Sub txtvalorPago_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtvalorPago.LostFocus
         Try

@@ -117,6 +117,7 @@ Public Class FrmBaixarContaReceber
         txtNumeroLancamento.Text = ""
         txtvalorPago.Text = ""
         cboBanco.Text = ""
+        cboBanco.SelectedIndex = -1
         CarregaBotaoPagamento()
     End Sub
     Sub CarregaGV()

@@ -246,12 +246,14 @@ Public Class ContasPagarTests
         s.Button1.PerformClick()
         Assert.AreEqual("200,00", s.txtpagar.Text)
 
-        ' The bill left, paid next in Dinheiro, carries no cheque number.
+        ' The bill left, paid next in Dinheiro from the bank picked again, carries the bank and no
+        ' cheque number.
         f.Gv.Rows(0).Cells(0).Value = True
         Clicar(f.Gv, 0, 0)
+        Escolher(f.cboBanco, 0)
         f.cboPagamento.Text = "Dinheiro"
         Programa.Mensagens(Sub() f.Button4.PerformClick())
-        Assert.AreEqual("9999999", Banco.Ler("SELECT Nch FROM TbContasPagar WHERE DescricaoConta='Agua' AND StatusConta='Pago'").Rows(0)(0))
+        CollectionAssert.AreEqual({"9999999", "Banco do Brasil"}, Banco.Ler("SELECT Nch, banco FROM TbContasPagar WHERE DescricaoConta='Agua' AND StatusConta='Pago'").Rows(0).ItemArray)
     End Sub
 
     <Test>

@@ -69,6 +69,13 @@ Friend Module Programa
         Application.DoEvents()
     End Sub
 
+    ' Picks the item indice of a combo's list, as the mouse does.
+    Public Sub Escolher(c As ComboBox, indice As Integer)
+        c.SelectedIndex = indice
+        GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+        Application.DoEvents()
+    End Sub
+
     ' Clicks the cell (linha, coluna) of a grid, as the mouse does.
     Public Sub Clicar(gv As DataGridView, linha As Integer, coluna As Integer)
         gv.CurrentCell = gv.Rows(linha).Cells(coluna)
