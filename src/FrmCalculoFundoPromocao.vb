@@ -494,7 +494,7 @@ Public Class FrmCalculoFundoPromocao
         Dim par As String = MdiPrincipal.lblIdCliente.Text
         '----------------------
         'validação do preenchimento
-        If TextBox1.Text = "" Then
+        If txttarifa2.Text = "" Then
             MsgBox("Preencha o Valor da tarifa de Cobrança", MsgBoxStyle.Exclamation, "Tarifa")
             Exit Sub
         End If

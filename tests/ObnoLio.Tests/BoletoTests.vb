@@ -41,6 +41,11 @@ Public Class BoletoTests
         ' Ticks everyone ("+"), then unticks Ana Paula Ferreira.
         f.Button6.PerformClick()
         f.gvCliente.Rows.Cast(Of DataGridViewRow).Single(Function(r) Equals(r.Cells(4).Value, "Ana Paula Ferreira")).Cells(0).Value = False
+        ' The bulk fee is asked for before any boleto is written.
+        f.txttarifa2.Text = ""
+        CollectionAssert.AreEqual({"Preencha o Valor da tarifa de Cobrança"}, Programa.Mensagens(Sub() f.Button5.PerformClick()))
+        Assert.AreEqual(0, Banco.Ler("SELECT * FROM TbBoletoFundoPromocao").Rows.Count)
+        f.txttarifa2.Text = "3,50"
         f.Button5.PerformClick()
 
         Dim vence = New Date(Now.Year, 7, 10)
