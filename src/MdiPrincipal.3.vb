@@ -105,7 +105,9 @@ Partial Public Class MdiPrincipal
         dr = MessageBox.Show("Restoring the database will erase any changes you have made since you last backup. Are you sure you want to do this?", "Confirm Delete", MessageBoxButtons.OKCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
 
         If dr = Windows.Forms.DialogResult.OK Then
+            FileCopy("C:\Program Files\PortfolioGen2.0\DBBACKUP.mdb", path & "\Information Sources\portfolioDB.mdb")
 
+            MsgBox("Restore Successful")
         End If
 
     End Sub

@@ -93,19 +93,25 @@ Public Class FerramentasMktTests
     End Sub
 
     <Test>
-    Public Sub BackupCopiaOArquivoERestaurarPedeConfirmacao()
+    Public Sub BackupCopiaOArquivoERestaurarOTrazDeVolta()
         Programa.Entrar()
         ' The stand-ins make the file it copies and the folder it copies to (stubs/standins.sh); the
         ' copy lands where Mono puts "C:\Program Files\PortfolioGen2.0\DBBACKUP.mdb".
         Dim destino = "C:/Program Files/PortfolioGen2.0/DBBACKUP.mdb"
+        Dim base = "Information Sources/portfolioDB.mdb"
         File.Delete(destino)
+        File.WriteAllText(base, "copia")
         Dim f = Programa.Abrir(Of ObnoLio.FrmBackup)(Telas.MdiPrincipal.FazerToolStripMenuItem)
 
         Dim msgs = Programa.Mensagens(Sub() f.Button1.PerformClick())
+        File.WriteAllText(base, "alterado")
         msgs.AddRange(Programa.Mensagens(Sub() f.Button2.PerformClick(), botao:=1))
+        Assert.AreEqual("alterado", File.ReadAllText(base))
+        msgs.AddRange(Programa.Mensagens(Sub() f.Button2.PerformClick()))
 
         Assert.AreEqual("Backup Successful", msgs(0))
         StringAssert.StartsWith("Restoring the database will erase", msgs(1))
-        Assert.IsTrue(File.Exists(destino))
+        Assert.AreEqual("Restore Successful", msgs(3))
+        Assert.AreEqual("copia", File.ReadAllText(base))
     End Sub
 End Class
