@@ -14,6 +14,7 @@ INSERT INTO [dbo].[TbMensagemPronta] ([titulo], [Mensagem], [IdAdmin])
     VALUES (N'Boleto', N'Seu boleto vence amanha. Se ja pagou, desconsidere.', 1), (N'Lembrete', N'Sua fatura do mes esta no seu e-mail.', 1)
 INSERT INTO [dbo].[TbContatosEmail] ([Destinatario], [IdAdmin]) VALUES (N'financeiro@empresa.example', 1)
 INSERT INTO [dbo].[TbPagamento] ([Nome], [Carencia], [IdAdmin], [Taxa]) VALUES (N'Cartão de Crédito', 30, 1, 2.50)
+INSERT INTO [dbo].[TbChatCategoriaTarefa] ([Categoria], [IdAdmin]) VALUES (N'Comercial', 1), (N'Financeiro', 1)
 INSERT INTO [dbo].[TbCliente] ([cpf], [Rg], [Nome], [DataNascimento], [Endereco], [Bairro], [Cidade], [Uf], [Telefone1], [telefone2], [Email], [cep], [contato], [rgcontato], [cpfcontato], [obs], [Operador], [responsavel], [Inadimplente], [IdAdmin], [Status], [Valor], [Vencimento], [tipoCliente])
     VALUES (N'11.222.333/0001-81', N'0', N'Mercado Bom Preço Ltda', N'02/01/2026', N'Avenida Ana Costa - 300', N'Gonzaga', N'Santos', N'SP', N'(13)3233-4000', N'(13)98111-2222', N'compras@mercado.example', N'11060-000', N'Mercado Bom Preço', N'', N'', N'', N'admin', N'Paulo', 'false', 1, N'Sim', 120.00, 10, N'Clientes'),
            (N'390.533.447-05', N'0', N'Ana Paula Ferreira', N'02/01/2026', N'Rua das Palmeiras - 45', N'Boqueirão', N'Santos', N'SP', N'(13)3222-5000', N'(13)99777-8888', N'ana.ferreira@cliente.example', N'11045-000', N'Ana Paula', N'', N'', N'', N'admin', N'Ana Paula', 'false', 1, N'Sim', 90.00, 20, N'Clientes')

@@ -27,13 +27,14 @@ Public Class TarefasTests
         f.txtAssunto.Text = "Impressora"
         f.cboResp.Text = "Renata"
         f.txtSolicitante.Text = "João"
+        f.cboCategoria.SelectedIndex = 1
         f.CheckBox1.Checked = True
 
         Dim msgs = Programa.Mensagens(Sub() f.Button4.PerformClick())
 
         CollectionAssert.AreEqual({"Cadastro Realizado Com Sucesso !"}, msgs)
-        Dim t = Banco.Ler("SELECT Cliente, assunto, status, responsavel, solicitante FROM TbChatTarefa").Rows(0)
-        CollectionAssert.AreEqual({"Maria", "Impressora", "Pendente", "Renata", "João"}, t.ItemArray)
+        Dim t = Banco.Ler("SELECT Cliente, assunto, status, responsavel, solicitante, Categoria FROM TbChatTarefa").Rows(0)
+        CollectionAssert.AreEqual({"Maria", "Impressora", "Pendente", "Renata", "João", "Financeiro"}, t.ItemArray)
         Dim emails = Hosts.Emails()
         Assert.AreEqual(antes + 1, emails.Count)
         StringAssert.Contains("To: renata@empresa.example", emails.Last())
