@@ -52,6 +52,8 @@ Partial Public Class Configuracoes
             End If
         Catch ex As Exception
 
+        Finally
+            dadosParaConexao.Close()
         End Try
 
 
@@ -88,6 +90,8 @@ Partial Public Class Configuracoes
 
         Catch ex As Exception
 
+        Finally
+            dadosParaConexao.Close()
         End Try
 
     End Function
@@ -120,6 +124,8 @@ Partial Public Class Configuracoes
             End If
         Catch ex As Exception
 
+        Finally
+            dadosParaConexao.Close()
         End Try
 
     End Function
@@ -209,6 +215,8 @@ Partial Public Class Configuracoes
 
         Catch ex As Exception
 
+        Finally
+            dadosParaConexao.Close()
         End Try
     End Function
 
@@ -285,6 +293,8 @@ Partial Public Class Configuracoes
             Return True
         Catch ex As Exception
 
+        Finally
+            catalogoConn.Close()
         End Try
     End Function
     ''' <summary>
@@ -316,6 +326,8 @@ Partial Public Class Configuracoes
             End If
         Catch ex As Exception
 
+        Finally
+            dadosParaConexao.Close()
         End Try
     End Function
     Function DeletaBoleto(ByVal idnumero As String) As Boolean
@@ -633,6 +645,8 @@ Partial Public Class Configuracoes
 
         Catch ex As Exception
 
+        Finally
+            dadosParaConexao.Close()
         End Try
 
     End Function
@@ -656,6 +670,9 @@ Partial Public Class Configuracoes
             gcredencialnome = myreader.Item("credencialnome")
             gcredencialsenha = myreader.Item("credencialsenha")
             gPortaSmtp = myreader.Item("Porta")
+            myreader.Close()
+            dadosParaConexao.Close()
+            dadosParaConexao.Dispose()
             Return True
         Else
             dadosParaConexao.Close()
@@ -678,6 +695,9 @@ Partial Public Class Configuracoes
 
         If myreader.Read Then
             gConfPortSMS = myreader.Item("Porta")
+            myreader.Close()
+            dadosParaConexao.Close()
+            dadosParaConexao.Dispose()
 
             Return True
         Else
