@@ -42,6 +42,8 @@ Partial Public Class Configuracoes
 
         Catch ex As Exception
 
+        Finally
+            cn.Close()
         End Try
     End Function
 
@@ -70,6 +72,8 @@ Partial Public Class Configuracoes
             Return True
         Catch ex As Exception
 
+        Finally
+            cn.Close()
         End Try
 
     End Function
@@ -175,7 +179,9 @@ Partial Public Class Configuracoes
             cmd.ExecuteNonQuery()
             Return True
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Erro")
+        Finally
+            cn.Close()
         End Try
 
     End Function
@@ -205,9 +211,12 @@ Partial Public Class Configuracoes
                 gDataSaldoInicial = dr.Item("data")
                 gSaldoInicial = dr.Item("SaldoInicial")
             End If
+            dr.Close()
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Erro")
+        Finally
+            cn.Close()
         End Try
     End Function
 
@@ -265,7 +274,9 @@ Partial Public Class Configuracoes
             da.Fill(ds.TbOnlineBalancete)
             Return ds
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Erro")
+        Finally
+            cn.Close()
         End Try
 
     End Function
