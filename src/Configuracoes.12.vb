@@ -36,6 +36,7 @@ Partial Public Class Configuracoes
 
             Return dt
         Catch ex As Exception
+            Throw
         Finally
             ' Runs even after the Return above, so the connection is closed on every path.
             conn.Close()
@@ -68,6 +69,7 @@ Partial Public Class Configuracoes
 
             Return ds
         Catch ex As Exception
+            Throw
         Finally
             conn.Close()
             conn.Dispose()
