@@ -45,6 +45,8 @@ Partial Public Class Configuracoes
             cmd.ExecuteNonQuery()
             Return True
         Catch ex As Exception
+        Finally
+            cn.Close()
         End Try
     End Function
 
@@ -104,6 +106,8 @@ Partial Public Class Configuracoes
             Return dta
         Catch ex As Exception
 
+        Finally
+            cn.Close()
         End Try
     End Function
 
@@ -125,6 +129,8 @@ Partial Public Class Configuracoes
                 Return True
             End If
         Catch ex As Exception
+        Finally
+            cn.Close()
         End Try
     End Function
 
@@ -280,6 +286,8 @@ Partial Public Class Configuracoes
                 Return True
             End If
         Catch ex As Exception
+        Finally
+            cn.Close()
         End Try
     End Function
 
@@ -418,6 +426,8 @@ Partial Public Class Configuracoes
             cmd.ExecuteNonQuery()
             Return True
         Catch ex As Exception
+        Finally
+            cn.Close()
         End Try
     End Function
 
