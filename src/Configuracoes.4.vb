@@ -26,6 +26,9 @@ Partial Public Class Configuracoes
             Return ds
 
         Catch ex As Exception
+        Finally
+            conex.Close()
+            conex.Dispose()
         End Try
     End Function
     ''' <summary>
@@ -56,6 +59,10 @@ Partial Public Class Configuracoes
             Return ds
 
         Catch ex As Exception
+            Throw
+        Finally
+            conex.Close()
+            conex.Dispose()
         End Try
 
     End Function
@@ -82,6 +89,9 @@ Partial Public Class Configuracoes
             Return ds
 
         Catch ex As Exception
+        Finally
+            conex.Close()
+            conex.Dispose()
         End Try
 
     End Function
@@ -108,6 +118,9 @@ Partial Public Class Configuracoes
             Return ds
 
         Catch ex As Exception
+        Finally
+            conex.Close()
+            conex.Dispose()
         End Try
     End Function
     ''' <summary>
@@ -132,6 +145,9 @@ Partial Public Class Configuracoes
             Return ds
 
         Catch ex As Exception
+        Finally
+            conex.Close()
+            conex.Dispose()
         End Try
     End Function
 
@@ -161,6 +177,9 @@ Partial Public Class Configuracoes
             Return ds
 
         Catch ex As Exception
+        Finally
+            conex.Close()
+            conex.Dispose()
         End Try
     End Function
     ''' <summary>
@@ -187,6 +206,9 @@ Partial Public Class Configuracoes
             Return ds
 
         Catch ex As Exception
+        Finally
+            conex.Close()
+            conex.Dispose()
         End Try
     End Function
     ''' <summary>
@@ -212,6 +234,9 @@ Partial Public Class Configuracoes
             Return ds
 
         Catch ex As Exception
+        Finally
+            conex.Close()
+            conex.Dispose()
         End Try
     End Function
     ''' <summary>
@@ -226,7 +251,7 @@ Partial Public Class Configuracoes
             MsgBox("Verifique a Conexao de Internet", MsgBoxStyle.Exclamation, "Conexao")
         End Try
         Try
-            sql = "SELECT  * FROM TbContasPagar WHERE (DataVencimento BETWEEN @data1 AND @data2)  AND (PlanodeContas=@PlanodeContas) and (StatusConta = 'Aberto')and IdAdmin=@IdAdmin ORDER BY DataPagamento"
+            sql = "SELECT  * FROM TbContasPagar WHERE (DataVencimento BETWEEN @data1 AND @data2)  AND (PlanodeContas=@PlanodeContas) and (StatusConta = 'Aberto')and IdAdmin=@IdAdmin ORDER BY DataVencimento"
             Dim comm As New SqlCommand(sql, conex)
             comm.Parameters.AddWithValue("@data1", data1)
             comm.Parameters.AddWithValue("@data2", data2)
@@ -237,6 +262,9 @@ Partial Public Class Configuracoes
             Return ds
 
         Catch ex As Exception
+        Finally
+            conex.Close()
+            conex.Dispose()
         End Try
     End Function
     ''' <summary>
@@ -258,6 +286,9 @@ Partial Public Class Configuracoes
             comm.ExecuteNonQuery()
             Return True
         Catch ex As Exception
+        Finally
+            conex.Close()
+            conex.Dispose()
         End Try
     End Function
     ''' <summary>
@@ -278,6 +309,9 @@ Partial Public Class Configuracoes
             Return True
         Catch ex As Exception
 
+        Finally
+            conex.Close()
+            conex.Dispose()
         End Try
     End Function
     Public Function ContasaPagarVencidosResumo(IdAdmin As Integer, dataVencimento As Date) As String
@@ -347,6 +381,10 @@ Partial Public Class Configuracoes
             da.Fill(ds.TbContasPagar)
             Return ds
         Catch ex As Exception
+            Throw
+        Finally
+            conex.Close()
+            conex.Dispose()
         End Try
     End Function
     ''' <summary>
@@ -369,6 +407,9 @@ Partial Public Class Configuracoes
             da.Fill(ds.TbReceber)
             Return ds
         Catch ex As Exception
+        Finally
+            conex.Close()
+            conex.Dispose()
         End Try
     End Function
     ''' <summary>
@@ -392,6 +433,9 @@ Partial Public Class Configuracoes
             da.Fill(ds.TbReceber)
             Return ds
         Catch ex As Exception
+        Finally
+            conex.Close()
+            conex.Dispose()
         End Try
     End Function
 
@@ -419,6 +463,9 @@ Partial Public Class Configuracoes
             Return ds
 
         Catch ex As Exception
+        Finally
+            conex.Close()
+            conex.Dispose()
         End Try
     End Function
 
