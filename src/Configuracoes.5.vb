@@ -12,7 +12,7 @@ Partial Public Class Configuracoes
         Dim con As New SqlConnection(dados)
         Try
             ' If opening fails, the user gets a message box and the method carries on. The query
-            ' then throws, the empty Catch swallows it, and the caller receives Nothing.
+            ' then throws, the Catch handles it, and the caller receives an empty data set.
             con.Open()
         Catch ex As Exception
             MsgBox("Verifique a Conexao de Internet", MsgBoxStyle.Exclamation, "Conexao")
@@ -26,6 +26,9 @@ Partial Public Class Configuracoes
             da.Fill(ds.TbContasPagar)
             Return ds
         Catch ex As Exception
+            Return ds
+        Finally
+            con.Close()
         End Try
     End Function
     Public Function BuscaContaAteHoje(datavencimento As String) As DsContasPagar
@@ -49,6 +52,9 @@ Partial Public Class Configuracoes
             da.Fill(ds.TbContasPagar)
             Return ds
         Catch ex As Exception
+            Return ds
+        Finally
+            con.Close()
         End Try
     End Function
 
@@ -59,7 +65,7 @@ Partial Public Class Configuracoes
         Dim I, nc, nd, Cardinal As Integer
         Dim CODER As String()
 
-        CODER = New String() {"111.111.111-11", "222.222.222-22", "333.333.333-33", "444.444.444-44", "555.555.555-55", "666.666.666-66", "777.777.777-77", "888.888.888-88", "999.999.999-99"}
+        CODER = New String() {"000.000.000-00", "111.111.111-11", "222.222.222-22", "333.333.333-33", "444.444.444-44", "555.555.555-55", "666.666.666-66", "777.777.777-77", "888.888.888-88", "999.999.999-99"}
         CPF = CPF.Trim()
         For Cardinal = 0 To CODER.Length - 1
             ' Only the punctuated 14-character form is accepted, such as 111.444.777-35. Numbers
@@ -182,6 +188,8 @@ Partial Public Class Configuracoes
             Return True
         Catch ex As Exception
             Return False
+        Finally
+            con.Close()
         End Try
     End Function
     Public Function BuscaFornecedor() As DsFornecedores
@@ -200,6 +208,8 @@ Partial Public Class Configuracoes
             da.Fill(ds.TbFornecedor)
             Return ds
         Catch ex As Exception
+        Finally
+            con.Close()
         End Try
     End Function
     Public Function BuscaFornecedorPorNome(Nome As String, CATEGORIA As String, IdAdmin As String) As DsFornecedores
@@ -223,6 +233,8 @@ Partial Public Class Configuracoes
             da.Fill(ds.TbFornecedor)
             Return ds
         Catch ex As Exception
+        Finally
+            con.Close()
         End Try
     End Function
 
@@ -243,6 +255,8 @@ Partial Public Class Configuracoes
             ' exception falls through to the Boolean default, False.
             Return True
         Catch ex As Exception
+        Finally
+            con.Close()
         End Try
 
     End Function
@@ -269,6 +283,8 @@ Partial Public Class Configuracoes
             da.Fill(ds.TbReceber)
             Return ds
         Catch ex As Exception
+        Finally
+            con.Close()
         End Try
     End Function
     Public Function BuscaContasaReceberResumida(data As String) As DsReceberResumido
@@ -288,6 +304,8 @@ Partial Public Class Configuracoes
             da.Fill(ds.TbReceber)
             Return ds
         Catch ex As Exception
+        Finally
+            con.Close()
         End Try
     End Function
 
@@ -311,6 +329,8 @@ Partial Public Class Configuracoes
             da.Fill(ds.TbReceber)
             Return ds
         Catch ex As Exception
+        Finally
+            con.Close()
         End Try
     End Function
 
@@ -334,6 +354,8 @@ Partial Public Class Configuracoes
             da.Fill(ds.TbReceber)
             Return ds
         Catch ex As Exception
+        Finally
+            con.Close()
         End Try
     End Function
 
