@@ -32,6 +32,8 @@ Partial Public Class Configuracoes
             cmd.ExecuteNonQuery()
             Return True
         Catch ex As Exception
+        Finally
+            cn.Close()
         End Try
     End Function
     'Aqui estamos fazendo a consulta do saldo anterior
@@ -55,6 +57,8 @@ Partial Public Class Configuracoes
             Return dtConsulta
         Catch ex As Exception
 
+        Finally
+            db.Close()
         End Try
     End Function
     'Aqui estamos fazendo a consulta do Grid de contas a pagar 
@@ -78,6 +82,8 @@ Partial Public Class Configuracoes
             Return dtConsulta
         Catch ex As Exception
 
+        Finally
+            db.Close()
         End Try
     End Function
     ''' <summary>
@@ -108,6 +114,8 @@ Partial Public Class Configuracoes
             cmd.ExecuteNonQuery()
             Return True
         Catch ex As Exception
+        Finally
+            cn.Close()
         End Try
     End Function
     Function ConsultaContasRecebidasPeriodo(ByVal data1 As DateTime, ByVal data2 As DateTime, ByVal IdAdmin As String) As DsContasReceber
@@ -130,6 +138,8 @@ Partial Public Class Configuracoes
             daConsulta.Fill(dtConsulta.TbReceber)
             Return dtConsulta
         Catch ex As Exception
+        Finally
+            db.Close()
         End Try
     End Function
     ''' <summary>
@@ -150,6 +160,8 @@ Partial Public Class Configuracoes
             cmd.ExecuteNonQuery()
             Return True
         Catch ex As Exception
+        Finally
+            cn.Close()
         End Try
     End Function
 #End Region
@@ -179,6 +191,8 @@ Partial Public Class Configuracoes
             cmd.ExecuteNonQuery()
             Return True
         Catch ex As Exception
+        Finally
+            cn.Close()
         End Try
     End Function
     Function CarregaBancos(ByVal idadmin As String) As DsBanco
@@ -198,13 +212,15 @@ Partial Public Class Configuracoes
             daConsulta.Fill(dtConsulta.TbBanco)
             Return dtConsulta
         Catch ex As Exception
+        Finally
+            db.Close()
         End Try
     End Function
 
     ''' <summary>
     ''' Returns its result through BuscaAgenciaeContaAGENCIA and BuscaAgenciaeContaCONTA and returns
     ''' True even when no bank matches, in which case both fields keep their earlier values. There
-    ''' is no Try here, so a failed Open or query throws to the caller.
+    ''' is no Catch around the query, so a failed Open or query throws to the caller.
     ''' </summary>
     Function BuscaAgenciaeConta(ByVal IdNumero As String)
         Dim cn As New SqlConnection(dados)
@@ -213,17 +229,21 @@ Partial Public Class Configuracoes
         Catch erro As Exception
             MsgBox("Verifique a Conexao de Internet", MsgBoxStyle.Exclamation, "Conexao")
         End Try
-        sql = "select * from TbBanco where IdNumero=@IdNumero"
-        Dim cmd As New SqlCommand(sql, cn)
-        cmd.Parameters.AddWithValue("@IdNumero", IdNumero)
-        Dim dr As SqlDataReader
-        dr = cmd.ExecuteReader()
-        If dr.Read Then
-            ' A NULL Agencia or Conta throws here, since DBNull does not convert to String.
-            BuscaAgenciaeContaAGENCIA = dr("Agencia")
-            BuscaAgenciaeContaCONTA = dr("Conta")
-        End If
-        Return True
+        Try
+            sql = "select * from TbBanco where IdNumero=@IdNumero"
+            Dim cmd As New SqlCommand(sql, cn)
+            cmd.Parameters.AddWithValue("@IdNumero", IdNumero)
+            Dim dr As SqlDataReader
+            dr = cmd.ExecuteReader()
+            If dr.Read Then
+                ' A NULL Agencia or Conta throws here, since DBNull does not convert to String.
+                BuscaAgenciaeContaAGENCIA = dr("Agencia")
+                BuscaAgenciaeContaCONTA = dr("Conta")
+            End If
+            Return True
+        Finally
+            cn.Close()
+        End Try
     End Function
 #End Region
 #Region "PlanodeContas"
@@ -245,6 +265,8 @@ Partial Public Class Configuracoes
             cmd.ExecuteNonQuery()
             Return True
         Catch ex As Exception
+        Finally
+            cn.Close()
         End Try
     End Function
     Function ConsultaPlano(ByVal IdAdmin As String) As DsPlanoConta
@@ -265,6 +287,8 @@ Partial Public Class Configuracoes
             daConsulta.Fill(dtConsulta.TbPlanodeContas)
             Return dtConsulta
         Catch ex As Exception
+        Finally
+            db.Close()
         End Try
     End Function
     ''' <summary>
@@ -284,6 +308,8 @@ Partial Public Class Configuracoes
             cmd.ExecuteNonQuery()
             Return True
         Catch ex As Exception
+        Finally
+            cn.Close()
         End Try
     End Function
     ''' <summary>
@@ -304,6 +330,8 @@ Partial Public Class Configuracoes
             cmd.ExecuteNonQuery()
             Return True
         Catch ex As Exception
+        Finally
+            cn.Close()
         End Try
     End Function
 
@@ -326,6 +354,8 @@ Partial Public Class Configuracoes
             daConsulta.Fill(dtConsulta.TbSubPlanodeContas)
             Return dtConsulta
         Catch ex As Exception
+        Finally
+            db.Close()
         End Try
     End Function
 
@@ -342,17 +372,21 @@ Partial Public Class Configuracoes
         End Try
         ' If several plans share the same name for one administrator, the first row read wins, and
         ' without ORDER BY which row that is is not defined.
-        sql = "Select * from TbPlanodeContas where PlanodeContas=@PlanodeContas and IdAdmin=@IdAdmin"
-        Dim cmd As New SqlCommand(sql, cn)
-        cmd.Parameters.AddWithValue("PlanodeContas", PlanodeContas)
-        cmd.Parameters.AddWithValue("IdAdmin", IdAdmin)
-        Dim dr As SqlDataReader
-        dr = cmd.ExecuteReader()
-        If dr.Read Then
-            gIdPlanoContas = dr("idnumero")
-            Return True
-        Else
-        End If
+        Try
+            sql = "Select * from TbPlanodeContas where PlanodeContas=@PlanodeContas and IdAdmin=@IdAdmin"
+            Dim cmd As New SqlCommand(sql, cn)
+            cmd.Parameters.AddWithValue("PlanodeContas", PlanodeContas)
+            cmd.Parameters.AddWithValue("IdAdmin", IdAdmin)
+            Dim dr As SqlDataReader
+            dr = cmd.ExecuteReader()
+            If dr.Read Then
+                gIdPlanoContas = dr("idnumero")
+                Return True
+            Else
+            End If
+        Finally
+            cn.Close()
+        End Try
     End Function
 #End Region
 #Region "SubPlanoContas"
@@ -379,6 +413,8 @@ Partial Public Class Configuracoes
             cmd.ExecuteNonQuery()
             Return True
         Catch ex As Exception
+        Finally
+            cn.Close()
         End Try
     End Function
     ''' <summary>
@@ -392,17 +428,21 @@ Partial Public Class Configuracoes
         Catch erro As Exception
             MsgBox("Verifique a Conexao de Internet", MsgBoxStyle.Exclamation, "Conexao")
         End Try
-        sql = "Select * from TbSubPlanodeContas where IdNumero=@IdNumero"
-        Dim cmd As New SqlCommand(sql, cn)
-        cmd.Parameters.AddWithValue("IdNumero", IdNumero)
+        Try
+            sql = "Select * from TbSubPlanodeContas where IdNumero=@IdNumero"
+            Dim cmd As New SqlCommand(sql, cn)
+            cmd.Parameters.AddWithValue("IdNumero", IdNumero)
 
-        Dim dr As SqlDataReader
-        dr = cmd.ExecuteReader()
-        If dr.Read Then
-            gIdSubPlanoContas = dr("idnumero")
-            Return True
-        Else
-        End If
+            Dim dr As SqlDataReader
+            dr = cmd.ExecuteReader()
+            If dr.Read Then
+                gIdSubPlanoContas = dr("idnumero")
+                Return True
+            Else
+            End If
+        Finally
+            cn.Close()
+        End Try
     End Function
     Function MontacodigoSubPlano2(ByVal IdNumero As String, ByVal IdAdmin As String) As Boolean
         Dim cn As New SqlConnection(dados)
@@ -411,12 +451,16 @@ Partial Public Class Configuracoes
         Catch erro As Exception
             MsgBox("Verifique a Conexao de Internet", MsgBoxStyle.Exclamation, "Conexao")
         End Try
-        sql = "update TbSubPlanodeContas set CodigoPlano=@CodigoPlano where idNumero=@idNumero and IdAdmin=@IdAdmin "
-        Dim cmd As New SqlCommand(sql, cn)
-        cmd.Parameters.AddWithValue("IdNumero", IdNumero)
-        cmd.Parameters.AddWithValue("IdAdmin", IdAdmin)
+        Try
+            sql = "update TbSubPlanodeContas set CodigoPlano=@CodigoPlano where idNumero=@idNumero and IdAdmin=@IdAdmin "
+            Dim cmd As New SqlCommand(sql, cn)
+            cmd.Parameters.AddWithValue("IdNumero", IdNumero)
+            cmd.Parameters.AddWithValue("IdAdmin", IdAdmin)
 
-        cmd.ExecuteNonQuery()
+            cmd.ExecuteNonQuery()
+        Finally
+            cn.Close()
+        End Try
     End Function
     ''' <summary>
     ''' Filters by plan name text rather than by id, and sorts the sub-accounts alphabetically.
@@ -438,6 +482,8 @@ Partial Public Class Configuracoes
             daConsulta.Fill(dtConsulta.TbSubPlanodeContas)
             Return dtConsulta
         Catch ex As Exception
+        Finally
+            db.Close()
         End Try
     End Function
 #End Region
