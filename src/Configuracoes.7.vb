@@ -26,6 +26,8 @@ Partial Public Class Configuracoes
             cmd.ExecuteNonQuery()
             Return True
         Catch ex As Exception
+        Finally
+            Conexao.Dispose()
         End Try
 
     End Function
@@ -43,19 +45,23 @@ Partial Public Class Configuracoes
             MsgBox("Verifique a Conexao de Internet", MsgBoxStyle.Exclamation, "Conexao")
         End Try
 
-        sql = "Insert INTO tbExtrato(Data,credito,debito,descricao,IdAdmin)values(@data,@Credito,@Debito,@descricao,@IdAdmin)"
-        ' This command sits outside any Try. A failed Open or a value the server rejects raises
-        ' straight to the caller instead of being swallowed as in the other methods.
-        Dim cmd As New SqlCommand(sql, Conexao)
-        ' Every value goes in as a string parameter and SQL Server converts it to the column type.
-        ' A value it cannot convert raises an error at ExecuteNonQuery.
-        cmd.Parameters.AddWithValue("@data", data)
-        cmd.Parameters.AddWithValue("@credito", credito)
-        cmd.Parameters.AddWithValue("@debito", debito)
-        cmd.Parameters.AddWithValue("@descricao", descricao)
-        cmd.Parameters.AddWithValue("@IdAdmin", IdAdmin)
-        Dim er = cmd.ExecuteNonQuery()
-        Return True
+        Try
+            sql = "Insert INTO tbExtrato(Data,credito,debito,descricao,IdAdmin)values(@data,@Credito,@Debito,@descricao,@IdAdmin)"
+            ' This command sits in a Try with no Catch. A failed Open or a value the server rejects raises
+            ' straight to the caller instead of being swallowed as in the other methods.
+            Dim cmd As New SqlCommand(sql, Conexao)
+            ' Every value goes in as a string parameter and SQL Server converts it to the column type.
+            ' A value it cannot convert raises an error at ExecuteNonQuery.
+            cmd.Parameters.AddWithValue("@data", data)
+            cmd.Parameters.AddWithValue("@credito", credito)
+            cmd.Parameters.AddWithValue("@debito", debito)
+            cmd.Parameters.AddWithValue("@descricao", descricao)
+            cmd.Parameters.AddWithValue("@IdAdmin", IdAdmin)
+            Dim er = cmd.ExecuteNonQuery()
+            Return True
+        Finally
+            Conexao.Dispose()
+        End Try
 
     End Function
     Public Function CadastroCheques(NumeroCheque As String, NumeroBanco As String, ValorCheque As String,
@@ -80,6 +86,8 @@ Partial Public Class Configuracoes
             Dim er = cmd.ExecuteNonQuery()
             Return True
         Catch ex As Exception
+        Finally
+            Conexao.Dispose()
         End Try
     End Function
 #End Region
@@ -99,6 +107,8 @@ Partial Public Class Configuracoes
         Try
             sql = ""
         Catch ex As Exception
+        Finally
+            Conexao.Dispose()
         End Try
 
     End Function
@@ -127,6 +137,8 @@ Partial Public Class Configuracoes
             da.Fill(Ds.TbCliente)
             Return Ds
         Catch ex As Exception
+        Finally
+            Conexao.Dispose()
         End Try
     End Function
 
@@ -153,6 +165,8 @@ Partial Public Class Configuracoes
             da.Fill(Ds.TbCliente)
             Return Ds
         Catch ex As Exception
+        Finally
+            Conexao.Dispose()
         End Try
     End Function
 
@@ -177,6 +191,8 @@ Partial Public Class Configuracoes
             da.Fill(Ds.TbCliente)
             Return Ds
         Catch ex As Exception
+        Finally
+            Conexao.Dispose()
         End Try
     End Function
 
@@ -200,6 +216,8 @@ Partial Public Class Configuracoes
             Return Ds
         Catch ex As Exception
 
+        Finally
+            Conexao.Dispose()
         End Try
 
     End Function
@@ -226,6 +244,8 @@ Partial Public Class Configuracoes
             cmd.ExecuteNonQuery()
             Return True
         Catch ex As Exception
+        Finally
+            Conexao.Dispose()
         End Try
 
     End Function
@@ -249,6 +269,8 @@ Partial Public Class Configuracoes
             cmd.ExecuteNonQuery()
             Return True
         Catch ex As Exception
+        Finally
+            Conexao.Dispose()
         End Try
     End Function
 
@@ -277,6 +299,8 @@ Partial Public Class Configuracoes
                 Return True
             End If
         Catch ex As Exception
+        Finally
+            Conexao.Dispose()
         End Try
     End Function
 
@@ -327,6 +351,8 @@ Partial Public Class Configuracoes
                 Return True
             End If
         Catch ex As Exception
+        Finally
+            Conexao.Dispose()
         End Try
 
     End Function
@@ -355,6 +381,8 @@ Partial Public Class Configuracoes
             cmd.ExecuteNonQuery()
             Return True
         Catch ex As Exception
+        Finally
+            Conexao.Dispose()
         End Try
     End Function
 
@@ -383,6 +411,8 @@ Partial Public Class Configuracoes
             da.Fill(Ds.TbChequeEmitidos)
             Return Ds
         Catch ex As Exception
+        Finally
+            Conexao.Dispose()
         End Try
     End Function
 #End Region
@@ -424,6 +454,8 @@ Partial Public Class Configuracoes
             ' Unlike the other writers, this one returns an explicit False on failure, so callers
             ' can test the result directly.
             Return False
+        Finally
+            Conexao.Dispose()
         End Try
     End Function
 
@@ -446,6 +478,8 @@ Partial Public Class Configuracoes
             Return True
         Catch ex As Exception
             Return False
+        Finally
+            Conexao.Dispose()
         End Try
     End Function
 
@@ -469,6 +503,8 @@ Partial Public Class Configuracoes
             da.Fill(Ds.TbSetorFuncionario)
             Return Ds
         Catch ex As Exception
+        Finally
+            Conexao.Dispose()
         End Try
     End Function
 
@@ -491,6 +527,8 @@ Partial Public Class Configuracoes
             da.Fill(Ds.TbFuncionario)
             Return Ds
         Catch ex As Exception
+        Finally
+            Conexao.Dispose()
         End Try
     End Function
 #End Region
