@@ -66,6 +66,9 @@ Partial Public Class Configuracoes
             Return dsA
         Catch ex As Exception
 
+        Finally
+            cn.Close()
+            cn.Dispose()
         End Try
     End Function
     ''' <summary>
@@ -89,6 +92,9 @@ Partial Public Class Configuracoes
             Return True
         Catch ex As Exception
 
+        Finally
+            cn.Close()
+            cn.Dispose()
         End Try
 
     End Function
@@ -142,6 +148,9 @@ Partial Public Class Configuracoes
             Return dsA
         Catch ex As Exception
 
+        Finally
+            cn.Close()
+            cn.Dispose()
         End Try
     End Function
     ''' <summary>
@@ -161,15 +170,22 @@ Partial Public Class Configuracoes
         Dim cmd As New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("IdNumero", IdNumero)
 
-        Dim RS As SqlDataReader = cmd.ExecuteReader
-        If RS.Read = True Then
-            ' A NULL Historico arrives as DBNull, and converting it to String throws.
-            gdescricaoAgenda = RS("Historico")
+        Dim RS As SqlDataReader = Nothing
+        Try
+            RS = cmd.ExecuteReader
+            If RS.Read = True Then
+                ' A NULL Historico arrives as DBNull, and converting it to String throws.
+                gdescricaoAgenda = RS("Historico")
 
-            Return True
+                Return True
 
-        End If
-        Return False
+            End If
+            Return False
+        Finally
+            If RS IsNot Nothing Then RS.Close()
+            con.Close()
+            con.Dispose()
+        End Try
 
     End Function
     ''' <summary>
@@ -193,6 +209,9 @@ Partial Public Class Configuracoes
             Return True
         Catch ex As Exception
 
+        Finally
+            cn.Close()
+            cn.Dispose()
         End Try
 
 
@@ -248,6 +267,9 @@ Partial Public Class Configuracoes
             Return True
         Catch ex As Exception
             Return False
+        Finally
+            con.Close()
+            con.Dispose()
         End Try
     End Function
 #End Region
@@ -358,6 +380,9 @@ Partial Public Class Configuracoes
 
 
         Catch ex As Exception
+        Finally
+            cn.Close()
+            cn.Dispose()
         End Try
     End Function
     Public Function BuscaContatoSimples(IdAdmin As String) As DsContato
@@ -378,6 +403,9 @@ Partial Public Class Configuracoes
 
             Return dsA
         Catch ex As Exception
+        Finally
+            cn.Close()
+            cn.Dispose()
         End Try
     End Function
     ''' <summary>
@@ -400,6 +428,9 @@ Partial Public Class Configuracoes
             Return True
 
         Catch ex As Exception
+        Finally
+            con.Close()
+            con.Dispose()
         End Try
 
     End Function
@@ -425,6 +456,9 @@ Partial Public Class Configuracoes
             cmd.ExecuteNonQuery()
             Return True
         Catch ex As Exception
+        Finally
+            con.Close()
+            con.Dispose()
         End Try
     End Function
     ''' <summary>
@@ -446,6 +480,9 @@ Partial Public Class Configuracoes
             da.Fill(ds.TbCategoriaFornecedor)
             Return ds
         Catch ex As Exception
+        Finally
+            con.Close()
+            con.Dispose()
         End Try
     End Function
 #End Region
@@ -509,6 +546,9 @@ Partial Public Class Configuracoes
             Return True
 
         Catch ex As Exception
+        Finally
+            con.Close()
+            con.Dispose()
         End Try
     End Function
     ''' <summary>
@@ -539,6 +579,9 @@ Partial Public Class Configuracoes
 
         Catch ex As Exception
 
+        Finally
+            con.Close()
+            con.Dispose()
         End Try
     End Function
 #End Region
