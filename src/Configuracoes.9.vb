@@ -48,6 +48,8 @@ Partial Public Class Configuracoes
 
         Catch ex As Exception
 
+        Finally
+            con.Close()
         End Try
 
     End Function
@@ -75,6 +77,8 @@ Partial Public Class Configuracoes
 
         Catch ex As Exception
 
+        Finally
+            con.Close()
         End Try
 
     End Function
@@ -104,6 +108,8 @@ Partial Public Class Configuracoes
 
         Catch ex As Exception
 
+        Finally
+            con.Close()
         End Try
 
     End Function
@@ -130,6 +136,8 @@ Partial Public Class Configuracoes
 
         Catch ex As Exception
 
+        Finally
+            con.Close()
         End Try
 
     End Function
@@ -165,6 +173,8 @@ Partial Public Class Configuracoes
             Return True
         Catch ex As Exception
 
+        Finally
+            con.Close()
         End Try
 
     End Function
@@ -203,6 +213,8 @@ Partial Public Class Configuracoes
             End If
         Catch ex As Exception
 
+        Finally
+            con.Close()
         End Try
     End Function
     'BUSCA CLIENTE PARA GERAR BOLETO FUNDO PROMOCIONAL FIM
@@ -230,6 +242,8 @@ Partial Public Class Configuracoes
             Return True
         Catch ex As Exception
 
+        Finally
+            con.Close()
         End Try
 
     End Function
@@ -256,6 +270,8 @@ Partial Public Class Configuracoes
             Return True
         Catch ex As Exception
 
+        Finally
+            con.Close()
         End Try
 
     End Function
@@ -283,6 +299,8 @@ Partial Public Class Configuracoes
             BuscaAgenciaContaCNPJ = dr("CNPJ")
         End If
 
+        dr.Close()
+        con.Close()
         Return True
     End Function
 
@@ -312,6 +330,8 @@ Partial Public Class Configuracoes
             BUSCACARTEIRA = dr("Carteira")
         End If
 
+        dr.Close()
+        con.Close()
         Return True
     End Function
 
@@ -344,6 +364,8 @@ Partial Public Class Configuracoes
             Return True
         Catch ex As Exception
 
+        Finally
+            con.Close()
         End Try
 
     End Function
@@ -378,6 +400,8 @@ Partial Public Class Configuracoes
             End If
         Catch ex As Exception
 
+        Finally
+            con.Close()
         End Try
     End Function
 
@@ -417,6 +441,8 @@ Partial Public Class Configuracoes
             End If
         Catch ex As Exception
 
+        Finally
+            con.Close()
         End Try
     End Function
 
@@ -442,6 +468,8 @@ Partial Public Class Configuracoes
             Return True
         Catch ex As Exception
 
+        Finally
+            con.Close()
         End Try
 
     End Function
@@ -468,6 +496,8 @@ Partial Public Class Configuracoes
             Return True
         Catch ex As Exception
 
+        Finally
+            con.Close()
         End Try
 
     End Function
@@ -509,6 +539,8 @@ Partial Public Class Configuracoes
             End If
         Catch ex As Exception
 
+        Finally
+            con.Close()
         End Try
     End Function
 
@@ -531,6 +563,8 @@ Partial Public Class Configuracoes
             Return ds
         Catch ex As Exception
 
+        Finally
+            con.Close()
         End Try
     End Function
 
@@ -554,6 +588,8 @@ Partial Public Class Configuracoes
             End If
         Catch ex As Exception
 
+        Finally
+            con.Close()
         End Try
     End Function
 
