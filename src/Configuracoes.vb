@@ -36,6 +36,8 @@ SQL = "Select * from [0ControleVersao] where Sistema=@Sistema"
                 Return False
             End If
         Catch ex As Exception
+        Finally
+            Conn.Close()
         End Try
     End Function
     Public Function LocalizarLogin(ByVal login As String, ByVal senha As String) As Boolean
@@ -62,6 +64,8 @@ sql = "Select * from tbEmpresa where login=@login and senha=@senha"
                 Return False
             End If
         Catch ex As Exception
+        Finally
+            Conn.Close()
         End Try
     End Function
     Public Function CarregaSerial(ByVal NomeEmpresa As String)
@@ -194,6 +198,8 @@ SQL = "Select * from TbEmpresa where login=@login and Senha=@Senha"
             End If
         Catch ex As Exception
 
+        Finally
+            conn.Close()
         End Try
     End Function
     Public Function CadastroCliente(ByVal cpf As String, ByVal rg As String, ByVal nome As String, ByVal datanascimento As String, ByVal endereco As String, ByVal bairro As String, ByVal cidade As String, ByVal uf As String, ByVal telefone1 As String, ByVal telefone2 As String, ByVal email As String, ByVal cep As String, ByVal contato As String, ByVal rgcontato As String, ByVal cpfcontato As String, ByVal obs As String, ByVal operador As String, ByVal responsavel As String, ByVal Inadimplente As String, ByVal IdAdmin As String, ByVal Status As String, ByVal tipoCliente As String)
@@ -235,6 +241,8 @@ SQL = "insert INTO TbCliente(cpf,rg,nome,datanascimento,endereco,bairro,cidade,u
             Return True
         Catch ex As Exception
 
+        Finally
+            Conn.Close()
         End Try
     End Function
     Public Function VerificaClienteExistente(ByVal CPF As String, IdAdmin As String) As Boolean
@@ -281,6 +289,10 @@ SQL = "Select *  From TbTipoLogradouro where IdAdmin=@IdAdmin"
             da.Fill(dsLoagradouro.tbTipoLogradouro)
             Return dsLoagradouro
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Conexao")
+            Return dsLoagradouro
+        Finally
+            Conn.Close()
         End Try
     End Function
     Public Function CarregaUf() As DsUF
@@ -299,6 +311,8 @@ SQL = "SELECT * FROM Tbuf Order by UF ASC"
             da.Fill(dsUf.TbUf)
             Return dsUf
         Catch ex As Exception
+        Finally
+            Conn.Close()
         End Try
     End Function
     Public Function BuscaCategoriatarefa(ByVal IdAdmin As String) As DsCategoriaTarefa
@@ -318,6 +332,8 @@ SQL = "SELECT * From TbChatCategoriaTarefa where IdAdmin=@IdAdmin  order by Cate
             Return DsCategoriaTarefa
         Catch ex As Exception
 
+        Finally
+            Conn.Close()
         End Try
     End Function
     Public Function CadastraTarefa(ByVal data As DateTime, ByVal Cliente As String, ByVal assunto As String, ByVal descricao As String, ByVal status As String, ByVal responsavel As String, ByVal idadmin As String, ByVal Categoria As String, TipoChamado As String, solicitante As String)
@@ -360,6 +376,10 @@ SQL = "delete  From TbChatTarefa where idNumero=@idNumero"
             CMDdelete.ExecuteNonQuery()
             Return True
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Conexao")
+            Return False
+        Finally
+            Conn.Close()
         End Try
     End Function
 End Class
