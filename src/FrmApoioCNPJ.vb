@@ -1,4 +1,5 @@
 Imports System.Net
+Imports System.Linq
 
 Public Class FrmApoioCNPJ
     ''' <summary>
@@ -36,22 +37,30 @@ Public Class FrmApoioCNPJ
             Bairro = dadosEmpresa.bairro
             Cep = dadosEmpresa.cep
             Abertura = dadosEmpresa.abertura
-            ' Expects at least two entries in qsa and one in atividade_principal; with fewer,
-            ' indexing throws and the exception reaches the caller.
-            Socio = dadosEmpresa.qsa(0).nome & " / " & dadosEmpresa.qsa(1).nome
-            Atividade = dadosEmpresa.atividade_principal(0).text
+            ' Takes up to two entries from qsa and the first from atividade_principal; missing
+            ' entries leave the fields empty.
+            Socio = If(dadosEmpresa.qsa Is Nothing, "", String.Join(" / ", dadosEmpresa.qsa.Take(2).Select(Function(q) q.nome)))
+            Atividade = If(dadosEmpresa.atividade_principal Is Nothing, "", dadosEmpresa.atividade_principal.Select(Function(a) a.text).FirstOrDefault())
 
 
             Return dadosEmpresa
         Catch ex As Exception
-            Throw ex
+            Throw
+        Finally
+            wc.Dispose()
         End Try
     End Function
 
     Private Sub btosalvar_Click(sender As Object, e As EventArgs) Handles btosalvar.Click
         ' Must run before the fields below are filled, because they read the Shared fields this
         ' call sets, not dadosEmpresa.
-        Dim dadosEmpresa As RootObject = BuscaEmpresa(txtCpf.Text)
+        Dim dadosEmpresa As RootObject
+        Try
+            dadosEmpresa = BuscaEmpresa(txtCpf.Text)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            Exit Sub
+        End Try
         FrmCliente.Show()
         FrmCliente.txtCpf.Text = txtCpf.Text
         FrmCliente.txtCpf.BackColor = Color.AntiqueWhite
@@ -80,7 +89,7 @@ Public Class FrmApoioCNPJ
         ' The registry gives both phones in one string, for example "(11) 1111-1111 / (11)
         ' 2222-2222". The first part goes to the commercial phone and the second to mobile. With
         ' no "/", mobile is left empty.
-        strNumeros = telefone.Split("/")
+        strNumeros = If(telefone, "").Split("/")
         telefonecomercial = strNumeros(0)
         If strNumeros.Length > 1 Then
             telefonecelular = strNumeros(1)
