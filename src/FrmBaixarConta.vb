@@ -5,6 +5,7 @@ Imports System.Data.OleDb
 Public Class FrmBaixarConta
     Dim cr As New Configuracoes
     Public idnumero As String
+    Private emLote As Boolean
     Public Descricao, extenso, dia, mes, ano, data As String
     Private Sub FrmBaixarConta_Load(ByVal sender As System.Object,
     ByVal e As System.EventArgs) Handles MyBase.Load
@@ -25,7 +26,7 @@ Public Class FrmBaixarConta
     Public Sub CarregaGV()
         Try
             Dim idcliente As String = MdiPrincipal.lblIdCliente.Text
-            ' A date that cannot be parsed, or a failed query, is swallowed by the Catch, and the
+            ' A date that cannot be parsed, or a failed query, is reported by the Catch, and the
             ' grid keeps its previous rows.
             Dim d1 As Date = data1.Text
 
@@ -58,7 +59,7 @@ Public Class FrmBaixarConta
             End With
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, vbExclamation, "Baixar Conta")
         End Try
     End Sub
     Public Sub CarregaGVTodos()
@@ -271,14 +272,14 @@ Public Class FrmBaixarConta
                         "Vinte", "Trinta", "Quarenta", "Cinquenta", "Sessenta",
                         "Setenta", "Oitenta", "Noventa"}
                     If (number Mod 10 = 0) Then
-                        Return aTens(number \ 10 - 2)
+                        Return aTens(number \ 10 - 2) & " "
                     Else
                         Return aTens(number \ 10 - 2) & " e " & getInteger(number Mod 10)
                     End If
                 ' Exactly 100 is "Cem". The range 101–999 uses the "Cento" form from the array
                 ' below.
                 Case 100
-                    Return "Cem"
+                    Return "Cem "
                 Case 101 To 999
                     aTens = New String() {
                         "Cento", "Duzentos", "Trezentos", "Quatrocentos", "Quinhentos",
@@ -296,7 +297,7 @@ Public Class FrmBaixarConta
                     ' and 1250 gives "Mil, Duzentos e Cinquenta".
                     Select Case (number Mod 1000)
                         Case 0
-                            Return "Mil"
+                            Return "Mil "
                         Case Is <= 100
                             Return "Mil e " & getInteger(number Mod 1000)
                     End Select
@@ -377,6 +378,7 @@ Public Class FrmBaixarConta
                 Exit Sub
             End If
         End If
+        emLote = True
 
         For Each row As DataGridViewRow In Gv.Rows
 
@@ -404,6 +406,7 @@ Public Class FrmBaixarConta
             End If
 
         Next
+        emLote = False
 
         ' The cheque is recorded once per batch, after the loop, for the summed value in
         ' txttotalContas. It is not recorded per bill.
@@ -477,7 +480,9 @@ Public Class FrmBaixarConta
 
         Else
             MsgBox("Operação não Realizada", vbExclamation, "Baixar Conta")
-            If CheckBox1.Checked = True Then
+            If emLote Then
+                ' The batch loop reloads the grid once it ends.
+            ElseIf CheckBox1.Checked = True Then
                 CarregaGV()
             Else
                 CarregaGVTodos()
@@ -519,7 +524,7 @@ Public Class FrmBaixarConta
 
         Dim cm As New Configuracoes
         Dim inclui As Boolean
-        Dim Dia As String = data1.Text
+        Dim Dia As String = DateTimePicker1.Text
         Dim saida As String = "0,00"
         Dim entrada As String = txtvalorPago.Text
         Descricao = Gv.CurrentRow.Cells(2).Value.ToString

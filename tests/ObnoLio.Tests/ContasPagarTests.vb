@@ -230,6 +230,7 @@ Public Class ContasPagarTests
         CollectionAssert.AreEqual(New Object() {"Internet", "Pago", "Banco do Brasil", "1234", "5678-9", "Cheque", "555", Pago, 100D}, t.Rows(0).ItemArray)
         CollectionAssert.AreEqual({"Agua"}, Contas("Aberto"))
         CollectionAssert.AreEqual({"Internet", "Luz"}, Banco.Ler("SELECT descricao FROM tbExtrato WHERE IdAdmin=@p0 ORDER BY descricao", 1).Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString))
+        CollectionAssert.AreEqual({Pago, Pago}, Banco.Ler("SELECT Data FROM tbExtrato WHERE IdAdmin=@p0", 1).Rows.Cast(Of DataRow).Select(Function(r) CDate(r(0))))
         CollectionAssert.AreEqual({"Internet", "Luz"}, Banco.Ler("SELECT Descrição FROM TbOnlineBalancete WHERE IdAdmin=@p0 AND banco=@p1 ORDER BY Descrição", 1, "Banco do Brasil").Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString))
         CollectionAssert.AreEqual({"200,00"}, Banco.Ler("SELECT ValorCheque FROM TbChequeEmitidos WHERE NumeroCheque='555' AND IdAdmin=@p0", 1).Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString))
 
