@@ -105,10 +105,9 @@ Public Class FrmBalancete
             For Each row As DataGridViewRow In Gv.Rows
 
 
-                ' An empty or non-numeric cell makes the conversion throw, which leaves the
-                ' remaining rows and txtsaldo unchanged.
-                debito = row.Cells(3).Value
-                credito = row.Cells(4).Value
+                ' An empty cell counts as zero.
+                debito = If(IsNumeric(row.Cells(3).Value), CDec(row.Cells(3).Value), 0D)
+                credito = If(IsNumeric(row.Cells(4).Value), CDec(row.Cells(4).Value), 0D)
 
                 ' Each row's balance is the previous balance minus its debit plus its credit. For
                 ' example, an opening balance of 100, a debit of 30 and a credit of 50 gives 70,
@@ -123,7 +122,8 @@ Public Class FrmBalancete
             txtsaldo.Text = saldoInicial
 
         Catch ex As Exception
-
+            txtsaldo.Text = ""
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Saldo")
         End Try
 
     End Sub
@@ -133,7 +133,7 @@ Public Class FrmBalancete
 
             Dim TOTAL As Decimal
             For Each ROW As DataGridViewRow In Gv.Rows
-                TOTAL += ROW.Cells(3).Value
+                TOTAL += If(IsNumeric(ROW.Cells(3).Value), CDec(ROW.Cells(3).Value), 0D)
             Next
             txtDebito.Text = FormatNumber(TOTAL, 2)
 
@@ -150,7 +150,7 @@ Public Class FrmBalancete
 
             Dim TOTAL As Decimal
             For Each ROW As DataGridViewRow In Gv.Rows
-                TOTAL += ROW.Cells(4).Value
+                TOTAL += If(IsNumeric(ROW.Cells(4).Value), CDec(ROW.Cells(4).Value), 0D)
             Next
             txtCredito.Text = FormatNumber(TOTAL, 2)
 
@@ -182,6 +182,7 @@ Public Class FrmBalancete
             Dim ret As Boolean
             Dim cls As New Configuracoes
             ' Column 0 holds the entry ID.
+            If Gv.CurrentRow Is Nothing Then Exit Sub
             iID = Gv.CurrentRow.Cells(0).Value.ToString
 
             ret = cls.DeletaBalancete(iID)
