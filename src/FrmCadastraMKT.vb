@@ -173,29 +173,30 @@ Public Class FrmCadastraMKT
     ''' Errors from the download or from JSON parsing reach the caller. A null CNPJ fails at Trim.
     ''' </summary>
     Public Shared Function BuscaEmpresa(ByVal CNPJ As String) As RootObject
-        Dim cliente As New WebClient
-        Dim Email As String
-        Dim Telefone As String
-        Dim Endereco As String
-        Dim Bairro As String
-        Dim Nome As String
-        Dim cnpjs As String = My.Settings.ConsultaCNPJUrl + CNPJ.Trim()
-        Try
-            'Baixamos o resultado da API Consulta CNPJ 
-            Dim resultadoJson As String = cliente.DownloadString(New Uri(cnpjs))
-            'Convertemos o resultado Json para o Obj da classe RootObject
-            Dim resultadoObjeto As RootObject = JsonConvert.DeserializeObject(Of RootObject)(resultadoJson)
+        Using cliente As New WebClient
+            Dim Email As String
+            Dim Telefone As String
+            Dim Endereco As String
+            Dim Bairro As String
+            Dim Nome As String
+            Dim cnpjs As String = My.Settings.ConsultaCNPJUrl + CNPJ.Trim()
+            Try
+                'Baixamos o resultado da API Consulta CNPJ 
+                Dim resultadoJson As String = cliente.DownloadString(New Uri(cnpjs))
+                'Convertemos o resultado Json para o Obj da classe RootObject
+                Dim resultadoObjeto As RootObject = JsonConvert.DeserializeObject(Of RootObject)(resultadoJson)
 
-            Nome = resultadoObjeto.nome
-            Email = resultadoObjeto.email
-            Telefone = resultadoObjeto.telefone
-            Endereco = resultadoObjeto.logradouro
-            Bairro = resultadoObjeto.bairro
+                Nome = resultadoObjeto.nome
+                Email = resultadoObjeto.email
+                Telefone = resultadoObjeto.telefone
+                Endereco = resultadoObjeto.logradouro
+                Bairro = resultadoObjeto.bairro
 
-            Return resultadoObjeto
-        Catch ex As Exception
-            Throw ex
-        End Try
+                Return resultadoObjeto
+            Catch ex As Exception
+                Throw ex
+            End Try
+        End Using
     End Function
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         FrmApoioCNPJ.Show()
