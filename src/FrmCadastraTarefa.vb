@@ -140,9 +140,8 @@ Public Class FrmCadastraTarefa
 
         'Indicar que o Corpo da Mensagem é em HTML 
         msg.IsBodyHtml = True
-        ' This writes the HTML line breaks back into the description box, so the form keeps
-        ' showing <br> after an email is sent.
-        txtDescricao.Text = txtDescricao.Text.Replace(vbNewLine, "<br>")
+        ' The HTML line breaks go into a local copy, so the description box keeps its plain text.
+        Dim descricaoHtml As String = txtDescricao.Text.Replace(vbNewLine, "<br>")
         'Configuração do Corpo da Mensagem
 
         msg.Body = "<table width=790 border=0 bordercolor=black cellpadding=0 cellspacing=0>" & "<tr><td>" & _
@@ -164,7 +163,7 @@ Public Class FrmCadastraTarefa
         msg.Body += "<td width=200> <font face=Verdana size=2><b> Categoria:</b> " & cboCategoria.Text & "</font></td></tr></table>"
 
         msg.Body += "<table width=790 border=0 bordercolor=black cellpadding=0 cellspacing=0><tr><td bgcolor=#CCCCCC> " & "<font face=Verdana, Arial, Helvetica, sans-serif size=2><br>Descricao:</font><font face=Verdana, Arial, Helvetica, sans-serif size=2><br>" & _
-        txtDescricao.Text & "<br>" & _
+        descricaoHtml & "<br>" & _
         "</font></td></tr></table>"
 
         msg.Body += "<table width=790 border=0 bordercolor=black cellpadding=0 cellspacing=0>" & _
@@ -187,9 +186,16 @@ Public Class FrmCadastraTarefa
         Dim credenciais As New System.Net.NetworkCredential(credencialnome, credencialsenha)
         smtp.Credentials = credenciais
 
-        smtp.Send(msg)
+        Try
+            smtp.Send(msg)
 
-        'Pronto e-mail enviado com sucesso 
+            'Pronto e-mail enviado com sucesso 
+        Catch ex As SmtpException
+            MsgBox("Falha ao enviar e-mail: " & ex.Message, MsgBoxStyle.Exclamation, "E-mail")
+        Finally
+            msg.Dispose()
+            smtp.Dispose()
+        End Try
     End Sub
     Sub CarregaConfiguracaoMail()
         Dim cr As New Configuracoes
