@@ -141,8 +141,9 @@ Public Class FrmCadastroBanco
                 MsgBox("Cadastrado Realizado com sucesso", MsgBoxStyle.Information, "Cadastro")
                 CarregaGrid()
                 ' Clears the pre-filled company name and tax ID as well; CarregaEmpresa refills
-                ' them only on load.
+                ' them afterwards.
                 LimpaCampo()
+                CarregaEmpresa()
             Else
                 MsgBox("Arquivo Não Cadastrado com sucesso", MsgBoxStyle.Information, "Cadastro")
             End If
