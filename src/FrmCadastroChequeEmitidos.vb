@@ -8,8 +8,19 @@ Public Class FrmCadastroChequeEmitidos
     Public extenso As String
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        ' The form is disposed and closed whether or not the cheque was saved, including when a
-        ' required field was blank.
+        ' The form stays open when a required field is blank or the cheque number or amount
+        ' cannot be converted; otherwise it is disposed and closed after the save attempt.
+        If TXTNumeroCheque.Text = "" Or txtvalorCheque.Text = "" Or txtfavorecido.Text = "" Then
+            MsgBox("Preencha todos os campos obrigatórios!", MsgBoxStyle.Exclamation, "Cadastro")
+            Exit Sub
+        End If
+        Try
+            Dim numeroTeste As Integer = TXTNumeroCheque.Text
+            Dim valorTeste As Decimal = txtvalorCheque.Text
+        Catch ex As Exception
+            MsgBox("Número do cheque ou valor inválido!", MsgBoxStyle.Exclamation, "Cadastro")
+            Exit Sub
+        End Try
         cadastraCheque()
         Dispose()
         Close()
@@ -128,7 +139,7 @@ Public Class FrmCadastroChequeEmitidos
                     If number Mod 10 = 0 Then
                         Return arr(number \ 10 - 2) & " "
                     Else
-                        Return arr(number \ 10 - 2) + " e " + getDecimal(number Mod 10) & " "
+                        Return arr(number \ 10 - 2) + " e " + getDecimal(number Mod 10)
                     End If
                 Case Else
                     Return ""
@@ -178,16 +189,16 @@ Public Class FrmCadastroChequeEmitidos
                         Case Else
                             Return "Mil, " & getInteger(number Mod 1000)
                     End Select
-                ' The count of thousands is spelled by recursion, e.g. 25000 gives "Vinte e Cinco
-                ' " & "Mil". The trailing space from the 1 to 19 words acts as the separator.
+                ' The count of thousands is spelled by recursion, e.g. 25000 gives "Vinte e Cinco"
+                ' & " Mil". The recursive result is trimmed and a single space is the separator.
                 Case 2000 To 999999.0
                     Select Case number Mod 1000
                         Case 0
-                            Return getInteger(number \ 1000) & "Mil"
+                            Return Trim(getInteger(number \ 1000)) & " Mil"
                         Case Is <= 100
-                            Return getInteger(number \ 1000) & "Mil e " & getInteger(number Mod 1000)
+                            Return Trim(getInteger(number \ 1000)) & " Mil e " & getInteger(number Mod 1000)
                         Case Else
-                            Return getInteger(number \ 1000) & "Mil, " & getInteger(number Mod 1000)
+                            Return Trim(getInteger(number \ 1000)) & " Mil, " & getInteger(number Mod 1000)
                     End Select
                 Case 1000000 To 1999999.0
                     Select Case number Mod 1000000
@@ -201,11 +212,11 @@ Public Class FrmCadastroChequeEmitidos
                 Case 2000000 To 999999999.0
                     Select Case number Mod 1000000
                         Case 0
-                            Return getInteger(number \ 1000000) & " Milhões"
+                            Return Trim(getInteger(number \ 1000000)) & " Milhões"
                         Case Is <= 100
-                            Return getInteger(number \ 1000000) & "Milhões e " & getInteger(number Mod 1000000)
+                            Return Trim(getInteger(number \ 1000000)) & " Milhões e " & getInteger(number Mod 1000000)
                         Case Else
-                            Return getInteger(number \ 1000000) & "Milhões, " & getInteger(number Mod 1000000)
+                            Return Trim(getInteger(number \ 1000000)) & " Milhões, " & getInteger(number Mod 1000000)
                     End Select
                 Case 1000000000 To 1999999999.0
                     Select Case number Mod 1000000000
