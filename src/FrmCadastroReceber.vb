@@ -32,8 +32,11 @@ Public Class FrmCadastroReceber
 
         configuracao = New Configuracoes
 
-        Situacao = CBool(configuracao.PlanoRecebimento(dataReceber, Descricao, forma, _
-                            planodecontas, tipo, CDec(valor), status, plano, codPlano, IdCliente))
+        Dim valorDecimal As Decimal
+        If Decimal.TryParse(valor, Globalization.NumberStyles.Any, Globalization.CultureInfo.CurrentCulture, valorDecimal) Then
+            Situacao = CBool(configuracao.PlanoRecebimento(dataReceber, Descricao, forma, _
+                                planodecontas, tipo, valorDecimal, status, plano, codPlano, IdCliente))
+        End If
 
         If Situacao = True Then
 
@@ -82,8 +85,8 @@ Public Class FrmCadastroReceber
     Private Sub txtvalor_LostFocus(sender As Object, e As EventArgs) Handles txtvalor.LostFocus
         Try
             ' Rounds to two decimals for display, e.g. 12.5 becomes 12.50 with the culture's
-            ' separators. Text that is not a number is left as typed, and the CDec at save time
-            ' raises the exception instead.
+            ' separators. Text that is not a number is left as typed, and the save is refused
+            ' instead.
             txtvalor.Text = FormatNumber(txtvalor.Text, 2)
         Catch ex As Exception
 
@@ -103,7 +106,7 @@ Public Class FrmCadastroReceber
     ''' <summary>
     ''' Asks for a count and saves that many copies, moving txtdata forward one month each time.
     ''' Each date is based on the previous one, so the day can drift: 31/01 becomes 28/02, then
-    ''' 28/03. Empty input raises an exception. Zero still shows the success message.
+    ''' 28/03. Empty or cancelled input adds nothing. Zero still shows the success message.
     ''' </summary>
     Public Sub CadastroEmMassa()
         Dim resultado, Descricao, forma, planodecontas, tipo, codPlano As String
@@ -111,7 +114,8 @@ Public Class FrmCadastroReceber
         Dim quantidade, num As Integer
         If MsgBox("Deseja Cadastrar mais Contas desta descrição?", MsgBoxStyle.YesNo, "Cadastro em Massa") = MsgBoxResult.Yes Then
             resultado = InputBox("Quantos Parlelas, Deseja Cadastrar com essa mesma descrição? (Obs: Não esqueça que já foi cadastrada a primeira conta)", "Quantidade")
-            quantidade = CInt(resultado)
+            If Not Integer.TryParse(resultado, quantidade) Then Exit Sub
+            Dim todasGravadas As Boolean = True
             For num = 1 To quantidade Step 1
                 Dim status, planodeconta As String
                 Dim dataReceber1 As Date
@@ -135,10 +139,15 @@ Public Class FrmCadastroReceber
                 Dim IdCliente As String = My.Forms.MdiPrincipal.lblIdCliente.Text
                 Situacao = CBool(configuracao.PlanoRecebimento(dataReceber1, Descricao, forma, _
                                     planodecontas, tipo, CDec(valor), status, planodeconta, codPlano, IdCliente))
+                If Not Situacao Then todasGravadas = False
 
             Next
 
-            MsgBox("Cadastro de Parcelas com Sucesso!", MsgBoxStyle.Exclamation, "Cadastro")
+            If todasGravadas Then
+                MsgBox("Cadastro de Parcelas com Sucesso!", MsgBoxStyle.Exclamation, "Cadastro")
+            Else
+                MsgBox("Cadastro de Parcelas Recusado !", MsgBoxStyle.Exclamation, "Cadastro")
+            End If
 
         End If
     End Sub
