@@ -1,4 +1,5 @@
 Imports System.Drawing.Printing
+Imports System.Linq
 
 Public Class FrmCaixa
     Private cr As New Configuracoes
@@ -35,7 +36,7 @@ Public Class FrmCaixa
         Dim plano As String = cr.BuscaCodigoPlanodeContasPlano
         Dim subplano As String = cr.BuscaCodigoPlanodeContasSubPlano
         cboplano.Text = plano
-        cboplano.Text = subplano
+        CboPlanodeContas.Text = subplano
     End Sub
     Sub CarregaCodPlano2()
         Dim cr As New Configuracoes
@@ -62,12 +63,13 @@ Public Class FrmCaixa
         Try
             Dim soma As Decimal
             For Each row As DataGridViewRow In gv.Rows
-                ' Column 3 holds the value. If any cell cannot be added, the catch leaves the
-                ' previous total shown.
+                ' Column 3 holds the value. If any cell cannot be added, the catch clears the
+                ' total.
                 soma += row.Cells(3).Value
             Next
             TextBox1.Text = soma
         Catch ex As Exception
+            TextBox1.Text = ""
 
         End Try
 
@@ -110,6 +112,10 @@ Public Class FrmCaixa
         Dim valor As String = txtValor.Text
         Dim uid As String = MdiPrincipal.lblIdCliente.Text
         Dim resultado As Boolean = cr.CadastrarCaixa(data, TipoPagamento, valor, uid)
+        If resultado = False Then
+            MsgBox("Cadastro Recusado!", MsgBoxStyle.Exclamation, "Cadastro")
+            Exit Sub
+        End If
         Dim cpg As String = cboPagamento.Text
 
         ' The fee and grace days are read from cr's properties only after this call fills them, so
@@ -188,16 +194,19 @@ Public Class FrmCaixa
     Private Sub Imprimir_Fornecedores()
         Try
             RelatorioTitulo = "Resumo de Caixa"
-            Dim Doc As PrintDocument = New PrintDocument
-            AddHandler Doc.PrintPage, AddressOf Relatorio
-            AddHandler Doc.BeginPrint, AddressOf Inicio_Impressao
-            With New PrintPreviewDialog
-                .Document = Doc
-                .WindowState = FormWindowState.Maximized
-                .PrintPreviewControl.Zoom = 1
-                .Text = RelatorioTitulo
-                .ShowDialog()
-            End With
+            Using Doc As PrintDocument = New PrintDocument
+                AddHandler Doc.PrintPage, AddressOf Relatorio
+                AddHandler Doc.BeginPrint, AddressOf Inicio_Impressao
+                Using Visualizacao As New PrintPreviewDialog
+                    With Visualizacao
+                        .Document = Doc
+                        .WindowState = FormWindowState.Maximized
+                        .PrintPreviewControl.Zoom = 1
+                        .Text = RelatorioTitulo
+                        .ShowDialog()
+                    End With
+                End Using
+            End Using
         Catch ex As Exception
             MsgBox(ex.Message.ToString)
         End Try
@@ -232,6 +241,8 @@ Public Class FrmCaixa
         Dim Quadrado As Rectangle = New Rectangle(Esquerda - 40, 135, Direita - 40, 30)
         Dim Regiao As Region = New Region(Quadrado)
         e.Graphics.FillRegion(Cor, Regiao)
+        Regiao.Dispose()
+        Cor.Dispose()
         e.Graphics.DrawRectangle(CanetaDaImpressora, Esquerda - 40, 135, Direita - 40, 30)
         e.Graphics.DrawString("Data", FonteNegrito, Brushes.Black, Esquerda - 35, 142, New StringFormat)
         e.Graphics.DrawString("Tipo de Pagamento", FonteNegrito, Brushes.Black, Esquerda + 70, 142, New StringFormat)
@@ -259,7 +270,7 @@ Public Class FrmCaixa
             End While
         Next
         PaginaActual += 1
-        If LinhaAtual > LinhasPorPagina Then
+        If gv.Rows.Cast(Of DataGridViewRow)().Any(Function(r) CInt(r.Cells(0).Tag) = 0) Then
             e.HasMorePages = True
         Else
             e.HasMorePages = False
@@ -270,6 +281,7 @@ Public Class FrmCaixa
         deleta()
     End Sub
     Sub deleta()
+        If gv.CurrentRow Is Nothing Then Exit Sub
         If MsgBox("Deseja Excluir este item ?", MsgBoxStyle.YesNo, "Excluir") = MsgBoxResult.Yes Then
             Dim sr As New Configuracoes
             Dim ID As String = gv.CurrentRow.Cells(0).Value.ToString
