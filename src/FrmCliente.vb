@@ -223,7 +223,7 @@ Public Class FrmCliente
         ' This handler and ChecaCPF_Click keep at most one type ticked, though both may end up
         ' cleared. Setting Checked in code raises CheckedChanged, which updates the labels, but
         ' not Click, so the two handlers do not call each other.
-        If ChecaCPF.Checked = True Then
+        If ChecaCNPJ.Checked = True And ChecaCPF.Checked = True Then
             ChecaCPF.Checked = False
         Else
 

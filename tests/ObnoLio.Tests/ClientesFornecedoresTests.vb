@@ -90,7 +90,11 @@ Public Class ClientesFornecedoresTests
         Cliente("Ana Souza", "111.444.777-35")
         Programa.Entrar()
         Dim f = Programa.Abrir(Of FrmCliente)(Telas.MdiPrincipal.CadastroToolStripMenuItem2)
-        f.ChecaCPF.Checked = True
+        ' CNPJ is ticked first, then the user clicks CPF instead.
+        f.ChecaCNPJ.Checked = True
+        f.ChecaCPF.Focus()
+        Programa.Clicar(f.ChecaCPF)
+        Assert.IsTrue(f.ChecaCPF.Checked)
         f.txtCpf.Text = "111.444.777-36"
         Sair(f.txtCpf)
         Assert.AreEqual("CPF INVÁLIDO", f.lblmsg.Text)
