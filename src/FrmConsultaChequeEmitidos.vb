@@ -32,11 +32,14 @@ Public Class FrmConsultaChequeEmitidos
                 .Columns(5).HeaderText = "Valor"
             End With
             ' Runs after binding, so the total matches the rows just loaded. Any exception in this
-            ' method is swallowed, and the grid and labels keep what they had.
+            ' method is reported, and the grid and labels are cleared.
             SomaProdução()
             lbltotal.Text = gv.Rows.Count.ToString
         Catch ex As Exception
-
+            gv.DataSource = Nothing
+            TextBox1.Text = FormatNumber(0, 2)
+            lbltotal.Text = "0"
+            MsgBox(ex.Message.ToString)
         End Try
 
     End Sub
@@ -47,7 +50,9 @@ Public Class FrmConsultaChequeEmitidos
             For Each r As DataGridViewRow In gv.Rows
                 ' The value is added through late-bound conversion. A cell that cannot convert
                 ' throws, and TextBox1 then keeps its previous total.
-                total += r.Cells(5).Value
+                If r.Cells(5).Value IsNot Nothing AndAlso Not IsDBNull(r.Cells(5).Value) AndAlso r.Cells(5).Value.ToString <> "" Then
+                    total += r.Cells(5).Value
+                End If
             Next
             TextBox1.Text = FormatNumber(total, 2)
         Catch ex As Exception
@@ -76,6 +81,8 @@ Public Class FrmConsultaChequeEmitidos
                 .Text = RelatorioTitulo
                 .ShowDialog()
             End With
+            ObjPrintPreviewDialog.Dispose()
+            ObjPrintDoc.Dispose()
         Catch Exp As Exception
             MsgBox(Exp.Message.ToString)
         End Try
@@ -134,6 +141,8 @@ Public Class FrmConsultaChequeEmitidos
         Dim Caixa As New Rectangle(CInt(LimiteEsquerda - 40), 135, CInt(LimiteDireita - 40), 30)
         Dim Regiao As New Region(Caixa)
         e.Graphics.FillRegion(Pinceis, Regiao)
+        Regiao.Dispose()
+        Pinceis.Dispose()
 
         'Desenha o rectângulo 
         e.Graphics.DrawRectangle(CanetaDaImpressora, LimiteEsquerda - 40, _
@@ -170,7 +179,11 @@ Public Class FrmConsultaChequeEmitidos
         ' printed.
         PaginaActual += 1
         ' Se faltam mais linhas para imprimir 
-        If LinhaAtual > LinhasPorPagina Then
+        Dim Restam As Boolean = False
+        For Each dvrow As DataGridViewRow In gv.Rows
+            If dvrow.Cells(0).Tag = 0 Then Restam = True
+        Next
+        If Restam Then
             e.HasMorePages = True
         Else
             e.HasMorePages = False
@@ -193,6 +206,7 @@ Public Class FrmConsultaChequeEmitidos
         If MsgBox("Deseja Excluir este item ?", MsgBoxStyle.YesNo, "Excluir") = MsgBoxResult.Yes Then
             Dim cr As New Configuracoes
             ' Deletes the row that holds the grid's current cell, using its ID from column 0.
+            If gv.CurrentRow Is Nothing Then Exit Sub
             Dim idCheque As String = gv.CurrentRow.Cells(0).Value.ToString
             Dim ret As Boolean = cr.DeletaChequesEmitidos(idCheque)
             If ret = True Then
