@@ -11,7 +11,7 @@ Public Class FrmConsultaContasPagarContaContabil
         Dim d2 As Date = CDate(Me.data2.Text)
         Dim f As String = cboplano.Text
 
-        ' Any failure leaves the grid, count and total as they were, with no message.
+        ' Any failure leaves the grid, count and total as they were and shows the error message.
         Try
             Dim IdCliente As String = MdiPrincipal.lblIdCliente.Text
             With Me.gv
@@ -38,20 +38,21 @@ Public Class FrmConsultaContasPagarContaContabil
             SomaProdução()
             lbltotal.Text = gv.Rows.Count.ToString
         Catch ex As Exception
-
+            MsgBox(ex.Message.ToString)
         End Try
     End Sub
     Public Sub SomaProdução()
         Try
             Dim el As Decimal
             For Each row As DataGridViewRow In gv.Rows
-                ' A cell that cannot convert to Decimal ends the sum and leaves the previous total
-                ' in TextBox1.
+                ' A cell that cannot convert to Decimal ends the sum, clears the total
+                ' in TextBox1 and shows the error message.
                 el += row.Cells(4).Value
             Next
             TextBox1.Text = FormatNumber(el, 2)
         Catch ex As Exception
-
+            TextBox1.Text = ""
+            MsgBox(ex.Message.ToString)
         End Try
     End Sub
 
@@ -82,6 +83,7 @@ Public Class FrmConsultaContasPagarContaContabil
         If resp = vbYes Then
             Dim cr As New Configuracoes
             ' This needs a selected row, and column 7 holds the id passed to the delete.
+            If gv.CurrentRow Is Nothing Then Exit Sub
             Dim idExcluir As String = gv.CurrentRow.Cells(7).Value.ToString
             Dim teste As Boolean = cr.DeletaContasPagas(idExcluir)
             If teste = True Then
@@ -100,17 +102,20 @@ Public Class FrmConsultaContasPagarContaContabil
         Try
             ' Set before the preview because Relatorio reads the title on every page.
             RelatorioTitulo = "Contas por Contas Contábil"
-            Dim MyDocument As New PrintDocument()
-            AddHandler MyDocument.PrintPage, AddressOf Relatorio
-            AddHandler MyDocument.BeginPrint, AddressOf Inicio_Impressao
-            '-----------------------------------------
-            With New PrintPreviewDialog
-                .Document = MyDocument
-                .WindowState = FormWindowState.Maximized
-                .PrintPreviewControl.Zoom = 1
-                .Text = RelatorioTitulo
-                .ShowDialog()
-            End With
+            Using MyDocument As New PrintDocument()
+                AddHandler MyDocument.PrintPage, AddressOf Relatorio
+                AddHandler MyDocument.BeginPrint, AddressOf Inicio_Impressao
+                '-----------------------------------------
+                Using Visualizacao As New PrintPreviewDialog
+                    With Visualizacao
+                        .Document = MyDocument
+                        .WindowState = FormWindowState.Maximized
+                        .PrintPreviewControl.Zoom = 1
+                        .Text = RelatorioTitulo
+                        .ShowDialog()
+                    End With
+                End Using
+            End Using
         Catch exp As Exception
             MsgBox(exp.Message.ToString)
         End Try
@@ -161,6 +166,8 @@ Public Class FrmConsultaContasPagarContaContabil
         Dim Desenho As Rectangle = New Rectangle(XPosicaoMargemEsquerda - 40, 135, XPosicaoMargemDaDireita - 40, 30)
         Dim Area As Region = New Region(Desenho)
         e.Graphics.FillRegion(Preenchimento, Area)
+        Area.Dispose()
+        Preenchimento.Dispose()
         e.Graphics.DrawRectangle(CanetaDaImpressora, XPosicaoMargemEsquerda - 40, 135, XPosicaoMargemDaDireita - 40, 30)
         e.Graphics.DrawString("Data", FonteNegrito, Brushes.Black, XPosicaoMargemEsquerda - 35, 135 + 7, New StringFormat())
         e.Graphics.DrawString("Descrição", FonteNegrito, Brushes.Black, XPosicaoMargemEsquerda + 70, 135 + 7, New StringFormat())
@@ -192,7 +199,7 @@ Public Class FrmConsultaContasPagarContaContabil
         ' Raised after the footer is drawn, so each footer shows its own page.
         PaginaActual += 1
         'Controles - avisam se há mais linhas da DataGirdView para serem impressas ou se deve acabar a impressão
-        If (LinhaAtual > LinhasPorPagina) Then
+        If (LinhaAtual >= LinhasPorPagina) Then
             e.HasMorePages = True
         Else
             e.HasMorePages = False
@@ -206,6 +213,7 @@ Public Class FrmConsultaContasPagarContaContabil
     Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
         Dim idlanc As Integer
         ' The id is converted to Integer, so column 7 must hold a numeric value.
+        If gv.CurrentRow Is Nothing Then Exit Sub
         idlanc = gv.CurrentRow.Cells(7).Value.ToString
         ' Setting the status to "Aberto" reopens a settled bill.
         Dim st1 As String = "Aberto"
