@@ -45,6 +45,7 @@ Public Class FrmConsultaContasPagarData
             SomaProdução()
             lbltotal.Text = gv.Rows.Count.ToString
         Catch ex As Exception
+            MsgBox(ex.Message.ToString, MsgBoxStyle.OkOnly)
 
         End Try
     End Sub
@@ -52,9 +53,9 @@ Public Class FrmConsultaContasPagarData
         Try
             Dim Soma As Decimal
             For Each Linha As DataGridViewRow In gv.Rows
-                ' Each value is converted implicitly. A null or non-numeric cell throws, and the
-                ' catch swallows it, so TextBox1 keeps its previous total.
-                Soma += Linha.Cells(4).Value
+                ' Each value is converted implicitly. Null cells are skipped; a non-numeric cell
+                ' throws, and the catch swallows it, so TextBox1 keeps its previous total.
+                If Not IsDBNull(Linha.Cells(4).Value) Then Soma += Linha.Cells(4).Value
             Next
             TextBox1.Text = FormatNumber(Soma, 2)
         Catch ex As Exception
@@ -81,6 +82,7 @@ Public Class FrmConsultaContasPagarData
         If delete = 6 Then
             Dim DEL As New Configuracoes
             ' The row to delete is the grid's current row, identified by its IdNumero column.
+            If Me.gv.CurrentRow Is Nothing Then Exit Sub
             Dim idNumero As String = Me.gv.CurrentRow.Cells(7).Value.ToString
             Dim ok As Boolean = DEL.DeletaContasPagar(idNumero)
             If ok = True Then
@@ -170,6 +172,8 @@ Public Class FrmConsultaContasPagarData
                 .Text = RelatorioTitulo
                 .ShowDialog()
             End With
+            PrntPrev.Dispose()
+            prntdoc.Dispose()
         Catch ex As Exception
             MsgBox(ex.Message.ToString, MsgBoxStyle.OkOnly)
         End Try
@@ -208,6 +212,8 @@ Public Class FrmConsultaContasPagarData
         Dim Area As New Rectangle(X - 40, 135, XMargem - 40, 30)
         Dim Regiao As New Region(Area)
         e.Graphics.FillRegion(areaDestaque, Regiao)
+        Regiao.Dispose()
+        areaDestaque.Dispose()
         e.Graphics.DrawRectangle(CanetaDaImpressora, X - 40, 135, XMargem - 40, 30)
         e.Graphics.DrawString("Data", FonteNegrito, Brushes.Black, X - 35, 142, New StringFormat)
         e.Graphics.DrawString("Descrição", FonteNegrito, Brushes.Black, X + 70, 142, New StringFormat)
@@ -240,8 +246,8 @@ Public Class FrmConsultaContasPagarData
             End While
         Next
         PaginaActual += 1
-        ' More pages are requested only when the row counter has gone past LinhasPorPagina.
-        If LinhaAtual > LinhasPorPagina Then
+        ' More pages are requested only when the page is full and the last row is still pending.
+        If LinhaAtual >= LinhasPorPagina AndAlso gv.Rows.Count > 0 AndAlso gv.Rows(gv.Rows.Count - 1).Cells(0).Tag = 0 Then
             e.HasMorePages = True
         Else
             e.HasMorePages = False
@@ -286,7 +292,8 @@ Public Class FrmConsultaContasPagarData
     End Sub
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
-        ' The IdNumero text is converted to Integer, so an empty field throws here.
+        ' The IdNumero text is converted to Integer; nothing is saved while it is empty.
+        If txtidnumero.Text = "" Then Exit Sub
         Dim idnumero As Integer = txtidnumero.Text
         Dim data As String = txtdata.Text
         Dim descricao As String = txtDescricao.Text
@@ -313,6 +320,10 @@ Public Class FrmConsultaContasPagarData
                 txtidnumero.Text = ""
             End If
         End If
+    End Sub
+
+    Private Sub txtDescricao_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtDescricao.TextChanged
+        If txtDescricao.Text <> "" Then Button5.Enabled = True
     End Sub
 
     Private Sub gv_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles gv.CellContentClick
