@@ -18,7 +18,7 @@ Public Class FrmConsultaContasPagarporPeriodo
 
             ' Queries bills for the logged-in client between the two picker dates, passed as their
             ' displayed text. The column indexes below assume the table's column order. An
-            ' exception from any step is swallowed, so the grid may be left half configured.
+            ' exception from any step is shown in a message, and the grid may be left half configured.
             Dim tabela = cr.BuscaContasaPagarPeriodo(DataInicio, DataFinal, idlogin)
             With gv
                 .DataSource = tabela.TbContasPagar
@@ -55,7 +55,7 @@ Public Class FrmConsultaContasPagarporPeriodo
             ' new row.
             lbltotal.Text = gv.Rows.Count.ToString
         Catch ex As Exception
-
+            MsgBox(ex.Message.ToString)
         End Try
 
     End Sub
@@ -70,7 +70,7 @@ Public Class FrmConsultaContasPagarporPeriodo
             Dim Linha As DataGridViewRow
 
             For Each Linha In gv.Rows
-                Hora += Linha.Cells(4).Value
+                If IsNumeric(Linha.Cells(4).Value) Then Hora += Linha.Cells(4).Value
             Next
             TextBox1.Text = FormatNumber(Hora, 2)
         Catch ex As Exception
@@ -91,6 +91,7 @@ Public Class FrmConsultaContasPagarporPeriodo
     End Sub
 
     Sub deleta()
+        If gv.CurrentRow Is Nothing Then Exit Sub
         If MsgBox("Deseja Excluir este item ?", MsgBoxStyle.YesNo, "Excluir") = MsgBoxResult.Yes Then
             Dim exDel As New Configuracoes
             Dim idnumero As String
@@ -134,14 +135,20 @@ Public Class FrmConsultaContasPagarporPeriodo
             .Columns(2).Width = 220
             .Columns(2).HeaderText = "Plano de Contas"
 
-            .Columns(3).Width = 80
-            .Columns(3).HeaderText = "Valor"
+            .Columns(3).Width = 220
+            .Columns(3).HeaderText = "Ct Cont."
 
-            .Columns(4).Width = 90
-            .Columns(4).HeaderText = "Cadastro"
+            .Columns(4).Width = 100
+            .Columns(4).HeaderText = "Valor"
 
-            .Columns(5).Width = 80
-            .Columns(5).HeaderText = "Status"
+            .Columns(5).Width = 120
+            .Columns(5).HeaderText = "Lancamento"
+
+            .Columns(6).Width = 80
+            .Columns(6).HeaderText = "Status"
+
+            .Columns(7).Width = 80
+            .Columns(7).HeaderText = "IdNumero"
 
 
         End With
@@ -180,6 +187,8 @@ Public Class FrmConsultaContasPagarporPeriodo
                 .Text = RelatorioTitulo
                 .ShowDialog()
             End With
+            PrintPreviewDialog1.Dispose()
+            PrintDocument1.Dispose()
         Catch ex As Exception
             MsgBox(ex.Message.ToString)
         End Try
@@ -275,7 +284,7 @@ Public Class FrmConsultaContasPagarporPeriodo
                 Mensagem = FormatDateTime(Mensagem, DateFormat.ShortDate)
                 e.Graphics.DrawString(Mensagem, FonteNormal, Brushes.Black, esquerda - 33, PosicaoDaLinha + 70, New StringFormat)
                 e.Graphics.DrawString(Row.Cells(1).Value.ToString, FonteNormal, Brushes.Black, esquerda + 70, PosicaoDaLinha + 70, New StringFormat)
-                e.Graphics.DrawString(Row.Cells(3).Value.ToString, FonteNormal, Brushes.Black, esquerda + 357, PosicaoDaLinha + 70, New StringFormat)
+                e.Graphics.DrawString(Row.Cells(2).Value.ToString, FonteNormal, Brushes.Black, esquerda + 357, PosicaoDaLinha + 70, New StringFormat)
                 e.Graphics.DrawString(Row.Cells(4).Value.ToString, FonteNormal, Brushes.Black, esquerda + 600, PosicaoDaLinha + 70, New StringFormat)
                 e.Graphics.DrawLine(CanetaDaImpressora, esquerda - 40, PosicaoDaLinha + 65, direita + 20, PosicaoDaLinha + 65)
 
@@ -331,6 +340,13 @@ Public Class FrmConsultaContasPagarporPeriodo
     ''' Decimal.
     ''' </summary>
     Private Sub gv_CellEnter(sender As Object, e As DataGridViewCellEventArgs) Handles gv.CellEnter
+        If Not IsNumeric(gv.CurrentRow.Cells(7).Value) OrElse Not IsNumeric(gv.CurrentRow.Cells(4).Value) Then
+            txtdata.Text = ""
+            txtDescricao.Text = ""
+            txtValor.Text = ""
+            txtidnumero.Text = ""
+            Exit Sub
+        End If
         Dim idnumero As Integer = gv.CurrentRow.Cells(7).Value.ToString
         Dim date1 As String = gv.CurrentRow.Cells(0).Value.ToString
         date1 = FormatDateTime(date1, DateFormat.ShortDate)
@@ -346,6 +362,7 @@ Public Class FrmConsultaContasPagarporPeriodo
     End Sub
 
     Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
+        If Not IsNumeric(txtidnumero.Text) Then Exit Sub
         Dim idnumero As Integer = txtidnumero.Text
         Dim data1 As String = txtdata.Text
         Dim descr As String = txtDescricao.Text
@@ -355,8 +372,8 @@ Public Class FrmConsultaContasPagarporPeriodo
         Dim idlogin As String
         idlogin = MdiPrincipal.lblIdCliente.Text
 
-        ' An empty description disables the save button and saves nothing. No code here enables it
-        ' again.
+        ' An empty description disables the save button and saves nothing. Editing the description
+        ' enables it again.
         If txtDescricao.Text = "" Then
             Button5.Enabled = False
 
@@ -389,5 +406,9 @@ Public Class FrmConsultaContasPagarporPeriodo
     End Sub
 
     Private Sub txtValor_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtValor.TextChanged
+    End Sub
+
+    Private Sub txtDescricao_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtDescricao.TextChanged
+        Button5.Enabled = True
     End Sub
 End Class
