@@ -1,4 +1,5 @@
 Imports System.Drawing.Printing
+Imports System.Linq
 Public Class FrmConsultaContasPagas
     Dim cr As New Configuracoes
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
@@ -42,6 +43,7 @@ Public Class FrmConsultaContasPagas
             lbltotal.Text = gv.Rows.Count.ToString
 
         Catch ex As Exception
+            MsgBox(ex.Message.ToString)
         End Try
     End Sub
 
@@ -49,9 +51,11 @@ Public Class FrmConsultaContasPagas
         Try
             Dim soma As Decimal
             For Each Row As DataGridViewRow In gv.Rows
-                ' A null or non-numeric cell throws here. The empty Catch then leaves TextBox1
-                ' with its previous text.
-                soma += Row.Cells(4).Value
+                ' A null cell is skipped. A non-numeric cell throws here. The empty Catch then
+                ' leaves TextBox1 with its previous text.
+                If Row.Cells(4).Value IsNot Nothing AndAlso Not IsDBNull(Row.Cells(4).Value) Then
+                    soma += Row.Cells(4).Value
+                End If
             Next
             ' Two decimals, so 1234.5 shows as 1.234,50 under a pt-BR culture.
             TextBox1.Text = FormatNumber(soma, 2)
@@ -70,6 +74,7 @@ Public Class FrmConsultaContasPagas
     Sub deleta()
         If MsgBox("Deseja Excluir este item ?", MsgBoxStyle.YesNo, "Excluir") = vbYes Then
             Dim cr As New Configuracoes
+            If gv.CurrentRow Is Nothing Then Exit Sub
             Dim Idmovi As String = gv.CurrentRow.Cells(7).Value.ToString
             Dim resposta As Boolean = cr.DeletaContasPagas(Idmovi)
 
@@ -117,6 +122,8 @@ Public Class FrmConsultaContasPagas
                 .Text = RelatorioTitulo
                 .ShowDialog()
             End With
+            PrintPreview.Dispose()
+            Report.Dispose()
 
         Catch ex As Exception
             MsgBox(ex.Message.ToString)
@@ -184,10 +191,10 @@ Public Class FrmConsultaContasPagas
                 e.Graphics.DrawLine(CanetaDaImpressora, PosicaoEsquerdaMargem - 40, PosicaoDaLinha + 65, PosicaoDireitaMargem + 20, PosicaoDaLinha + 65)
                 Dim aux As String = Row.Cells(0).Value.ToString
 
-                aux = Format(Now, "dd/MM/yyyy")
+                If TypeOf Row.Cells(0).Value Is Date Then aux = Format(CDate(Row.Cells(0).Value), "dd/MM/yyyy")
                 e.Graphics.DrawString(aux, FonteNormal, Brushes.Black, PosicaoEsquerdaMargem - 33, PosicaoDaLinha + 70, New StringFormat)
                 e.Graphics.DrawString(Row.Cells(1).Value.ToString, FonteNormal, Brushes.Black, PosicaoEsquerdaMargem + 70, PosicaoDaLinha + 70, New StringFormat)
-                e.Graphics.DrawString(Row.Cells(3).Value.ToString, FonteNormal, Brushes.Black, PosicaoEsquerdaMargem + 357, PosicaoDaLinha + 70, New StringFormat)
+                e.Graphics.DrawString(Row.Cells(2).Value.ToString, FonteNormal, Brushes.Black, PosicaoEsquerdaMargem + 357, PosicaoDaLinha + 70, New StringFormat)
                 e.Graphics.DrawString(Row.Cells(4).Value.ToString, FonteNormal, Brushes.Black, PosicaoEsquerdaMargem + 600, PosicaoDaLinha + 70, New StringFormat)
 
                 e.Graphics.DrawLine(CanetaDaImpressora, PosicaoEsquerdaMargem - 40, PosicaoDaLinha + 65, PosicaoDireitaMargem + 20, PosicaoDaLinha + 65)
@@ -200,7 +207,7 @@ Public Class FrmConsultaContasPagas
         PaginaActual += 1
 
 
-        If LinhaAtual > LinhasPorPagina Then
+        If gv.Rows.Cast(Of DataGridViewRow)().Any(Function(r) r.Cells(0).Tag = 0) Then
             e.HasMorePages = True
         Else
             e.HasMorePages = False
@@ -217,6 +224,7 @@ Public Class FrmConsultaContasPagas
         Dim IdMovCP As String
 
         ' Takes the id from column 7 of the selected row, the same column deleta uses.
+        If gv.CurrentRow Is Nothing Then Exit Sub
         IdMovCS = gv.CurrentRow.Cells(7).Value.ToString
         ' The status passed back to the bill, reopening it as unpaid.
         Dim Situacao As String = "Aberto"
