@@ -86,8 +86,9 @@ Public Class FrmConsultaContasPagasContaContabil
             ' This local cr hides the form-level cr for the rest of this method.
             Dim cr As New Configuracoes
             Dim id As String
-            ' This needs a current row. With an empty grid CurrentRow is Nothing and this line
-            ' throws outside any Try.
+            ' This needs a current row. With an empty grid CurrentRow is Nothing and nothing is
+            ' deleted.
+            If gv.CurrentRow Is Nothing Then Exit Sub
             id = gv.CurrentRow.Cells(7).Value.ToString
             Dim excluir As Boolean
             excluir = cr.DeletaContasPagas(id)
@@ -137,6 +138,8 @@ Public Class FrmConsultaContasPagasContaContabil
                 ' Exibe o form de preview na sua aplicação.
                 .ShowDialog()
             End With
+            FormPreview.Dispose()
+            Doc.Dispose()
         Catch ex As Exception
             MsgBox(ex.Message.ToString)
         End Try
@@ -188,6 +191,8 @@ Public Class FrmConsultaContasPagasContaContabil
         Dim r As Rectangle = New Rectangle(LimiteInferior - 40, 135, LimiteSuperior - 40, 30)
         Dim reg As New Region(r)
         e.Graphics.FillRegion(br, reg)
+        reg.Dispose()
+        br.Dispose()
         '*******************************************
         'CORES ->>  Color.Black...
         'PINCELS (br, White, Black, Blue) -> Brushes.White...
@@ -231,7 +236,11 @@ Public Class FrmConsultaContasPagasContaContabil
         ' Incremetar Variável PaginaActual p/ controle no final da página...
         PaginaActual += 1
 
-        If LinhaAtual > LinhasPorPagina Then
+        Dim restam As Boolean = False
+        For Each Registro As DataGridViewRow In gv.Rows
+            If Registro.Cells(0).Tag = 0 Then restam = True
+        Next
+        If restam Then
             e.HasMorePages = True
         Else
             e.HasMorePages = False
@@ -242,6 +251,7 @@ Public Class FrmConsultaContasPagasContaContabil
         Imprimir_Fornecedores()
     End Sub
     Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
+        If gv.CurrentRow Is Nothing Then Exit Sub
         Dim id As Integer = gv.CurrentRow.Cells(7).Value.ToString
 
         ' This is the status the paid bill is set back to.
