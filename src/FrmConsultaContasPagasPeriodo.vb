@@ -48,7 +48,7 @@ Public Class FrmConsultaContasPagasPeriodo
 
     End Sub
     Public Sub SomaProdução()
-        ' If a conversion fails, the exception is swallowed and TextBox1 keeps its previous text.
+        ' If a conversion fails, TextBox1 is cleared and the error message is shown.
         Try
 
             ' Total starts at zero, so an empty grid shows 0 with two decimals.
@@ -59,7 +59,8 @@ Public Class FrmConsultaContasPagasPeriodo
             Next
             TextBox1.Text = FormatNumber(Total, 2)
         Catch ex As Exception
-
+            TextBox1.Text = String.Empty
+            MsgBox(ex.Message.ToString)
         End Try
     End Sub
 
@@ -72,6 +73,7 @@ Public Class FrmConsultaContasPagasPeriodo
         deleta()
     End Sub
     Public Sub deleta()
+        If gv.CurrentRow Is Nothing Then Exit Sub
         If MsgBox("Deseja Excluir este item ?", MsgBoxStyle.YesNo, "Excluir") = MsgBoxResult.Yes Then
             Dim cc As New Configuracoes
             Dim Id As String
@@ -88,17 +90,19 @@ Public Class FrmConsultaContasPagasPeriodo
     Private Sub Imprimir_Fornecedores()
         Try
             RelatorioTitulo = "Contas Pagas"
-            Dim Doc As New Printing.PrintDocument
-            AddHandler Doc.PrintPage, AddressOf Relatorio
-            AddHandler Doc.BeginPrint, AddressOf Inicio_Impressao
-            Dim PreVisao As New PrintPreviewDialog()
-            With PreVisao
-                .Document = Doc
-                .WindowState = FormWindowState.Maximized
-                .PrintPreviewControl.Zoom = 1.0
-                .Text = RelatorioTitulo
-                .ShowDialog()
-            End With
+            Using Doc As New Printing.PrintDocument
+                AddHandler Doc.PrintPage, AddressOf Relatorio
+                AddHandler Doc.BeginPrint, AddressOf Inicio_Impressao
+                Using PreVisao As New PrintPreviewDialog()
+                    With PreVisao
+                        .Document = Doc
+                        .WindowState = FormWindowState.Maximized
+                        .PrintPreviewControl.Zoom = 1.0
+                        .Text = RelatorioTitulo
+                        .ShowDialog()
+                    End With
+                End Using
+            End Using
         Catch ex As Exception
             MsgBox(ex.Message.ToString)
         End Try
@@ -141,6 +145,8 @@ Public Class FrmConsultaContasPagasPeriodo
         Dim Rct As New Rectangle(Xx - 40, 135, Xr - 40, 30)
         Dim rg1 As New Region(Rct)
         e.Graphics.FillRegion(cb, rg1)
+        rg1.Dispose()
+        cb.Dispose()
         'rectângulo que circunda o cabeçalho
         e.Graphics.DrawRectangle(CanetaDaImpressora, Xx - 40, 135, Xr - 40, 30)
 
@@ -173,7 +179,7 @@ Public Class FrmConsultaContasPagasPeriodo
                 Data = FormatDateTime(Data, DateFormat.ShortDate)
                 e.Graphics.DrawString(Data, FonteNormal, Brushes.Black, Xx - 33, PosicaoDaLinha + 70, New StringFormat)
                 e.Graphics.DrawString(dgvl.Cells(1).Value.ToString, FonteNormal, Brushes.Black, Xx + 70, PosicaoDaLinha + 70, New StringFormat)
-                e.Graphics.DrawString(dgvl.Cells(3).Value.ToString, FonteNormal, Brushes.Black, Xx + 357, PosicaoDaLinha + 70, New StringFormat)
+                e.Graphics.DrawString(dgvl.Cells(2).Value.ToString, FonteNormal, Brushes.Black, Xx + 357, PosicaoDaLinha + 70, New StringFormat)
                 e.Graphics.DrawString(dgvl.Cells(4).Value.ToString, FonteNormal, Brushes.Black, Xx + 600, PosicaoDaLinha + 70, New StringFormat)
                 e.Graphics.DrawLine(CanetaDaImpressora, Xx - 40, PosicaoDaLinha + 65, Xr + 20, PosicaoDaLinha + 65)
                 LinhaAtual += 1
@@ -185,7 +191,7 @@ Public Class FrmConsultaContasPagasPeriodo
         ' page.
         PaginaActual += 1
 
-        If LinhaAtual > LinhasPorPagina Then
+        If LinhaAtual >= LinhasPorPagina Then
             e.HasMorePages = True
         Else
             e.HasMorePages = False
@@ -202,6 +208,7 @@ Public Class FrmConsultaContasPagasPeriodo
     End Sub
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
+        If Me.gv.CurrentRow Is Nothing Then Exit Sub
         Dim Id As Integer = CType(Me.gv.CurrentRow.Cells(7).Value.ToString, Integer)
         ' The bill is sent back with status "Aberto", and the grid is reloaded on success.
         Dim status As String = "Aberto"
