@@ -39,7 +39,7 @@ Public Class FrmConsultaContasPagasPlanoPeriodo
         Dim cboplano As String = Me.cboplano.Text
         Dim SubPlanodeContas As String = Me.CboPlanodeContas.Text
 
-        ' Any failure, such as a bad date, is swallowed and leaves the grid, total and count as
+        ' Any failure, such as a bad date, is reported and leaves the grid, total and count as
         ' they were.
         Try
 
@@ -83,6 +83,7 @@ Public Class FrmConsultaContasPagasPlanoPeriodo
             Me.lbltotal.Text = Me.gv.Rows.Count.ToString
 
         Catch ex As Exception
+            MsgBox(ex.Message.ToString)
 
         End Try
 
@@ -117,9 +118,8 @@ Public Class FrmConsultaContasPagasPlanoPeriodo
 
             For Each dr As DataGridViewRow In Me.gv.Rows
 
-                ' A null or non-numeric Valor cell throws here, and the catch then leaves TextBox1
-                ' unchanged.
-                total += dr.Cells(4).Value
+                ' A null or non-numeric Valor cell is skipped and adds nothing to the total.
+                If IsNumeric(dr.Cells(4).Value) Then total += CDec(dr.Cells(4).Value)
 
             Next
 
@@ -161,6 +161,7 @@ Public Class FrmConsultaContasPagasPlanoPeriodo
             Dim Configuracoes As New Configuracoes
             Dim ID As String
             ' A selected row is required, because CurrentRow is Nothing when the grid is empty.
+            If Me.gv.CurrentRow Is Nothing Then Exit Sub
             ID = Me.gv.CurrentRow.Cells(7).Value.ToString
             Dim RegistroExcluido As Boolean = Configuracoes.DeletaContasPagas(ID)
 
@@ -212,6 +213,9 @@ Public Class FrmConsultaContasPagasPlanoPeriodo
                 .ShowDialog()
 
             End With
+
+            Preview.Dispose()
+            Impressao.Dispose()
 
         Catch ex As Exception
             MsgBox(ex.Message.ToString)
@@ -267,6 +271,7 @@ Public Class FrmConsultaContasPagasPlanoPeriodo
 
         Dim IdNumero As Integer
         ' Column 7 text is converted implicitly to Integer, so it must hold a whole number.
+        If Me.gv.CurrentRow Is Nothing Then Exit Sub
         IdNumero = Me.gv.CurrentRow.Cells(7).Value.ToString
         ' Sets the bill back to open status, which removes it from this paid list after the
         ' refresh.
