@@ -41,6 +41,7 @@ Public Class FrmConsultaContasReceberDATA
             SomaProdução()
             lbltotal.Text = gv.Rows.Count.ToString
         Catch ex As Exception
+            MsgBox(ex.Message.ToString)
 
         End Try
     End Sub
@@ -62,10 +63,10 @@ Public Class FrmConsultaContasReceberDATA
             .Columns(0).HeaderText = "Data"
             .Columns(1).Width = 210
             .Columns(1).HeaderText = "Descrição"
-            .Columns(3).Width = 150
-            .Columns(3).HeaderText = "Forma Recebimento"
+            .Columns(3).Width = 80
+            .Columns(3).HeaderText = "Valor"
             .Columns(4).Width = 90
-            .Columns(4).HeaderText = "Valor"
+            .Columns(4).HeaderText = "Cadastro"
         End With
         SomaProdução()
         lbltotal.Text = gv.Rows.Count.ToString
@@ -107,6 +108,7 @@ Public Class FrmConsultaContasReceberDATA
 
             ' Column 6 holds the record id used for deleting and editing, so the query's column
             ' order must keep it there.
+            If gv.CurrentRow Is Nothing Then Exit Sub
             Dim iddoitem = gv.CurrentRow.Cells(6).Value.ToString
 
             Dim tit = cr.DeletaContasReceber(iddoitem)
@@ -145,6 +147,8 @@ Public Class FrmConsultaContasReceberDATA
                 .Text = RelatorioTitulo
                 .ShowDialog()
             End With
+            df_Visualizar.Dispose()
+            df.Dispose()
 
         Catch ex As Exception
             MsgBox(ex.Message.ToString)
@@ -203,6 +207,8 @@ Public Class FrmConsultaContasReceberDATA
         Dim retangulo As New Rectangle(MargemEsquerdaTopo - 40, 135, MargemEsquerdaMatriz - 40, 30)
         Dim regiao As New Region(retangulo)
         e.Graphics.FillRegion(cor, regiao)
+        regiao.Dispose()
+        cor.Dispose()
 
         e.Graphics.DrawRectangle(CanetaDaImpressora, MargemEsquerdaTopo - 40, 135, MargemEsquerdaMatriz - 40, 30)
 
@@ -230,8 +236,8 @@ Public Class FrmConsultaContasReceberDATA
                 e.Graphics.DrawLine(CanetaDaImpressora, MargemEsquerdaTopo - 40, PosicaoDaLinha + 65, MargemEsquerdaMatriz + 20, PosicaoDaLinha + 65)
 
                 Dim codigo = Linha.Cells(0).Value.ToString
-                ' The date column prints the current date, not the grid's cell value.
-                codigo = Format(Now, "dd/MM/yyyy")
+                ' The date column prints the grid's cell value as a date.
+                If IsDate(codigo) Then codigo = Format(CDate(codigo), "dd/MM/yyyy")
                 e.Graphics.DrawString(codigo, FonteNormal, Brushes.Black, MargemEsquerdaTopo - 33, PosicaoDaLinha + 70, New StringFormat)
                 e.Graphics.DrawString(Linha.Cells(1).Value.ToString, FonteNormal, Brushes.Black, MargemEsquerdaTopo + 70, PosicaoDaLinha + 70, New StringFormat)
                 e.Graphics.DrawString(Linha.Cells(2).Value.ToString, FonteNormal, Brushes.Black, MargemEsquerdaTopo + 357, PosicaoDaLinha + 70, New StringFormat)
@@ -277,7 +283,7 @@ Public Class FrmConsultaContasReceberDATA
         Try
 
             ' txtidnumero is disabled, so the id comes only from the grid. If it is empty the
-            ' conversion throws and the catch discards the edit silently.
+            ' conversion throws and the catch reports the error.
             Dim idnumero As Integer = txtidnumero.Text
             Dim data As String = txtdata.Text
             Dim descricao As String = txtDescricao.Text
@@ -285,7 +291,7 @@ Public Class FrmConsultaContasReceberDATA
             Dim confirmaok As Boolean
             Dim idcliente As String = MdiPrincipal.lblIdCliente.Text
             If txtDescricao.Text = "" Then
-                ' An empty description disables Save, and nothing in this form enables it again.
+                ' An empty description disables Save until the description is edited again.
                 Button5.Enabled = False
             Else
                 confirmaok = cr.AlteraContasReceber(data, descricao, valor, idnumero, idcliente)
@@ -301,14 +307,20 @@ Public Class FrmConsultaContasReceberDATA
                     txtidnumero.Text = ""
 
                     Exit Sub
+                Else
+                    MsgBox("Não foi possível alterar o registro", vbExclamation, "Alterar")
                 End If
 
             End If
 
         Catch ex As Exception
-
+            MsgBox(ex.Message.ToString)
         End Try
 
+    End Sub
+
+    Private Sub txtDescricao_TextChanged(sender As Object, e As EventArgs) Handles txtDescricao.TextChanged
+        Button5.Enabled = True
     End Sub
 
     Private Sub gv_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles gv.CellContentClick
