@@ -89,6 +89,7 @@ Public Class FrmConsultaContasReceverPERIODO
             Dim Inserir As New Configuracoes
             ' The id comes from column 6 of the selected row, the same column the edit panel
             ' reads.
+            If gv.CurrentRow Is Nothing Then Exit Sub
             Dim id As String = gv.CurrentRow.Cells(6).Value.ToString
             Dim result As Boolean = Inserir.DeletaContasReceber(id)
             If result = True Then
@@ -114,6 +115,7 @@ Public Class FrmConsultaContasReceverPERIODO
                 .PrintPreviewControl.Zoom = 1
                 .Text = RelatorioTitulo
                 .ShowDialog()
+                .Dispose()
             End With
         Catch ex As Exception
             MsgBox(ex.Message.ToString)
@@ -270,14 +272,15 @@ Public Class FrmConsultaContasReceverPERIODO
     End Sub
 
     Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
+        If txtidnumero.Text = "" Then Exit Sub
         Dim txtid As Integer = txtidnumero.Text
         Dim txtdat As String = txtdata.Text
         Dim txtDesc As String = txtDescricao.Text
         Dim txtVal As String = txtValor.Text
         Dim result As Boolean
         Dim cliente As String = MdiPrincipal.lblIdCliente.Text
-        ' An empty description disables Save instead of saving, and no code in this class enables
-        ' it again.
+        ' An empty description disables Save instead of saving; typing a description enables it
+        ' again.
         If txtDescricao.Text = "" Then
             Button5.Enabled = False
         Else
@@ -312,5 +315,9 @@ Public Class FrmConsultaContasReceverPERIODO
 
     Private Sub txtValor_TextChanged(sender As Object, e As EventArgs) Handles txtValor.TextChanged
 
+    End Sub
+
+    Private Sub txtDescricao_TextChanged(sender As Object, e As EventArgs) Handles txtDescricao.TextChanged
+        If txtDescricao.Text <> "" Then Button5.Enabled = True
     End Sub
 End Class
