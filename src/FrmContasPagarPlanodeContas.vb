@@ -78,7 +78,7 @@ Public Class FrmContasPagarPlanodeContas
             ' AllowUserToAddRows is False, so no blank new row inflates this count.
             lbltotal.Text = gv.Rows.Count.ToString
         Catch ex As Exception
-
+            MsgBox(ex.Message.ToString)
         End Try
 
     End Sub
@@ -112,9 +112,8 @@ Public Class FrmContasPagarPlanodeContas
         Try
             Dim total As Decimal
             For Each row As DataGridViewRow In gv.Rows
-                ' Any empty or non-numeric cell throws, the whole sum is dropped, and TextBox1
-                ' keeps its previous text.
-                total += row.Cells(4).Value
+                ' Empty or non-numeric cells are skipped.
+                If IsNumeric(row.Cells(4).Value) Then total += row.Cells(4).Value
             Next
             ' Two decimals with the culture's grouping, for example 1234.5 gives "1,234.50" under
             ' en-US.
@@ -153,6 +152,7 @@ Public Class FrmContasPagarPlanodeContas
         If MsgBox("Deseja Excluir este item ?", MsgBoxStyle.YesNo, "Excluir") = MsgBoxResult.Yes Then
             Dim ctr As New Configuracoes
             ' Needs a current row; an empty grid has none.
+            If gv.CurrentRow Is Nothing Then Exit Sub
             Dim Id As String = gv.CurrentRow.Cells(7).Value.ToString
             Dim RSP = ctr.DeletaContasPagas(Id)
 
@@ -183,6 +183,8 @@ Public Class FrmContasPagarPlanodeContas
                 .Text = RelatorioTitulo
                 .ShowDialog()
             End With
+            pdp.Dispose()
+            Doc.Dispose()
 
         Catch ex As Exception
             MsgBox(ex.Message.ToString)
@@ -226,6 +228,7 @@ Public Class FrmContasPagarPlanodeContas
     End Sub
 
     Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
+        If gv.CurrentRow Is Nothing Then Exit Sub
         Dim ida As Integer = gv.CurrentRow.Cells(7).Value.ToString
         Dim status As String = "Aberto"
         Dim id As String = MdiPrincipal.lblIdCliente.Text
