@@ -103,18 +103,21 @@ Public Class FrmContasRecebidasPagamento
         Try
             Me.RelatorioTitulo = "Contas a Pagas"
 
-            Dim Doc As New System.Drawing.Printing.PrintDocument
-            AddHandler Doc.PrintPage, AddressOf Relatorio
-            AddHandler Doc.BeginPrint, AddressOf Inicio_Impressao
-            'Abrir a tela de preview do relatório.
-            With New PrintPreviewDialog
-                .Document = Doc
-                .WindowState = FormWindowState.Maximized
-                ' A zoom of 1 shows the preview at 100%.
-                .PrintPreviewControl.Zoom = 1
-                .Text = Me.RelatorioTitulo
-                .ShowDialog()
-            End With
+            Using Doc As New System.Drawing.Printing.PrintDocument
+                AddHandler Doc.PrintPage, AddressOf Relatorio
+                AddHandler Doc.BeginPrint, AddressOf Inicio_Impressao
+                'Abrir a tela de preview do relatório.
+                Using Dlg As New PrintPreviewDialog
+                    With Dlg
+                        .Document = Doc
+                        .WindowState = FormWindowState.Maximized
+                        ' A zoom of 1 shows the preview at 100%.
+                        .PrintPreviewControl.Zoom = 1
+                        .Text = Me.RelatorioTitulo
+                        .ShowDialog()
+                    End With
+                End Using
+            End Using
         Catch ex As Exception
             MsgBox(ex.Message.ToString)
         End Try
@@ -135,15 +138,16 @@ Public Class FrmContasRecebidasPagamento
         Dim MargemEsquerda As Single = e.MarginBounds.Left
         ' This restarts at zero on every page, so each page's rows begin at MargemSuperior.
         LinhaAtual = 0
+        Dim Formato As New StringFormat
         ' Escrever o rodapé na página actual.
-        e.Graphics.DrawString("Contas Receber por Pagamentos:  " + TextBox1.Text, FonteNegrito, Brushes.Black, MargemDireita - 135, MargemInferior + 20, New StringFormat)
+        e.Graphics.DrawString("Contas Receber por Pagamentos:  " + TextBox1.Text, FonteNegrito, Brushes.Black, MargemDireita - 135, MargemInferior + 20, Formato)
         e.Graphics.DrawLine(CanetaDaImpressora, MargemEsquerda - 40, MargemInferior + 15, MargemDireita + 20, MargemInferior + 15)
-        e.Graphics.DrawString("Página : " & PaginaActual, FonteRodape, Brushes.Black, MargemEsquerda + 270, MargemInferior + 20, New StringFormat)
-        e.Graphics.DrawString("CondSYS - Peldavio Solution", FontePeldavio, Brushes.Black, 600, 50, New StringFormat)
+        e.Graphics.DrawString("Página : " & PaginaActual, FonteRodape, Brushes.Black, MargemEsquerda + 270, MargemInferior + 20, Formato)
+        e.Graphics.DrawString("CondSYS - Peldavio Solution", FontePeldavio, Brushes.Black, 600, 50, Formato)
         e.Graphics.DrawLine(CanetaDaImpressora, MargemEsquerda - 40, 60, MargemDireita + 20, 60)
-        e.Graphics.DrawString(data1.Text & " até " & data2.Text, FonteNormal, Brushes.Blue, 500, 110, New StringFormat)
+        e.Graphics.DrawString(data1.Text & " até " & data2.Text, FonteNormal, Brushes.Blue, 500, 110, Formato)
         ' Escrever o cabeçalho na página actual.
-        e.Graphics.DrawString(Me.RelatorioTitulo.ToString, FonteTitulo, Brushes.Blue, MargemEsquerda, MargemSuperior - 75, New StringFormat)
+        e.Graphics.DrawString(Me.RelatorioTitulo.ToString, FonteTitulo, Brushes.Blue, MargemEsquerda, MargemSuperior - 75, Formato)
         ' Desenhar a cinzento o rectângulo onde fica o cabeçalho das colunas.
         Dim CorDePenteado As New SolidBrush(Color.LightGray)
         ' The width is MargemDireita - 40, not a span between margins. With Left = 100 and Right =
@@ -152,13 +156,15 @@ Public Class FrmContasRecebidasPagamento
         Dim Rectangulo As New Rectangle(MargemEsquerda - 40, 135, MargemDireita - 40, 30)
         Dim Regiao As New Region(Rectangulo)
         e.Graphics.FillRegion(CorDePenteado, Regiao)
+        Regiao.Dispose()
+        CorDePenteado.Dispose()
         ' Desenhar o rectângulo à volta do cabeçalho das colunas.
         e.Graphics.DrawRectangle(CanetaDaImpressora, MargemEsquerda - 40, 135, MargemDireita - 40, 30)
         ' Escrever apenas N colunas.
-        e.Graphics.DrawString("Data", FonteNegrito, Brushes.Black, MargemEsquerda - 35, 142, New StringFormat)
-        e.Graphics.DrawString("Descrição", FonteNegrito, Brushes.Black, MargemEsquerda + 70, 142, New StringFormat)
-        e.Graphics.DrawString("Plano de Contas", FonteNegrito, Brushes.Black, MargemEsquerda + 357, 142, New StringFormat)
-        e.Graphics.DrawString("Valor", FonteNegrito, Brushes.Black, MargemEsquerda + 600, 142, New StringFormat)
+        e.Graphics.DrawString("Data", FonteNegrito, Brushes.Black, MargemEsquerda - 35, 142, Formato)
+        e.Graphics.DrawString("Descrição", FonteNegrito, Brushes.Black, MargemEsquerda + 70, 142, Formato)
+        e.Graphics.DrawString("Plano de Contas", FonteNegrito, Brushes.Black, MargemEsquerda + 357, 142, Formato)
+        e.Graphics.DrawString("Valor", FonteNegrito, Brushes.Black, MargemEsquerda + 600, 142, Formato)
 
         ' Calcular as linhas que cabem em cada página.
         LinhasPorPagina = e.MarginBounds.Height / FonteNormal.GetHeight(e.Graphics) - 30
@@ -178,10 +184,10 @@ Public Class FrmContasRecebidasPagamento
                 Dat = FormatDateTime(Dat, DateFormat.ShortDate)
 
                 ' Fazer o DrawString das colunas que se quer imprimir.
-                e.Graphics.DrawString(Dat, FonteNormal, Brushes.Black, MargemEsquerda - 33, PosicaoDaLinha + 70, New StringFormat)
-                e.Graphics.DrawString(LinhaDaGrid.Cells(1).Value.ToString, FonteNormal, Brushes.Black, MargemEsquerda + 70, PosicaoDaLinha + 70, New StringFormat)
-                e.Graphics.DrawString(LinhaDaGrid.Cells(3).Value.ToString, FonteNormal, Brushes.Black, MargemEsquerda + 357, PosicaoDaLinha + 70, New StringFormat)
-                e.Graphics.DrawString(LinhaDaGrid.Cells(4).Value.ToString, FonteNormal, Brushes.Black, MargemEsquerda + 600, PosicaoDaLinha + 70, New StringFormat)
+                e.Graphics.DrawString(Dat, FonteNormal, Brushes.Black, MargemEsquerda - 33, PosicaoDaLinha + 70, Formato)
+                e.Graphics.DrawString(LinhaDaGrid.Cells(1).Value.ToString, FonteNormal, Brushes.Black, MargemEsquerda + 70, PosicaoDaLinha + 70, Formato)
+                e.Graphics.DrawString(LinhaDaGrid.Cells(2).Value.ToString, FonteNormal, Brushes.Black, MargemEsquerda + 357, PosicaoDaLinha + 70, Formato)
+                e.Graphics.DrawString(LinhaDaGrid.Cells(3).Value.ToString, FonteNormal, Brushes.Black, MargemEsquerda + 600, PosicaoDaLinha + 70, Formato)
                 e.Graphics.DrawLine(CanetaDaImpressora, MargemEsquerda - 40, PosicaoDaLinha + 65, MargemDireita + 20, PosicaoDaLinha + 65)
                 ' Incrementar o número de linhas impressas.
                 LinhaAtual += 1
@@ -195,13 +201,14 @@ Public Class FrmContasRecebidasPagamento
         PaginaActual += 1
         ' LinhasPorPagina is a Single and LinhaAtual stops at the first whole number not below it.
         ' For 40.5, the loop stops at 41, 41 > 40.5, and another page is requested.
-        If LinhaAtual > LinhasPorPagina Then
+        If LinhaAtual >= LinhasPorPagina Then
             ' Ainda há linhas para imprimir, activar flag.
             e.HasMorePages = True
         Else
             ' Não há mais linhas para imprimir.
             e.HasMorePages = False
         End If
+        Formato.Dispose()
 
     End Sub
 
