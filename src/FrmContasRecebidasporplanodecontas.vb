@@ -122,7 +122,7 @@ Public Class FrmContasRecebidasporplanodecontas
             For Each item As DataGridViewRow In gv.Rows
                 ' Each value is added by late binding. An empty grid gives 0, shown as "0.00" in
                 ' the current culture. Values 10.5 and 20 give "30.50".
-                total += item.Cells(3).Value
+                If Not IsDBNull(item.Cells(3).Value) Then total += item.Cells(3).Value
 
 
             Next
@@ -159,6 +159,8 @@ Public Class FrmContasRecebidasporplanodecontas
                 .Text = RelatorioTitulo
                 .ShowDialog()
             End With
+            PPV.Dispose()
+            PD.Dispose()
         Catch ex As Exception
             MsgBox(ex.Message.ToString())
         End Try
@@ -211,6 +213,7 @@ Public Class FrmContasRecebidasporplanodecontas
 
     Sub deleta()
 
+        If gv.CurrentRow Is Nothing Then Exit Sub
         Dim resp As MsgBoxResult
 
         resp = MsgBox("Deseja Excluir este item ?", MsgBoxStyle.YesNo, "Excluir")
@@ -240,6 +243,7 @@ Public Class FrmContasRecebidasporplanodecontas
     Private Sub Button5_Click(sender As System.Object, e As System.EventArgs) Handles Button5.Click
 
         ' The id text must convert to Integer. The entry is sent back with status "Aberto".
+        If gv.CurrentRow Is Nothing Then Exit Sub
         Dim Numero As Integer = CInt(gv.CurrentRow.Cells(7).Value.ToString)
         Dim baixado As String = "Aberto"
         Dim IdCliente As String = MdiPrincipal.lblIdCliente.Text
