@@ -50,7 +50,10 @@ Public Class FrmContasaPagar
     Public Sub CadastroEmMassa()
         If MsgBox("Deseja Cadastrar mais Contas desta descrição?", MsgBoxStyle.YesNo, "Cadastro em Massa") = MsgBoxResult.Yes Then
             Dim qtde As String = InputBox("Quantos Parlelas, Deseja Cadastrar com essa mesma descrição? (Obs: Não esqueça que já foi cadastrada a primeira conta)", "Quantidade")
-            For x As Integer = 1 To qtde
+            Dim total As Integer
+            If Not Integer.TryParse(qtde, total) Then Exit Sub
+            Dim falhas As Integer = 0
+            For x As Integer = 1 To total
                 ' Numbering starts at 2 because the first bill is already saved: with qtde = 3 the
                 ' descriptions end " - 2 /4", " - 3 /4" and " - 4 /4".
                 Dim n As String = x + 1
@@ -76,8 +79,13 @@ Public Class FrmContasaPagar
                 CadastroRealizado = conf.CadastroContasaPagar(empresa, data, descricao, plano, valor, data2, status, PlanodeContas2, codigo, tipopagamento, codcliente)
 
 
+                If Not CadastroRealizado Then falhas += 1
             Next
-            MsgBox("Cadastro de Parcelas com Sucesso!", MsgBoxStyle.Exclamation, "Cadastro")
+            If falhas = 0 Then
+                MsgBox("Cadastro de Parcelas com Sucesso!", MsgBoxStyle.Exclamation, "Cadastro")
+            Else
+                MsgBox("Cadastro Recusado! Parcelas não cadastradas: " & falhas, MsgBoxStyle.Exclamation, "Cadastro")
+            End If
         End If
 
     End Sub

@@ -81,6 +81,11 @@ Public Class ContasPagarTests
         CollectionAssert.AreEqual({"Internet", "Internet - 2 /4", "Internet - 3 /4", "Internet - 4 /4"}, t.Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString))
         CollectionAssert.AreEqual({#1/15/2030#, #2/15/2030#, #3/15/2030#, #4/15/2030#}, t.Rows.Cast(Of DataRow).Select(Function(r) CDate(r(1))))
         CollectionAssert.AreEqual({99.9D, "Despesas", "Aluguel", "1.1", "Boleto"}, t.Rows(3).ItemArray.Skip(2))
+
+        ' Cancelling the count of instalments keeps only the bill itself.
+        f.txtDescricao.Text = "Agua"
+        Programa.Mensagens(Sub() f.Button1.PerformClick(), respostas:={""})
+        Assert.AreEqual(1, Banco.Ler("SELECT IdNumero FROM TbContasPagar WHERE DescricaoConta LIKE @p0", "Agua%").Rows.Count)
     End Sub
 
     <Test>
