@@ -66,7 +66,7 @@ Public Class FrmEvelope
 
             AddHandler Documento.PrintPage, AddressOf Me.RelCOPIAS
 
-            Dim size As New System.Drawing.Printing.PaperSize("Custom Paper Size", 210, 297)
+            Dim size As New System.Drawing.Printing.PaperSize("Custom Paper Size", 827, 1169)
 
             Dim Visualizar As New PrintPreviewDialog
 
@@ -79,8 +79,8 @@ Public Class FrmEvelope
             ' PrinterSettings.Copies rejects negative values. That exception is raised inside the
             ' Try and is shown by the MsgBox.
             Documento.PrinterSettings.Copies = nro
-            Documento.Print()
             Documento.DefaultPageSettings.PaperSize = size
+            Documento.Print()
 
         Catch Erro As Exception
             MsgBox(Erro.Message.ToString)
@@ -103,7 +103,9 @@ Public Class FrmEvelope
         ' 135, so Y2 is 165 and the product lines run at 165–177.
         ypos -= 25
         e.Graphics.DrawString("EXEMPLO SOLUCOES", FonteLOGONegrito, Brushes.Black, 5, ypos, New StringFormat)
-        e.Graphics.DrawImage(Image.FromFile("C:\LogoSYS\logo.jpg"), 120, ypos)
+        Using imgLogo As Image = Image.FromFile("C:\LogoSYS\logo.jpg")
+            e.Graphics.DrawImage(imgLogo, 120, ypos)
+        End Using
         ypos += 6
         e.Graphics.DrawString("www.exemplo.example", FonteRodape, Brushes.Black, 6, ypos, New StringFormat)
         ypos += 3
@@ -115,7 +117,9 @@ Public Class FrmEvelope
         Dim X2 As Single = 241.66
         ' The image is loaded from disk on every page. A missing file throws during Print and
         ' reaches the Catch in the caller.
-        e.Graphics.DrawImage(Image.FromFile("C:\LogoSYS\selo1.jpg"), 120, Y2)
+        Using imgSelo As Image = Image.FromFile("C:\LogoSYS\selo1.jpg")
+            e.Graphics.DrawImage(imgSelo, 120, Y2)
+        End Using
         ypos += 6
         e.Graphics.DrawString("- Sistema Administrativo", Fonte12, Brushes.Black, 20, Y2, New StringFormat)
         Y2 += 3
@@ -170,7 +174,9 @@ Public Class FrmEvelope
         ypos += 3
         Dim Y2 As Single = ypos + 30
         Dim X2 As Single = 241.66
-        e.Graphics.DrawImage(Image.FromFile("C:\LogoSYS\selo1.jpg"), 130, Y2)
+        Using imgSelo As Image = Image.FromFile("C:\LogoSYS\selo1.jpg")
+            e.Graphics.DrawImage(imgSelo, 130, Y2)
+        End Using
         ypos += 6
         e.Graphics.DrawString(Strnome, FonteNormal, Brushes.Black, 30, Y2, New StringFormat)
         Y2 += 3
@@ -205,14 +211,14 @@ Public Class FrmEvelope
             ' at index 1.
             If linhaCliente.Cells(0).Value IsNot Nothing AndAlso CBool(linhaCliente.Cells(0).Value) Then
                 ' These fields must be set before Print, because Rel reads them during PrintPage,
-                ' which runs before Print returns. A DBNull in any of these cells raises
-                ' InvalidCastException here, outside the Try.
-                Strnome = linhaCliente.Cells(4).Value
-                strEndereco = linhaCliente.Cells(6).Value
-                Strbairro = linhaCliente.Cells(7).Value
-                Strcep = linhaCliente.Cells(13).Value
-                Strcidade = linhaCliente.Cells(8).Value
-                Struf = linhaCliente.Cells(9).Value
+                ' which runs before Print returns. A DBNull in any of these cells becomes
+                ' empty text.
+                Strnome = Convert.ToString(linhaCliente.Cells(4).Value)
+                strEndereco = Convert.ToString(linhaCliente.Cells(6).Value)
+                Strbairro = Convert.ToString(linhaCliente.Cells(7).Value)
+                Strcep = Convert.ToString(linhaCliente.Cells(13).Value)
+                Strcidade = Convert.ToString(linhaCliente.Cells(8).Value)
+                Struf = Convert.ToString(linhaCliente.Cells(9).Value)
 
                 Try
                     Dim Documento As New System.Drawing.Printing.PrintDocument
@@ -325,8 +331,14 @@ Public Class FrmEvelope
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         ' This parse repeats the one in Imprimir_FornecedoresCopias. Bad text fails here first,
-        ' with no handler.
-        Dim nro As Integer = CType(TXTCOPIAS.Text, Integer)
+        ' and the message is shown without printing.
+        Dim nro As Integer
+        Try
+            nro = CType(TXTCOPIAS.Text, Integer)
+        Catch Erro As InvalidCastException
+            MsgBox(Erro.Message.ToString)
+            Exit Sub
+        End Try
 
         Imprimir_FornecedoresCopias()
     End Sub
