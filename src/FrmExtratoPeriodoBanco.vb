@@ -72,9 +72,8 @@ Public NotInheritable Class FrmExtratoPeriodoBanco
         Dim SomaGrid As Decimal
         Try
             For Each row As DataGridViewRow In gvPagar.Rows
-                ' A null value here throws, and the empty Catch then leaves the total and balance
-                ' unchanged.
-                SomaGrid += row.Cells(1).Value
+                ' A null value counts as nothing, so the total and balance still reflect the grid.
+                If Not IsDBNull(row.Cells(1).Value) Then SomaGrid += row.Cells(1).Value
             Next
             txtpagar.Text = FormatNumber(SomaGrid, 2)
 
@@ -132,20 +131,22 @@ Public NotInheritable Class FrmExtratoPeriodoBanco
 
     Private Sub Imprimir_Fornecedores()
         Try
-            Dim PrintDoc As New PrintDocument()
-            ' BeginPrint runs before each rendering, so both the preview and a print started from
-            ' it begin at the first rows.
-            AddHandler PrintDoc.PrintPage, AddressOf Relatorio
-            AddHandler PrintDoc.BeginPrint, AddressOf Inicio_Impressao
+            Using PrintDoc As New PrintDocument()
+                ' BeginPrint runs before each rendering, so both the preview and a print started from
+                ' it begin at the first rows.
+                AddHandler PrintDoc.PrintPage, AddressOf Relatorio
+                AddHandler PrintDoc.BeginPrint, AddressOf Inicio_Impressao
 
-            Dim Pview As New PrintPreviewDialog
-            With Pview
-                .Document = PrintDoc
-                .WindowState = FormWindowState.Maximized
-                .PrintPreviewControl.Zoom = 1.0
-                .Text = RelatorioTitulo
-                .ShowDialog()
-            End With
+                Using Pview As New PrintPreviewDialog
+                    With Pview
+                        .Document = PrintDoc
+                        .WindowState = FormWindowState.Maximized
+                        .PrintPreviewControl.Zoom = 1.0
+                        .Text = RelatorioTitulo
+                        .ShowDialog()
+                    End With
+                End Using
+            End Using
         Catch ex As Exception
             MsgBox(ex.Message.ToString())
         End Try
@@ -191,6 +192,8 @@ Public NotInheritable Class FrmExtratoPeriodoBanco
         Dim myRegion As New Region(New Rectangle(Esquerda - 40, 135, Direita - 40, 30))
         ' The fill paints over the outline drawn above, so the outline is drawn again after it.
         e.Graphics.FillRegion(mySolidBrush, myRegion)
+        myRegion.Dispose()
+        mySolidBrush.Dispose()
 
         'Cabeçalho 
         e.Graphics.DrawRectangle(CanetaDaImpressora, Esquerda - 40, 135, Direita - 40, 30)
@@ -208,7 +211,7 @@ Public NotInheritable Class FrmExtratoPeriodoBanco
         For Each Linha As DataGridViewRow In gvPagar.Rows
             ' The Tag test makes this loop run at most once per row and skips rows printed on an
             ' earlier page.
-            While linhaAtual2 < LinhasPorPagina AndAlso Linha.Cells(0).Tag = 0
+            While LinhaAtual < LinhasPorPagina AndAlso Linha.Cells(0).Tag = 0
                 ' Payables advance with LinhaAtual and receivables with linhaAtual2, so the two
                 ' columns fill independently.
                 PosicaoDaLinha = Topo + (LinhaAtual * EspacoEntreLinhas.GetHeight(e.Graphics))
@@ -217,24 +220,23 @@ Public NotInheritable Class FrmExtratoPeriodoBanco
 
                 e.Graphics.DrawLine(CanetaDaImpressora, Esquerda - 40, PosicaoDaLinha + 65, 410, PosicaoDaLinha + 65)
 
-                ' All remaining receivable rows are drawn while handling the first unprinted
-                ' payable row.
-                For Each LinhaReceber As DataGridViewRow In gvReceber.Rows
-                    While LinhaAtual < LinhasPorPagina AndAlso LinhaReceber.Cells(0).Tag = 0
-                        PosicaoDaLinha = CSng(Topo + (CDbl(linhaAtual2) * EspacoEntreLinhas.GetHeight(e.Graphics)))
-                        e.Graphics.DrawString(LinhaReceber.Cells(0).Value.ToString(), FonteNormal, Brushes.Black, Esquerda + 350, PosicaoDaLinha + 70, New StringFormat())
-                        e.Graphics.DrawString(LinhaReceber.Cells(1).Value.ToString(), FonteNormal, Brushes.Black, Esquerda + 600, PosicaoDaLinha + 70, New StringFormat())
-
-                        e.Graphics.DrawLine(CanetaDaImpressora, 415, PosicaoDaLinha + 65, Direita + 20, PosicaoDaLinha + 65)
-
-                        linhaAtual2 += 1
-                        LinhaReceber.Cells(0).Tag = 1
-                        PaginaActualReceber += 1
-                    End While
-                Next
-
                 LinhaAtual += 1
                 Linha.Cells(0).Tag = 1
+            End While
+        Next
+
+        ' Receivable rows fill their own column, up to the same page limit.
+        For Each LinhaReceber As DataGridViewRow In gvReceber.Rows
+            While linhaAtual2 < LinhasPorPagina AndAlso LinhaReceber.Cells(0).Tag = 0
+                PosicaoDaLinha = CSng(Topo + (CDbl(linhaAtual2) * EspacoEntreLinhas.GetHeight(e.Graphics)))
+                e.Graphics.DrawString(LinhaReceber.Cells(0).Value.ToString(), FonteNormal, Brushes.Black, Esquerda + 350, PosicaoDaLinha + 70, New StringFormat())
+                e.Graphics.DrawString(LinhaReceber.Cells(1).Value.ToString(), FonteNormal, Brushes.Black, Esquerda + 600, PosicaoDaLinha + 70, New StringFormat())
+
+                e.Graphics.DrawLine(CanetaDaImpressora, 415, PosicaoDaLinha + 65, Direita + 20, PosicaoDaLinha + 65)
+
+                linhaAtual2 += 1
+                LinhaReceber.Cells(0).Tag = 1
+                PaginaActualReceber += 1
             End While
         Next
 
@@ -246,9 +248,9 @@ Public NotInheritable Class FrmExtratoPeriodoBanco
         End If
 
         PaginaActualReceber += 1
-        ' This replaces the value set above, so only the receivable count decides whether another
-        ' page follows.
-        If CDbl(linhaAtual2) > LinhasPorPagina Then
+        ' This replaces the value set above, so either count decides whether another page
+        ' follows.
+        If CDbl(linhaAtual2) > LinhasPorPagina OrElse LinhaAtual > LinhasPorPagina Then
             e.HasMorePages = True
         Else
             e.HasMorePages = False
