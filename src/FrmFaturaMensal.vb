@@ -51,6 +51,8 @@ Public Class FrmFaturaMensal
                 .Text = RelatorioTitulo
                 .ShowDialog()
             End With
+            preImpresao.Dispose()
+            Documento.Dispose()
 
         Catch ex As Exception
             MsgBox(ex.Message.ToString)
@@ -83,7 +85,9 @@ Public Class FrmFaturaMensal
 
         ' The logo is read from a fixed path each time a page is rendered, so the file must exist
         ' there.
-        e.Graphics.DrawImage(Image.FromFile("C:\DropBox\Logo\Recibo.jpg"), 50, 50)
+        Using logo As Image = Image.FromFile("C:\DropBox\Logo\Recibo.jpg")
+            e.Graphics.DrawImage(logo, 50, 50)
+        End Using
 
         Dim linha As Single = 200
         ' Three fields share one row by drawing rectangles from the same left edge with widths
@@ -171,7 +175,7 @@ Public Class FrmFaturaMensal
 
         ' The amount text is converted to Decimal when passed to NumeroToExtenso, using the
         ' current culture's separators. Under a comma-decimal culture, 1.234,56 becomes 1234.56.
-        If Texto = String.Empty Then
+        If Texto = String.Empty OrElse Not IsNumeric(Texto) Then
             MsgBox("Informe um valor válido. Ex: 123.456.258,99")
         Else
             'VALOR POR EXTENSO
@@ -268,7 +272,7 @@ Public Class FrmFaturaMensal
         e.Graphics.DrawString(txtVALOR.Text, FonteNormal,
                               Brushes.Black, 420, linha + 13, New StringFormat)
 
-        If Texto = String.Empty Then
+        If Texto = String.Empty OrElse Not IsNumeric(Texto) Then
             MsgBox("Informe um valor válido. Ex: 123.456.258,99")
         Else
             'VALOR POR EXTENSO
@@ -418,11 +422,11 @@ Public Class FrmFaturaMensal
                 Case 2000 To 999999
                     Select Case number Mod 1000
                         Case 0
-                            Return getInteger(number \ 1000) + "Mil"
+                            Return getInteger(number \ 1000).TrimEnd() + " Mil"
                         Case Is <= 100
-                            Return getInteger(number \ 1000) + "Mil e " + getInteger(number Mod 1000)
+                            Return getInteger(number \ 1000).TrimEnd() + " Mil e " + getInteger(number Mod 1000)
                         Case Else
-                            Return getInteger(number \ 1000) + "Mil, " + getInteger(number Mod 1000)
+                            Return getInteger(number \ 1000).TrimEnd() + " Mil, " + getInteger(number Mod 1000)
                     End Select
                 Case 1000000 To 1999999
                     Select Case number Mod 1000000
@@ -563,6 +567,9 @@ Public Class FrmFaturaMensal
 
         Dim resultado As Boolean = c.PlanoRecebimento(pVencimento, pDescricao, pNumDoc, pPlano, pConta, pValor, pStatus,
                        plano, CodPlano, idCliente)
+        If resultado = False Then
+            MsgBox("Conta a receber não cadastrada!", vbExclamation, "Cadastro")
+        End If
     End Sub
     Sub carregacomboPlano()
         Dim c As New Configuracoes
@@ -584,7 +591,7 @@ Public Class FrmFaturaMensal
         Dim codigo2 As String = c.BuscaCodigoPlanodeContasSubPlano
 
         cboplano.Text = codigo
-        cboplano.Text = codigo2
+        CboPlanodeContas.Text = codigo2
     End Sub
     Sub CarregaCodPlano2()
         Dim c As New Configuracoes
@@ -622,6 +629,11 @@ Public Class FrmFaturaMensal
         Dim pIdCliente = MdiPrincipal.lblIdCliente.Text
         Dim resultado As Boolean
         Dim c As New Configuracoes
+
+        If Not IsDate(pVencimento) Then
+            MsgBox("Informe uma data de vencimento válida", vbExclamation, "Cadastro")
+            Exit Sub
+        End If
 
         resultado = c.CadastraRecibo(pNomeCliente, pMesRef, pDescricao, pVencimento, pDesconto, pValor, pIdCliente)
         ' The receivable is created only after the receipt insert reports success.
