@@ -293,6 +293,7 @@ Public Class FrmFaturaPeldavio
         Dim dao As New Configuracoes
         Dim ver As Boolean
         ver = dao.PlanoRecebimento(vcto, fornecedor, Forma, planoDeContas, subplano, valor, situacao, cod1, cod2, idcliente)
+        If ver = False Then MsgBox("Cadastro do Contas a Receber Recusado!", 48, "Cadastro")
     End Sub
 
     Private Sub cboplano_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboplano.SelectedIndexChanged
@@ -330,7 +331,7 @@ Public Class FrmFaturaPeldavio
         subPlano = dao.BuscaCodigoPlanodeContasSubPlano
 
         cboplano.Text = plano
-        cboplano.Text = subPlano
+        CboPlanodeContas.Text = subPlano
     End Sub
     Sub CarregaCodPlano2()
         Dim dao As New Configuracoes
@@ -372,6 +373,8 @@ Public Class FrmFaturaPeldavio
                 .Text = RelatorioTitulo
                 .ShowDialog()
             End With
+            dialog.Dispose()
+            pd.Dispose()
         Catch ex As Exception
             MsgBox(ex.Message.ToString)
 
@@ -406,7 +409,9 @@ Public Class FrmFaturaPeldavio
         e.Graphics.DrawLine(CanetaDaImpressora, MargemEsquerda - 50, 60, MargemDireita + 50, 60)
         ' The logo file must exist at this fixed path. Image.FromFile throws if the file is
         ' missing.
-        e.Graphics.DrawImage(Image.FromFile("C:\LogoSYS\recibo1.jpg"), 20, 20)
+        Using logo As Image = Image.FromFile("C:\LogoSYS\recibo1.jpg")
+            e.Graphics.DrawImage(logo, 20, 20)
+        End Using
 
         Dim PosicaoX As Single
         Dim PosicaoY As Single = 200
@@ -509,6 +514,8 @@ Public Class FrmFaturaPeldavio
         Dim myRegion As New Region(RectFillRegion)
 
         e.Graphics.FillRegion(myBrush, myRegion)
+        myRegion.Dispose()
+        myBrush.Dispose()
         e.Graphics.DrawRectangle(CanetaDaImpressora, PosicaoX, (PosicaoY - 5), MargemDireita, 30)
         e.Graphics.DrawString("Id", FonteNegrito, Brushes.Black, MargemEsquerda - 50, PosicaoY, New StringFormat)
         e.Graphics.DrawString("Data", FonteNegrito, Brushes.Black, MargemEsquerda + 10, PosicaoY, New StringFormat)
@@ -574,7 +581,10 @@ Public Class FrmFaturaPeldavio
 
         ' Prepara a próxima página
 
-        If LinhaAtual > LinhasPorPagina Then e.HasMorePages = True Else e.HasMorePages = False
+        e.HasMorePages = False
+        For Each row As DataGridViewRow In gv.Rows
+            If row.Cells(0).Tag = 0 Then e.HasMorePages = True
+        Next
 
     End Sub
 
