@@ -150,7 +150,7 @@ Partial Class FrmFornecedor
         Me.txttelefonecelular.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txttelefonecelular.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txttelefonecelular.Location = New System.Drawing.Point(162, 201)
-        Me.txttelefonecelular.Mask = "(##)####-####"
+        Me.txttelefonecelular.Mask = "(##)#####-####"
         Me.txttelefonecelular.Name = "txttelefonecelular"
         Me.txttelefonecelular.Size = New System.Drawing.Size(129, 23)
         Me.txttelefonecelular.TabIndex = 13
@@ -268,19 +268,19 @@ Partial Class FrmFornecedor
         '
         Me.txtendereconumero.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtendereconumero.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txtendereconumero.Location = New System.Drawing.Point(559, 112)
+        Me.txtendereconumero.Location = New System.Drawing.Point(461, 112)
         Me.txtendereconumero.Name = "txtendereconumero"
         Me.txtendereconumero.Size = New System.Drawing.Size(88, 23)
-        Me.txtendereconumero.TabIndex = 8
+        Me.txtendereconumero.TabIndex = 7
         '
         'txtenderecocomplemento
         '
         Me.txtenderecocomplemento.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtenderecocomplemento.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txtenderecocomplemento.Location = New System.Drawing.Point(461, 112)
+        Me.txtenderecocomplemento.Location = New System.Drawing.Point(559, 112)
         Me.txtenderecocomplemento.Name = "txtenderecocomplemento"
         Me.txtenderecocomplemento.Size = New System.Drawing.Size(88, 23)
-        Me.txtenderecocomplemento.TabIndex = 7
+        Me.txtenderecocomplemento.TabIndex = 8
         '
         'txtcep
         '
