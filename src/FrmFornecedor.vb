@@ -23,9 +23,9 @@ Public Class FrmFornecedor
         contato = txtcontato.Text
         Dim cate As String = ComboBox1.Text
 
-        ' Required fields are checked on the controls, not on the built values. The street name
-        ' box and the category are not among them, so either may be saved empty.
-        If (txtnome.Text = "" Or txtlogradouro.Text = "" Or txtenderecocomplemento.Text = "" Or txtendereconumero.Text = "" Or txtbairro.Text = "" Or txtcidade.Text = "" Or txtcep.Text = "" Or txtuf.Text = "" Or txttelefonecomercial.Text = "" Or txttelefonecelular.Text = "" Or txtcontato.Text = "") Then
+        ' Required fields are checked on the controls, not on the built values. The category is
+        ' not among them, so it may be saved empty.
+        If (txtnome.Text = "" Or txtlogradouro.Text = "" Or txtendereco.Text = "" Or txtenderecocomplemento.Text = "" Or txtendereconumero.Text = "" Or txtbairro.Text = "" Or txtcidade.Text = "" Or txtcep.Text = "" Or txtuf.Text = "" Or txttelefonecomercial.Text = "" Or txttelefonecelular.Text = "" Or txtcontato.Text = "") Then
 
             MsgBox("Preencha todos os campos", MsgBoxStyle.Exclamation, "Validação de Campos")
 
