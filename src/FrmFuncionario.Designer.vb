@@ -189,7 +189,7 @@ Partial Class FrmFuncionario
         Me.txttelefonecelular.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txttelefonecelular.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txttelefonecelular.Location = New System.Drawing.Point(204, 244)
-        Me.txttelefonecelular.Mask = "(##)####-####"
+        Me.txttelefonecelular.Mask = "(##)#####-####"
         Me.txttelefonecelular.Name = "txttelefonecelular"
         Me.txttelefonecelular.Size = New System.Drawing.Size(151, 23)
         Me.txttelefonecelular.TabIndex = 14
@@ -416,7 +416,7 @@ Partial Class FrmFuncionario
         '
         'txtsalario
         '
-        Me.txtsalario.Location = New System.Drawing.Point(54, 411)
+        Me.txtsalario.Location = New System.Drawing.Point(285, 329)
         Me.txtsalario.Name = "txtsalario"
         Me.txtsalario.Size = New System.Drawing.Size(116, 21)
         Me.txtsalario.TabIndex = 18

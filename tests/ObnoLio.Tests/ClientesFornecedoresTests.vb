@@ -249,14 +249,14 @@ Public Class ClientesFornecedoresTests
         f.txtcidade.Text = "Santos"
         f.txtuf.Text = "SP"
         f.txttelefonecomercial.Text = "1332221000"
-        f.txttelefonecelular.Text = "1399990000"
+        f.txttelefonecelular.Text = "13999990000"
         f.txtsalario.Text = "2000"
 
         Dim msgs = Programa.Mensagens(Sub() f.Button1.PerformClick())
 
         CollectionAssert.AreEqual({"Cadastrado Realizado com sucesso"}, msgs)
         Dim t = Banco.Ler("SELECT cpf, Nome, cidade, telefone2 FROM TbFuncionario")
-        CollectionAssert.AreEqual({"111.444.777-35", "José Exemplo", "Santos", "(13)9999-0000"}, t.Rows(0).ItemArray)
+        CollectionAssert.AreEqual({"111.444.777-35", "José Exemplo", "Santos", "(13)99999-0000"}, t.Rows(0).ItemArray)
     End Sub
 
     <Test>
