@@ -32,8 +32,8 @@ Public Class FrmFuncionario
         Dim uf As String = txtuf.Text
         Dim fonecomer As String = txttelefonecomercial.Text
         Dim fonecelular As String = txttelefonecelular.Text
-        ' Every record is saved with this fixed value, whatever is entered on the form.
-        Dim comissao As String = "Vendedor"
+        ' Every record is saved with the department selected in the combo.
+        Dim comissao As String = cboSetor.Text
         Dim salario As String = txtsalario.Text
         Dim sucesso As Boolean
         Dim objconfig As New Configuracoes
@@ -45,6 +45,8 @@ Public Class FrmFuncionario
             txtuf.Text = "" Or txttelefonecomercial.Text = "" Or txttelefonecelular.Text = "") Then
 
             MsgBox("Preencha todos Campos", vbCritical, "Validação dos campos")
+        ElseIf Not objconfig.ValidaCPF(cpf) Then
+            MsgBox("CPF INVÁLIDO", vbCritical, "Validação dos campos")
         Else
 
             sucesso = objconfig.ModuloCadastroFuncionario(cpf, rg, nome, datanasc, endereco, bairro, cidade, uf, fonecomer, fonecelular, comissao, salario)
@@ -129,7 +131,7 @@ Public Class FrmFuncionario
     End Sub
 
     Private Sub txtcpf_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtcpf.LostFocus
-        ' The result is only shown in lblmsg. Button1_Click does not check it.
+        ' The result is shown in lblmsg. Button1_Click checks the CPF again before saving.
         ValidaCpf()
     End Sub
     Public Sub CarregaCep()

@@ -255,8 +255,8 @@ Public Class ClientesFornecedoresTests
         Dim msgs = Programa.Mensagens(Sub() f.Button1.PerformClick())
 
         CollectionAssert.AreEqual({"Cadastrado Realizado com sucesso"}, msgs)
-        Dim t = Banco.Ler("SELECT cpf, Nome, cidade, telefone2 FROM TbFuncionario")
-        CollectionAssert.AreEqual({"111.444.777-35", "José Exemplo", "Santos", "(13)99999-0000"}, t.Rows(0).ItemArray)
+        Dim t = Banco.Ler("SELECT cpf, Nome, cidade, telefone2, setor FROM TbFuncionario")
+        CollectionAssert.AreEqual({"111.444.777-35", "José Exemplo", "Santos", "(13)99999-0000", "Vendas"}, t.Rows(0).ItemArray)
     End Sub
 
     <Test>
