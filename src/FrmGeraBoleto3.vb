@@ -21,6 +21,7 @@ Public Class FrmGeraBoleto3
     Dim credencialsenha As String
     Dim porta As String
     Dim resultado As Boolean
+    Dim emailEnviado As Boolean
     Dim ds As DsCliente
     Public StrContadorMassa As String
     Dim MalaDireta As String
@@ -209,8 +210,8 @@ Public Class FrmGeraBoleto3
         If strNumeroBanco = "341" Then
             banco = "itau"
             ' The digit is compared as a number, so "0" and "00" both send an empty DigAg. A digit
-            ' that is not numeric raises a cast error here.
-            If DIGITOAGENCIA = 0 Then
+            ' that is empty or not numeric is sent as it is.
+            If IsNumeric(DIGITOAGENCIA) AndAlso CDbl(DIGITOAGENCIA) = 0 Then
                 url = "http://www.empresa.example/boletos/Bancos/bc.aspx" & "?vncdia=" & Codifica(dia) & "&vncMes=" & Codifica(mes) & "&ano=" & Codifica(ano) & "&CNPJ=" & Codifica(Cnpj) & "&RazaoSocial=" & Codifica(RazaoSocial) & "&Agencia=" & Codifica(Agencia) & "&DigAg=" & "" & "&Conta=" & Codifica(Conta) & "&DigCC=" & Codifica(DIGITOCONTA) & "&sSacadoCpf=" & Codifica(cpfSacado) & "&sSacado=" & Codifica(Sacado) & "&sSacadoEndereco=" & Codifica(endereco) & "&sSacadoBairro=" & Codifica(bairro) & "&sSacadoCidade=" & Codifica(cidade) & "&sSacadoCep=" & Codifica(cep) & "&sSacadoUF=" & Codifica(uf) & "&sNossoNumero=" & Codifica(nossonumero) & "&sNumeroDocumento=" & Codifica(sNumeroDocumento) & "&sValorBoleto=" & Codifica(valor) & "&StrCarteira=" & Codifica(StrCarteira) & "&sdescricao=" & Codifica(descricao)
 
             Else
@@ -236,6 +237,7 @@ Public Class FrmGeraBoleto3
     ''' </summary>
     Sub DisparaNetMail()
         Dim Mensagem As New System.Net.Mail.MailMessage
+        emailEnviado = False
         CarregaConfiguracaoMail()
         'Rodape
         RODAPE = "http://www.empresa.example/mailbag/rodape.png"
@@ -256,9 +258,14 @@ Public Class FrmGeraBoleto3
         Mensagem.SubjectEncoding = System.Text.Encoding.GetEncoding("ISO-8859-1")
         Mensagem.BodyEncoding = System.Text.Encoding.GetEncoding("ISO-8859-1")
         Mensagem.From = New System.Net.Mail.MailAddress(mailaddress)
-        ' An empty or malformed address throws here, outside the Try below, so the caller never
-        ' reaches baixa.
-        Mensagem.To.Add(New System.Net.Mail.MailAddress(email))
+        ' An empty or malformed address only shows a message, and the caller does not go on to SMS
+        ' or baixa.
+        Try
+            Mensagem.To.Add(New System.Net.Mail.MailAddress(email))
+        Catch ex As Exception
+            MsgBox("Erro ao Mandar Email", 48, "Erro ao enviar")
+            Exit Sub
+        End Try
         Mensagem.CC.Add(New System.Net.Mail.MailAddress("financeiro@empresa.example"))
         Mensagem.Subject = "Lembrete Sistema Peldavio"
         Mensagem.IsBodyHtml = True
@@ -285,8 +292,9 @@ Public Class FrmGeraBoleto3
         objSMailClientSmpt.Credentials = Basicauthenticationinfo
         'envia a mensagem
         Try
-            ' A send error only shows a message. Button2_Click still goes on to SMS and baixa.
+            ' A send error only shows a message, and Button2_Click then skips SMS and baixa.
             objSMailClientSmpt.Send(Mensagem)
+            emailEnviado = True
 
             MsgBox("E-mail Enviado com Sucesso", 48, "Lembrete Boleto")
         Catch ex As Exception
@@ -315,17 +323,21 @@ Public Class FrmGeraBoleto3
     End Sub
 
     ''' <summary>
-    ''' baixa runs last because it closes and disposes the form. The SMS is sent only when the box
-    ''' is checked and always after the mail attempt.
+    ''' baixa runs last, and only once the mail was sent, because it closes and disposes the form.
+    ''' The SMS is sent only when the box is checked and the mail was sent.
     ''' </summary>
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         If CKBOX.Checked = True Then
             DisparaNetMail()
-            SMS()
-            baixa()
+            If emailEnviado Then
+                SMS()
+                baixa()
+            End If
         Else
             DisparaNetMail()
-            baixa()
+            If emailEnviado Then
+                baixa()
+            End If
         End If
        
     End Sub
@@ -388,7 +400,7 @@ Public Class FrmGeraBoleto3
 
            
             Dim Encode = System.Text.Encoding.GetEncoding("utf-8")
-            Dim Reader As New System.IO.StreamReader(Strm, Encode)
+            Using Reader As New System.IO.StreamReader(Strm, Encode)
 
             Dim strHTML As String
            
@@ -398,6 +410,8 @@ Public Class FrmGeraBoleto3
 
             End While
             SstrPagina = strHTML
+            End Using
+            WebResp.Close()
             ' This is set only after a full read. If the request fails, the error is swallowed,
             ' SstrPagina keeps its old page, and the next call retries.
             strURLAnterior = URL
