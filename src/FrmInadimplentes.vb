@@ -58,6 +58,8 @@ Public Class FrmInadimplentes
 
         If bResposta = True Then
             MsgBox("Este Cliente estará bloqueado para realização de contratos", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Inadimplentes")
+            carregaidNumero = ""
+            Button1.Enabled = False
             ' Reloads the full list after the change so the grid shows the current state.
             CarregaClienteBom()
         Else
@@ -90,6 +92,8 @@ Public Class FrmInadimplentes
     End Sub
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
+        carregaidNumero = ""
+        Button1.Enabled = False
         CarregaGVcpf()
     End Sub
     Public Sub CarregaGVcpf()
@@ -133,6 +137,8 @@ Public Class FrmInadimplentes
 
     End Sub
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
+        carregaidNumero = ""
+        Button1.Enabled = False
         CarregaGVnomeCliente()
     End Sub
 End Class
