@@ -21,6 +21,7 @@ Public Class FrmLimpaInadimplentes
         Dim NomeCliente = New Configuracoes()
         ' A DBNull ID becomes an empty string, which keeps Button1 disabled; it starts disabled,
         ' so nothing can be saved before a row is picked.
+        If txtRelacaoCliente.CurrentRow Is Nothing Then Exit Sub
         carregaIdNumero = txtRelacaoCliente.CurrentRow.Cells(0).Value.ToString
         If carregaIdNumero = "" Then
             Button1.Enabled = False
