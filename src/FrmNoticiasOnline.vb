@@ -13,7 +13,7 @@ Public Class FrmNoticiasOnline
             reader.XmlResolver = Nothing
             ds.ReadXml(reader)
         End Using
-        Me.gv.DataSource = ds
+        Me.gv.DataSource = ds.Tables("item")
     End Sub
 
 
