@@ -104,7 +104,9 @@ Public Class FrmSMS
             CADASTRA(gv.CurrentRow.Cells(1).Value.ToString)
 
         Catch ex As Exception
-
+            MsgBox("Erro ao enviar: " & ex.Message, MsgBoxStyle.Critical, "SMS")
+        Finally
+            If SerialPort1.IsOpen Then SerialPort1.Close()
         End Try
 
     End Sub
@@ -153,7 +155,9 @@ Public Class FrmSMS
             CADASTRA(mensagem)
 
         Catch ex As Exception
-
+            MsgBox("Erro ao enviar: " & ex.Message, MsgBoxStyle.Critical, "SMS")
+        Finally
+            If SerialPort1.IsOpen Then SerialPort1.Close()
         End Try
     End Sub
     Sub SmsIpipi()
@@ -206,7 +210,7 @@ Public Class FrmSMS
             Smtpx.Send(Message)
             MsgBox("Mensagem Enviada com sucesso", MsgBoxStyle.Exclamation, "SMS")
         Catch ex As Exception
-
+            MsgBox("Erro ao enviar: " & ex.Message, MsgBoxStyle.Critical, "SMS")
         End Try
 
     End Sub
@@ -233,9 +237,9 @@ Public Class FrmSMS
         telefone = Replace(telefone, ".", "")
 
         ' e.g. "(13)9123-4567" becomes "1391234567", giving area code "13" and number "91234567".
-        ' Digits past the tenth are dropped.
+        ' Every digit after the area code goes into the number.
         Dim telefone1 As String = Mid(telefone, 1, 2)
-        Dim telefone2 As String = Mid(telefone, 3, 8)
+        Dim telefone2 As String = Mid(telefone, 3)
 
         txtddd.Text = telefone1
         txtnumero.Text = telefone2
