@@ -35,12 +35,11 @@ Public Class FrmSaldoInicial
     Private Sub FrmSaldoInicial_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim idCliente As Integer = MdiPrincipal.lblIdCliente.Text
         Dim config As New Configuracoes
+        CarregaBanco()
         Dim escolheBanco As String = cboBanco.Text
-        ' This runs before CarregaBanco binds the combo, so it gets the combo's text from before
-        ' any bank list is loaded.
+        ' This runs after CarregaBanco binds the combo, so it gets the selected bank's name.
         config.CarregaSaldoInicial(idCliente, escolheBanco)
         TextBox1.Text = config.gSaldoInicial
-        CarregaBanco()
         CarregaGVtodos()
     End Sub
 
@@ -58,11 +57,11 @@ Public Class FrmSaldoInicial
         Dim idCliente As Integer = MdiPrincipal.lblIdCliente.Text
         Dim config As New Configuracoes
         Dim AtulizaEntrada As Boolean
-        Dim itemSaldo As Decimal = TextBox1.Text
-        Dim itemData As DateTime = txtdataRec.Text
-        Dim tbanco As String = cboBanco.Text
 
         Try
+            Dim itemSaldo As Decimal = TextBox1.Text
+            Dim itemData As DateTime = txtdataRec.Text
+            Dim tbanco As String = cboBanco.Text
             ' The first cell of the selected grid row identifies the record to update, so the
             ' grid's first column must stay the id.
             Dim Ident As Integer = Gv.CurrentRow.Cells(0).Value.ToString
@@ -75,7 +74,7 @@ Public Class FrmSaldoInicial
             End If
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Saldo")
         End Try
 
     End Sub
