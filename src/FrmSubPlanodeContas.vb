@@ -36,10 +36,16 @@ Public Class FrmSubPlanodeContas
         If lbltotal.Text = 0 Then
             nnn = lbltotal.Text + 1
         Else
-            nnn = lbltotal.Text + 1
+            Dim maior As Integer = 0
+            For Each r As DataGridViewRow In gv.Rows
+                Dim cod As String = Convert.ToString(r.Cells(0).Value)
+                Dim n As Integer
+                If Integer.TryParse(cod.Substring(cod.LastIndexOf(".") + 1), n) AndAlso n > maior Then maior = n
+            Next
+            nnn = maior + 1
         End If
-        ' The new code is the account code, a dot, and the grid row count plus one. For example,
-        ' account "3" with 4 rows listed gives "3.5".
+        ' The new code is the account code, a dot, and the highest number listed plus one. For example,
+        ' account "3" with "3.4" as its highest listed code gives "3.5".
         Dim CDsub As String = (idnumero) & "." & (nnn)
 
         resp = cr.CadastroSubPlanodeConta(sub1, idP, CDsub, c, idcliente)
@@ -123,6 +129,7 @@ Public Class FrmSubPlanodeContas
 
             Dim BC As New Configuracoes
             ' Column 0 is the "Cod." column, the code passed to DeletaSubPlano.
+            If gv.CurrentRow Is Nothing Then Exit Sub
             Dim d As String = gv.CurrentRow.Cells(0).Value.ToString()
 
             Dim e As Boolean
