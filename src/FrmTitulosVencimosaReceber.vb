@@ -11,8 +11,8 @@ Public Class FrmTitulosVencimosaReceber
 
     ''' <summary>
     ''' Column indexes 0 to 5 follow the column order of TbReceber. They can only be set after
-    ''' DataSource has generated the columns. Any failure is swallowed, which leaves the grid and
-    ''' the totals as they were.
+    ''' DataSource has generated the columns. Any failure is shown to the user, and the grid and
+    ''' the totals stay as they were.
     ''' </summary>
     Sub carregagrid()
 
@@ -46,7 +46,7 @@ Public Class FrmTitulosVencimosaReceber
             lbltotal.Text = gv.Rows.Count.ToString
 
         Catch ex As Exception
-
+            MsgBox(ex.Message.ToString)
         End Try
 
 
@@ -100,6 +100,8 @@ Public Class FrmTitulosVencimosaReceber
                 .Text = RelatorioTitulo
                 .ShowDialog()
             End With
+            Visualizar.Dispose()
+            Docto.Dispose()
         Catch ex As Exception
             MsgBox(ex.Message.ToString)
         End Try
@@ -158,6 +160,8 @@ Public Class FrmTitulosVencimosaReceber
         Dim Rec As New Rectangle(CInt(MargemEsquerda - 40), 135, CInt(MargemDireita - 40), 30)
         Dim Regiao As New Region(Rec)
         e.Graphics.FillRegion(Cinza, Regiao)
+        Regiao.Dispose()
+        Cinza.Dispose()
         e.Graphics.DrawRectangle(CanetaDaImpressora, MargemEsquerda - 40, 135, MargemDireita - 40, 30)
         e.Graphics.DrawString("Data", FonteNegrito, Brushes.Black, MargemEsquerda - 35, 135 + 7, New StringFormat)
         e.Graphics.DrawString("Descrição", FonteNegrito, Brushes.Black, MargemEsquerda + 70, 135 + 7, New StringFormat)
@@ -175,7 +179,7 @@ Public Class FrmTitulosVencimosaReceber
                 PosicaoDaLinha = MargemSuperior + (LinhaAtual * EspacoEntreLinhas.GetHeight(e.Graphics))
                 e.Graphics.DrawLine(CanetaDaImpressora, MargemEsquerda - 40, PosicaoDaLinha + 65, MargemDireita + 20, PosicaoDaLinha + 65)
                 Dim valor As String = linha.Cells(0).Value.ToString
-                valor = Format(Now, "dd/MM/yyyy")
+                valor = Format(CDate(valor), "dd/MM/yyyy")
                 e.Graphics.DrawString(valor, FonteNormal, Brushes.Black, MargemEsquerda - 33, PosicaoDaLinha + 70, New StringFormat)
                 e.Graphics.DrawString(linha.Cells(1).Value.ToString, FonteNormal, Brushes.Black, MargemEsquerda + 70, PosicaoDaLinha + 70, New StringFormat)
                 e.Graphics.DrawString(linha.Cells(2).Value.ToString, FonteNormal, Brushes.Black, MargemEsquerda + 420, PosicaoDaLinha + 70, New StringFormat)
@@ -189,9 +193,9 @@ Public Class FrmTitulosVencimosaReceber
             End While
         Next
         PaginaActual += 1
-        ' More pages are requested only when the counter passed the limit. With a fractional limit
+        ' More pages are requested only when the counter reached the limit. With a fractional limit
         ' such as 34.3, the loop stops at 35.
-        If LinhaAtual > LinhasPorPagina Then
+        If LinhaAtual >= LinhasPorPagina Then
             e.HasMorePages = True
         Else
             e.HasMorePages = False
@@ -208,8 +212,9 @@ Public Class FrmTitulosVencimosaReceber
     Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
 
         ' The id comes from column 6 of the selected row via gv_CellEnter. If the field is empty,
-        ' this conversion throws.
-        Dim idnumero As Integer = txtidnumero.Text
+        ' nothing is saved.
+        Dim idnumero As Integer
+        If Not Integer.TryParse(txtidnumero.Text, idnumero) Then Exit Sub
         Dim data As String = txtdata.Text
         Dim descricao As String = txtDescricao.Text
         Dim valor As String = txtValor.Text
@@ -237,6 +242,10 @@ Public Class FrmTitulosVencimosaReceber
 
         End If
 
+    End Sub
+
+    Private Sub txtDescricao_TextChanged(sender As Object, e As EventArgs) Handles txtDescricao.TextChanged
+        Button5.Enabled = True
     End Sub
 
     Private Sub gv_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles gv.CellContentClick
