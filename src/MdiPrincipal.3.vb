@@ -91,9 +91,13 @@ Partial Public Class MdiPrincipal
 
         ' FileCopy replaces any earlier DBBACKUP.mdb, so only the latest backup is kept. If the
         ' copy throws, the success message below is never shown.
-        FileCopy(path & "\Information Sources\portfolioDB.mdb", "C:\Program Files\PortfolioGen2.0\DBBACKUP.mdb")
+        Try
+            FileCopy(path & "\Information Sources\portfolioDB.mdb", "C:\Program Files\PortfolioGen2.0\DBBACKUP.mdb")
 
-        MsgBox("Backup Successful")
+            MsgBox("Backup Successful")
+        Catch ex As Exception
+            MsgBox("Backup failed: " & ex.Message, MsgBoxStyle.Exclamation)
+        End Try
     End Sub
 
     Public Sub RestaurarBackup()
@@ -105,9 +109,13 @@ Partial Public Class MdiPrincipal
         dr = MessageBox.Show("Restoring the database will erase any changes you have made since you last backup. Are you sure you want to do this?", "Confirm Delete", MessageBoxButtons.OKCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
 
         If dr = Windows.Forms.DialogResult.OK Then
-            FileCopy("C:\Program Files\PortfolioGen2.0\DBBACKUP.mdb", path & "\Information Sources\portfolioDB.mdb")
+            Try
+                FileCopy("C:\Program Files\PortfolioGen2.0\DBBACKUP.mdb", path & "\Information Sources\portfolioDB.mdb")
 
-            MsgBox("Restore Successful")
+                MsgBox("Restore Successful")
+            Catch ex As Exception
+                MsgBox("Restore failed: " & ex.Message, MsgBoxStyle.Exclamation)
+            End Try
         End If
 
     End Sub
@@ -152,9 +160,9 @@ Partial Public Class MdiPrincipal
     Private Sub DesligarComputadorToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DesligarComputadorToolStripMenuItem.Click
 
 
-        ' -l logs the current user off rather than shutting down, and -f closes running programs
+        ' -s shuts the computer down, and -f closes running programs
         ' without letting them ask to save.
-        Shell("shutdown -l -f")
+        Shell("shutdown -s -f")
     End Sub
 
     Private Sub SairToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles SairToolStripMenuItem1.Click, sai_app.Click
