@@ -329,7 +329,7 @@ Public Class FrmCalculoFundoPromocao
         b = c1.BuscaCodigoPlanodeContasSubPlano
 
         cboplano.Text = a
-        cboplano.Text = b
+        CboPlanodeContas.Text = b
 
         '----------------------
 
