@@ -1,8 +1,8 @@
-' Missing screens, part 2: each screen opened from its menu and used once.
+' Consultations, statements, boletos and invoices: each screen opened from its menu and used once.
 Imports ObnoLio
 
 <TestFixture>
-Public Class TelasFaltantes2Tests
+Public Class ConsultasExtratosEFaturasTests
     <TearDown>
     Public Sub Fechar()
         Programa.Fechar()
