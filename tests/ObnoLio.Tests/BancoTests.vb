@@ -1,4 +1,4 @@
-' The bank ledger (#61), the bank statement by period (#64) and the daily payables digest (#83).
+' The bank ledger, the bank statement by period and the daily payables digest.
 
 <TestFixture>
 Public Class BancoTests

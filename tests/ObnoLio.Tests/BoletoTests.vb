@@ -1,4 +1,4 @@
-' Boletos in bulk (Fatura em Massa, #48) and the boleto printed, e-mailed and sent by SMS (#41).
+' Boletos in bulk (Fatura em Massa) and the boleto printed, e-mailed and sent by SMS.
 Imports System.Reflection
 
 <TestFixture>

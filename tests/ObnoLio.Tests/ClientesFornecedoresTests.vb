@@ -1,5 +1,5 @@
 ' Customers, defaulters, envelopes, the CNPJ look-up, suppliers, employees, banks and the setup
-' screens (jobs #5-#12, #58, #59, #60, #66, #67, #70, #81, #84), each opened from its menu.
+' screens, each opened from its menu.
 Imports System.IO
 Imports System.Reflection
 Imports ObnoLio

@@ -1,4 +1,4 @@
-' Payables and issued cheques (jobs #14-#16, #18-#30 of shared/jobs.md), through their menus.
+' Payables and issued cheques, through their menus.
 <TestFixture>
 Public Class ContasPagarTests
     Private ReadOnly Venc As Date = #1/15/2030#
@@ -239,7 +239,7 @@ Public Class ContasPagarTests
         CollectionAssert.AreEqual({"Internet", "Luz"}, Banco.Ler("SELECT Descrição FROM TbOnlineBalancete WHERE IdAdmin=@p0 AND banco=@p1 ORDER BY Descrição", 1, "Banco do Brasil").Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString))
         CollectionAssert.AreEqual({"200,00"}, Banco.Ler("SELECT ValorCheque FROM TbChequeEmitidos WHERE NumeroCheque='555' AND IdAdmin=@p0", 1).Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString))
 
-        ' The payments extract (#62) and the statement's paid side (#64) show them on the payment date.
+        ' The payments extract and the statement's paid side show them on the payment date.
         Telas.MdiPrincipal.ExtratoPagamentosToolStripMenuItem.PerformClick()
         Dim x = Telas.FrmExtratoPagamentos
         x.data1.Value = Pago

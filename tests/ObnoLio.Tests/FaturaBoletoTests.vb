@@ -1,4 +1,4 @@
-' Invoices (#43, #45) and boletos (#40), through the program's own forms.
+' Invoices and boletos, through the program's own forms.
 
 <TestFixture>
 Public Class FaturaBoletoTests

@@ -1,4 +1,4 @@
-' Jobs #56, #57 (marketing call lists), #72 (background colour), #74 (calendar), #75 (backup).
+' Marketing call lists, the background colour, the calendar and the backup.
 Imports System.IO
 
 <TestFixture>

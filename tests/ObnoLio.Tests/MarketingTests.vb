@@ -1,4 +1,4 @@
-' Marketing calls and the look-up they open (jobs #55 and #11 of shared/jobs.md).
+' Marketing calls and the look-up they open.
 <TestFixture>
 Public Class MarketingTests
     <TearDown>
@@ -24,7 +24,7 @@ Public Class MarketingTests
         CollectionAssert.AreEqual({"Cadastro realizado com Sucesso!"}, msgs)
         Dim m = Banco.Ler("SELECT Atendente, DataAtendimento, CktipoCliente, Cliente, Responsavel, Obs, CkRetorno, DataRetorno, Telefone1, telefone2 FROM TbMkt").Rows(0)
         CollectionAssert.AreEqual({"admin", Today, "Cliente", "Padaria Exemplo", "Maria", "Quer orçamento", "true", "20/05/2030", "(13)3222-1000", "(13)9123-4567"}, m.ItemArray)
-        ' Its CNPJ button opens the online look-up that registers a customer (#11).
+        ' Its CNPJ button opens the online look-up that registers a customer.
         f.Button1.PerformClick()
         Assert.IsTrue(Telas.FrmApoioCNPJ.Visible)
     End Sub

@@ -1,4 +1,4 @@
-' Receivables (#31-#35, #37-#39) and the cash entry (#49), through the program's own forms.
+' Receivables and the cash entry, through the program's own forms.
 
 <TestFixture>
 Public Class ReceberTests

@@ -1,4 +1,4 @@
-' SMS through the GSM modem (job #46 of shared/jobs.md).
+' SMS through the GSM modem.
 
 <TestFixture>
 Public Class SmsTests

@@ -1,5 +1,4 @@
-' Tasks (jobs #51 to #54 of shared/jobs.md): open one and e-mail it, list, update and delete the
-' pending and the solved ones.
+' Tasks: open one and e-mail it, list, update and delete the pending and the solved ones.
 <TestFixture>
 Public Class TarefasTests
     <TearDown>
