@@ -1,5 +1,4 @@
 Imports System.Net
-Imports System.Linq
 
 Public Class FrmApoioCNPJ
     ''' <summary>

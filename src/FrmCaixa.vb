@@ -1,5 +1,4 @@
 Imports System.Drawing.Printing
-Imports System.Linq
 
 Public Class FrmCaixa
     Private cr As New Configuracoes

@@ -1,5 +1,4 @@
 Imports System.Drawing.Printing
-Imports System.Linq
 Public Class FrmConsultaContasPagas
     Dim cr As New Configuracoes
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
