@@ -140,7 +140,7 @@ Public Class frmDemostrativoContasPagar
                 Dim SmtpMail As New SmtpClient
                 SmtpMail.Host = My.Settings.SmtpDemonstrativo
                 SmtpMail.Port = 25
-                Dim login As New System.Net.NetworkCredential("pridelor@sistema.example", "SMTP_PASSWORD")
+                Dim login As New System.Net.NetworkCredential("pridelor@sistema.example", My.Settings.SmtpDemonstrativoSenha)
                 SmtpMail.Credentials = login
                 Dim Conectado As Boolean
                 ' Checked once per recipient. Offline, the warning shows once per valid address,

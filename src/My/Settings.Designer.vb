@@ -50,6 +50,15 @@ Namespace My
                 Return CType(Me("SmtpDemonstrativo"),String)
             End Get
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public ReadOnly Property SmtpDemonstrativoSenha() As String
+            Get
+                Return CType(Me("SmtpDemonstrativoSenha"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 
