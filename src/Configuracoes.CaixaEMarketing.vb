@@ -346,14 +346,14 @@ Partial Public Class Configuracoes
 
         End Try
     End Function
-    Public Function CadastraMKT(ByVal Atendente As String, ByVal DataAtendimento As Date, ByVal CktipoCliente As String, ByVal Cliente As String, ByVal Responsavel As String, ByVal obs As String, ByVal CkRetorno As String, ByVal DataRetorno As String, ByVal telefone1 As String, ByVal telefone2 As String)
+    Public Function CadastraMKT(ByVal Atendente As String, ByVal DataAtendimento As Date, ByVal CktipoCliente As String, ByVal Cliente As String, ByVal Responsavel As String, ByVal obs As String, ByVal CkRetorno As String, ByVal DataRetorno As String, ByVal telefone1 As String, ByVal telefone2 As String, ByVal IdAdmin As String)
 
         Dim dadosParaConexao As New SqlConnection(dados)
 
         dadosParaConexao.Open()
 
         Try
-            sql = "Insert INTO TbMkt(Atendente,DataAtendimento,CktipoCliente,Cliente,Responsavel,obs,CkRetorno,DataRetorno,telefone1,telefone2)values(@Atendente,@DataAtendimento,@CktipoCliente,@Cliente,@Responsavel,@obs,@CkRetorno,@DataRetorno,@telefone1,@telefone2)"
+            sql = "Insert INTO TbMkt(Atendente,DataAtendimento,CktipoCliente,Cliente,Responsavel,obs,CkRetorno,DataRetorno,telefone1,telefone2,IdAdmin)values(@Atendente,@DataAtendimento,@CktipoCliente,@Cliente,@Responsavel,@obs,@CkRetorno,@DataRetorno,@telefone1,@telefone2,@IdAdmin)"
             Dim Comando_SQL As New SqlCommand(sql, dadosParaConexao)
             Comando_SQL.Parameters.AddWithValue("@Atendente", Atendente)
             Comando_SQL.Parameters.AddWithValue("@DataAtendimento", DataAtendimento)
@@ -370,6 +370,7 @@ Partial Public Class Configuracoes
             Comando_SQL.Parameters.AddWithValue("@DataRetorno", DataRetorno)
             Comando_SQL.Parameters.AddWithValue("@telefone1", telefone1)
             Comando_SQL.Parameters.AddWithValue("@telefone2", telefone2)
+            Comando_SQL.Parameters.AddWithValue("@IdAdmin", IdAdmin)
 
             Comando_SQL.ExecuteNonQuery()
             Return True

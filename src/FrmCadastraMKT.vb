@@ -118,7 +118,7 @@ Public Class FrmCadastraMKT
         End If
 
         ' CDate throws if txtdata no longer holds a date the current culture can parse.
-        Dim RET As Boolean = CBool(cr.CadastraMKT(atendimento, CDate(dataatend), tipocliente, cliente, responsavel, obs, flag, data, telefone, telefone2))
+        Dim RET As Boolean = CBool(cr.CadastraMKT(atendimento, CDate(dataatend), tipocliente, cliente, responsavel, obs, flag, data, telefone, telefone2, IdAdmin))
 
         If RET = True Then
             MsgBox("Cadastro realizado com Sucesso!", MsgBoxStyle.Exclamation, "MKT")

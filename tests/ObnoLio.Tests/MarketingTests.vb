@@ -24,6 +24,11 @@ Public Class MarketingTests
         CollectionAssert.AreEqual({"Cadastro realizado com Sucesso!"}, msgs)
         Dim m = Banco.Ler("SELECT Atendente, DataAtendimento, CktipoCliente, Cliente, Responsavel, Obs, CkRetorno, DataRetorno, Telefone1, telefone2 FROM TbMkt").Rows(0)
         CollectionAssert.AreEqual({"admin", Today, "Cliente", "Padaria Exemplo", "Maria", "Quer orçamento", "true", "20/05/2030", "(13)3222-1000", "(13)9123-4567"}, m.ItemArray)
+        ' The call belongs to the firm, so its search by client finds it.
+        Dim c = Programa.Abrir(Of ObnoLio.FrmConsultaMKTporRetorno)(Telas.MdiPrincipal.ConsultarComRetornoToolStripMenuItem)
+        c.txtCliente.Text = "Pada"
+        c.Button3.PerformClick()
+        Assert.AreEqual("1", c.lbltotal.Text)
         ' Its CNPJ button opens the online look-up that registers a customer.
         f.Button1.PerformClick()
         Assert.IsTrue(Telas.FrmApoioCNPJ.Visible)
