@@ -137,6 +137,8 @@ Partial Public Class Configuracoes
             Return True
         Catch ex As Exception
 
+        Finally
+            conection.Close()
         End Try
     End Function
 
@@ -189,6 +191,8 @@ Partial Public Class Configuracoes
             Return ds
         Catch ex As Exception
 
+        Finally
+            conection.Close()
         End Try
     End Function
     ''' <summary>
@@ -299,7 +303,7 @@ Partial Public Class Configuracoes
     ''' <summary>
     ''' Only the listed columns are filled into ds.TbCliente.
     ''' </summary>
-    Function BuscaClientePorNome(Nome As String) As DsCliente
+    Function BuscaClientePorNome(Nome As String, IdAdmin As String) As DsCliente
         Dim ds As New DsCliente
         Dim conection As New SqlConnection(dados)
         Try
@@ -311,6 +315,7 @@ Partial Public Class Configuracoes
             sql = "SELECT IdNumero, contato, Nome, responsavel, Endereco, Bairro, Cidade, Uf, Telefone1, telefone2, Email, obs FROM TbCliente WHERE Nome LIKE @nome + N'%' and IdAdmin=@IdAdmin order by nome"
             Dim comando As New SqlCommand(sql, conection)
             comando.Parameters.AddWithValue("@nome", Nome)
+            comando.Parameters.AddWithValue("@IdAdmin", IdAdmin)
             Dim sda As New SqlDataAdapter(comando)
             sda.Fill(ds.TbCliente)
             Return ds
