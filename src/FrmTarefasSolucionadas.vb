@@ -27,8 +27,8 @@ Public Class FrmTarefasSolucionadas
 
         If (opcao = MsgBoxResult.Yes) Then
             Dim c As Configuracoes = New Configuracoes
-            ' A selected row is required; with an empty grid CurrentRow is Nothing and this line
-            ' throws, since deleta has no handler. The id is read only after the user confirms.
+            ' The id is read only after the user confirms; an empty grid has no row to delete.
+            If gv.CurrentRow Is Nothing Then Exit Sub
             Dim pid As String = gv.CurrentRow.Cells(0).Value.ToString()
 
             Dim deletacliente = c.DeletaTarefasSolucionada(pid)
@@ -171,8 +171,8 @@ Public Class FrmTarefasSolucionadas
     End Sub
 
     ''' <summary>
-    ''' Saves the status in cboStatus for the current row, reloads the filtered grid and, on
-    ''' success, emails the person in charge.
+    ''' Saves the status in cboStatus for the current row and, on success, emails the person in
+    ''' charge and reloads the filtered grid.
     ''' </summary>
     Public Sub atualizaStatus()
         ' This needs a current row whose first cell holds numeric text, or the implicit
@@ -188,19 +188,18 @@ Public Class FrmTarefasSolucionadas
         ' This local shadows the form field resultado, which CarregaConfiguracaoMail sets.
         Dim resultado As Boolean = buscacategoria.MudaStatus(idchat, status, idempresa, solicitante, descricao)
 
-        ' CarregaGVFiltrada below calls carregaCampos, which rewrites cboStatus, txtdata,
-        ' txtDescricao and txtcategoria from whichever row is current after the reload. The status
-        ' test and the email body therefore use that row, not the values just saved. On an empty
-        ' result cboStatus is cleared and no email goes out.
+        ' The e-mail goes out before CarregaGVFiltrada, whose carregaCampos rewrites cboStatus,
+        ' txtdata, txtDescricao and txtcategoria from whichever row is current after the reload, so
+        ' the status test and the email body use the values just saved.
         If (resultado = True) Then
             MsgBox("Status Atualizado Com Sucesso !")
-            CarregaGVFiltrada()
             If (cboStatus.Text = "Pendente") Then
 
                 disparaEmaiPendete()
             ElseIf (cboStatus.Text = "Solucionado") Then
                 disparaEmaiSolucionado()
             End If
+            CarregaGVFiltrada()
 
         Else
             MsgBox("Status Recusado !")
@@ -220,13 +219,14 @@ Public Class FrmTarefasSolucionadas
 
         Dim enviara As String
 
-        ' Only the two single-person entries of cboResp map to a recipient. For any other text,
-        ' including the combined default entry, enviara stays Nothing and envir.Trim() throws
-        ' NullReferenceException.
+        ' Each single-person entry of cboResp maps to its own recipient. Any other text, including
+        ' the combined default entry, goes to both addresses.
         If (cboResp.Text = "Rafael") Then
             enviara = ("responsavel1@empresa.example")
         ElseIf (cboResp.Text = "Juliana") Then
             enviara = ("responsavel2@empresa.example")
+        Else
+            enviara = ("responsavel1@empresa.example,responsavel2@empresa.example")
         End If
 
         Dim envir As String
@@ -250,10 +250,11 @@ Public Class FrmTarefasSolucionadas
         ' Latin-1 are replaced during encoding.
         message.SubjectEncoding = System.Text.Encoding.GetEncoding("ISO-8859-1")
         message.BodyEncoding = System.Text.Encoding.GetEncoding("ISO-8859-1")
-        ' MailAddress throws if the configured sender or the recipient is empty or not a valid
-        ' address.
+        ' MailAddress throws if the configured sender is empty or not a valid address, and To.Add
+        ' if a recipient is not.
         message.From = New System.Net.Mail.MailAddress(mailaddress)
-        message.To.Add(New System.Net.Mail.MailAddress(envir))
+        ' A comma-separated string adds each address as its own recipient.
+        message.To.Add(envir)
 
         Dim categoriatip As String = txtcategoria.Text
         Dim tipoalinea As String = ""
@@ -292,6 +293,8 @@ Public Class FrmTarefasSolucionadas
             enviara = ("responsavel1@empresa.example")
         ElseIf (cboResp.Text = "Juliana") Then
             enviara = ("responsavel2@empresa.example")
+        Else
+            enviara = ("responsavel1@empresa.example,responsavel2@empresa.example")
         End If
 
         envir = enviara
@@ -310,7 +313,7 @@ Public Class FrmTarefasSolucionadas
         message.SubjectEncoding = System.Text.Encoding.GetEncoding("ISO-8859-1")
         message.BodyEncoding = System.Text.Encoding.GetEncoding("ISO-8859-1")
         message.From = New System.Net.Mail.MailAddress(mailaddress)
-        message.To.Add(New System.Net.Mail.MailAddress(envir))
+        message.To.Add(envir)
 
         Dim categoriatip As String = txtcategoria.Text
         Dim tipoalinea As String = ""

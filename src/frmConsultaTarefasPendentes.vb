@@ -23,7 +23,8 @@ Public Class frmConsultaTarefasPendentes
     Public Sub deleta()
         If MsgBox("Deseja Excluir este item ?", vbYesNo, "Excluir") = vbYes Then
             Dim p As New Configuracoes
-            ' Column 0 is the task ID, and with no current row this line throws outside any Try.
+            ' Column 0 is the task ID; with an empty grid there is no current row to delete.
+            If gv.CurrentRow Is Nothing Then Exit Sub
             Dim pk As String = gv.CurrentRow.Cells(0).Value.ToString
             Dim resp As Boolean = p.DeletaTarefas(pk)
 

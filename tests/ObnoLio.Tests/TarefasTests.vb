@@ -58,6 +58,11 @@ Public Class TarefasTests
         CollectionAssert.AreEqual({"Deseja Excluir este item ?", "Cadastro Excluido com Sucesso"}, msgs)
         CollectionAssert.AreEqual({"Paula"}, Banco.Ler("SELECT responsavel FROM TbChatTarefa").Rows.Cast(Of DataRow).Select(Function(r) r(0)))
         Assert.AreEqual("1", f.lblquant.Text)
+        ' With nothing listed, a confirmed delete deletes nothing and the screen stays open.
+        f.Button1.PerformClick()
+        Assert.AreEqual("0", f.lblquant.Text)
+        CollectionAssert.AreEqual({"Deseja Excluir este item ?"}, Programa.Mensagens(Sub() f.Button2.PerformClick()))
+        Assert.AreEqual(1, Banco.Ler("SELECT * FROM TbChatTarefa").Rows.Count)
     End Sub
 
     <Test>
@@ -106,5 +111,10 @@ Public Class TarefasTests
 
         CollectionAssert.AreEqual({"Deseja Excluir este item ?", "Cadastro Excluido com Sucesso"}, msgs)
         CollectionAssert.AreEqual({"Juliana"}, Banco.Ler("SELECT responsavel FROM TbChatTarefa").Rows.Cast(Of DataRow).Select(Function(r) r(0)))
+        ' With nothing listed, a confirmed delete deletes nothing and the screen stays open.
+        f.Button1.PerformClick()
+        Assert.AreEqual("0", f.lblquant.Text)
+        CollectionAssert.AreEqual({"Deseja Excluir este item ?"}, Programa.Mensagens(Sub() f.Button2.PerformClick()))
+        Assert.AreEqual(1, Banco.Ler("SELECT * FROM TbChatTarefa").Rows.Count)
     End Sub
 End Class
