@@ -41,7 +41,11 @@ Public Class FrmDadosEmpresasOnline
     ''' Every time the field loses focus, a new online lookup runs.
     ''' </summary>
     Private Sub TextBox1_LostFocus(sender As Object, e As EventArgs) Handles txtCnpj.LostFocus
-        BuscaEmpresa(txtCnpj.Text)
+        Try
+            BuscaEmpresa(txtCnpj.Text)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
     End Sub
 
     Private Sub TextBox1_TextChanged(sender As Object, e As EventArgs) Handles txtCnpj.TextChanged
