@@ -239,6 +239,7 @@ Partial Public Class MdiPrincipal
         Serial = objConf.BuscaSerial(ativado)
 
         nomeEmpresa = objConf.gNomeEmpresa
+        ID_Cliente = objConf.gIdClienteEmpresa
         lblNomeEmpresa.Text = nomeEmpresa
         lblIdCliente.Text = ID_Cliente
 
