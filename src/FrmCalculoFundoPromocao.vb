@@ -4,6 +4,7 @@ Public Class FrmCalculoFundoPromocao
     Dim cr As New Configuracoes
     Public CalculoFundoPromocaoidnumero As String
     Public CalculoCondominioIdnumero As String
+    Dim valorComTarifa As String
 
     Private Sub FrmCalculoFundoPromocao_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
@@ -276,9 +277,9 @@ Public Class FrmCalculoFundoPromocao
 
 
     ''' <summary>
-    ''' Each time focus leaves this box, the fee is added again. For example, 100,00 becomes 103,50
-    ''' and then 107,00. Non-numeric or empty text throws in FormatNumber, which leaves the box
-    ''' unchanged and adds no fee.
+    ''' When focus leaves this box with a new value, the fee is added once. For example, 100,00
+    ''' becomes 103,50, and leaving it again with 103,50 adds nothing. Non-numeric or empty text
+    ''' throws in FormatNumber, which leaves the box unchanged and adds no fee.
     ''' </summary>
     Private Sub txtvalor_LostFocus(sender As Object, e As EventArgs) Handles txtvalor.LostFocus
         Try
@@ -286,7 +287,8 @@ Public Class FrmCalculoFundoPromocao
             txtvalor.BackColor = Color.Blue
             txtvalor.ForeColor = Color.White
 
-            somatarifa()
+            If txtvalor.Text <> valorComTarifa Then somatarifa()
+            valorComTarifa = FormatNumber(txtvalor.Text, 2)
 
         Catch ex As Exception
 
@@ -441,6 +443,7 @@ Public Class FrmCalculoFundoPromocao
         If resp = MsgBoxResult.Yes Then
 
             Dim dados As New Configuracoes
+            If gv.CurrentRow Is Nothing Then Exit Sub
             Dim ID As String = gv.CurrentRow.Cells(0).Value.ToString
 
             ret = dados.DeletaBoleto(ID)

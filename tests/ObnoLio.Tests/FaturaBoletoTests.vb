@@ -61,7 +61,11 @@ Public Class FaturaBoletoTests
         Dim f = Telas.FrmCalculoFundoPromocao
         f.cboCliente.Text = "Cliente Um"
         f.txtdata.Value = #6/15/2027#
-        f.txtvalor.Text = "203,50"
+        ' Leaving the value box adds the collection fee (3,50) once, however often it is left.
+        f.txtvalor.Text = "200"
+        Sair(f.txtvalor)
+        Sair(f.txtvalor)
+        Assert.AreEqual("203,50", f.txtvalor.Text)
         f.Button1.PerformClick()
 
         Dim boleto = Banco.Ler("SELECT Sacado, Valor, Status FROM TbBoletoFundoPromocao WHERE IdAdmin=@p0", 1)
@@ -73,6 +77,8 @@ Public Class FaturaBoletoTests
         f.gv.CurrentCell = f.gv.Rows(0).Cells(0)
         Assert.Contains("Cadastro Excluido com Sucesso", Programa.Mensagens(Sub() f.Button4.PerformClick()))
         Assert.AreEqual(0, Banco.Ler("SELECT * FROM TbBoletoFundoPromocao").Rows.Count)
+        ' Confirming the delete again on the empty list deletes nothing and stays open.
+        CollectionAssert.AreEqual({"Deseja Excluir este item ?"}, Programa.Mensagens(Sub() f.Button4.PerformClick()))
         Assert.AreEqual(0, f.gv.Rows.Count)
     End Sub
 End Class
