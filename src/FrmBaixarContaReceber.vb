@@ -225,6 +225,7 @@ Public Class FrmBaixarContaReceber
     Private Sub Gv_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles Gv.CellClick
 
         ' txtCod is set first because CarregaBotaoPagamento and CarregaLancamento both read it.
+        If Gv.CurrentRow Is Nothing Then Exit Sub
         Dim ocod As String = Gv.CurrentRow.Cells(6).Value.ToString
         txtCod.Text = ocod
 

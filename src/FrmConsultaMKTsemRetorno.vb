@@ -25,6 +25,7 @@ Public Class FrmConsultaMKTsemRetorno
 
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
         If MsgBox("Deseja Excluir este item ?", MsgBoxStyle.YesNo, "Excluir") = MsgBoxResult.Yes Then
+            If gv.CurrentRow Is Nothing Then Exit Sub
             Dim idmkt As String = gv.CurrentRow.Cells(0).Value.ToString
             If cr.Deletamkt(idmkt) = True Then
                 MsgBox("Cadastro Excluido com Sucesso", MsgBoxStyle.Exclamation, "Excluir")

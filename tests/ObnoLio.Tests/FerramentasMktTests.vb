@@ -40,6 +40,8 @@ Public Class FerramentasMktTests
         CollectionAssert.AreEqual({"Deseja Excluir este item ?", "Cadastro Excluido com Sucesso"}, msgs)
         Assert.AreEqual(0, f.gv.Rows.Count)
         Assert.AreEqual(1, Banco.Ler("SELECT * FROM TbMkt").Rows.Count)
+        ' Confirming the delete again on the empty list deletes nothing and stays open.
+        CollectionAssert.AreEqual({"Deseja Excluir este item ?"}, Programa.Mensagens(Sub() f.Button4.PerformClick()))
     End Sub
 
     <Test>
@@ -61,6 +63,12 @@ Public Class FerramentasMktTests
 
         Assert.AreEqual(1, f.gv.Rows.Count)
         Assert.AreEqual("Bruno Lima", Banco.Ler("SELECT Cliente FROM TbMkt WHERE CkRetorno='true'").Rows(0)(0))
+        ' With nothing listed for a day, a confirmed delete deletes nothing.
+        f.data1.Value = Today.AddDays(5)
+        f.Button1.PerformClick()
+        Assert.AreEqual("0", f.lbltotal.Text)
+        CollectionAssert.AreEqual({"Deseja Excluir este item ?"}, Programa.Mensagens(Sub() f.Button4.PerformClick()))
+        Assert.AreEqual(1, Banco.Ler("SELECT * FROM TbMkt WHERE CkRetorno='true'").Rows.Count)
     End Sub
 
     <Test>
