@@ -75,6 +75,7 @@ Public Class ConsultasContasRecebidasPeriodo
             Dim cr As New Configuracoes
 
             ' Column 6 holds the record id.
+            If gv.CurrentRow Is Nothing Then Exit Sub
             Dim iddoitem = gv.CurrentRow.Cells(6).Value.ToString
 
             Dim tit = cr.DeletaContasRecebidosLancados(iddoitem)
@@ -160,7 +161,7 @@ Public Class ConsultasContasRecebidasPeriodo
             End While
         Next
         PaginaActual += 1
-        If LinhaAtual > LinhasPorPagina Then
+        If gv.Rows.Cast(Of DataGridViewRow)().Any(Function(r) r.Cells(0).Tag = 0) Then
             e.HasMorePages = True
         Else
             e.HasMorePages = False

@@ -199,7 +199,7 @@ Public Class FrmConsultaContasPagarContaContabil
         ' Raised after the footer is drawn, so each footer shows its own page.
         PaginaActual += 1
         'Controles - avisam se há mais linhas da DataGirdView para serem impressas ou se deve acabar a impressão
-        If (LinhaAtual >= LinhasPorPagina) Then
+        If gv.Rows.Cast(Of DataGridViewRow)().Any(Function(r) r.Cells(0).Tag = 0) Then
             e.HasMorePages = True
         Else
             e.HasMorePages = False

@@ -237,7 +237,7 @@ Public Class FrmConsultaContasPagarData
                 If IsDate(strl) Then strl = Format(CDate(strl), "dd/MM/yyyy")
                 e.Graphics.DrawString(strl, FonteNormal, Brushes.Black, X - 33, PosicaoDaLinha + 70, New StringFormat)
                 e.Graphics.DrawString(Linha.Cells(1).Value.ToString, FonteNormal, Brushes.Black, X + 70, PosicaoDaLinha + 70, New StringFormat) 'DESCRIÇÃO
-                e.Graphics.DrawString(Linha.Cells(3).Value.ToString, FonteNormal, Brushes.Black, X + 357, PosicaoDaLinha + 70, New StringFormat) 'CONTA
+                e.Graphics.DrawString(Linha.Cells(2).Value.ToString, FonteNormal, Brushes.Black, X + 357, PosicaoDaLinha + 70, New StringFormat) 'CONTA
                 e.Graphics.DrawString(Linha.Cells(4).Value.ToString, FonteNormal, Brushes.Black, X + 600, PosicaoDaLinha + 70, New StringFormat) 'VALOR
                 ''AQUI VAI CRIAR UMA LINHA RETANGULO ABAIXO DA DATA
                 e.Graphics.DrawLine(CanetaDaImpressora, X - 40, PosicaoDaLinha + 65, XMargem + 20, PosicaoDaLinha + 65)

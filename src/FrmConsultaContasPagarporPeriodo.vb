@@ -297,8 +297,8 @@ Public Class FrmConsultaContasPagarporPeriodo
 
         PaginaActual += 1
 
-        ' Another page is requested only when this page's row count exceeds LinhasPorPagina.
-        If LinhaAtual > LinhasPorPagina Then
+        ' Another page is requested only while a row is still unprinted.
+        If gv.Rows.Cast(Of DataGridViewRow)().Any(Function(linha) linha.Cells(0).Tag = 0) Then
             e.HasMorePages = True
         Else
             e.HasMorePages = False

@@ -73,6 +73,7 @@ Public Class FrmConsultaContasPagasPORDataPagamento
             Dim payment = New Configuracoes()
 
             ' This needs a selected row; with an empty grid CurrentRow is Nothing.
+            If gv.CurrentRow Is Nothing Then Exit Sub
             Dim ContasApagar As String = gv.CurrentRow.Cells(7).Value.ToString()
 
             Dim DeletaContaPagar As Boolean = payment.DeletaContasPagas(ContasApagar)
@@ -161,7 +162,7 @@ Public Class FrmConsultaContasPagasPORDataPagamento
                 e.Graphics.DrawString(vencimento, FonteNormal, System.Drawing.Brushes.Black, margemEsquerda - 33, PosicaoDaLinha + 70, New StringFormat)
 
                 e.Graphics.DrawString(linha.Cells(1).Value.ToString(), FonteNormal, System.Drawing.Brushes.Black, margemEsquerda + 70, PosicaoDaLinha + 70, New StringFormat)
-                e.Graphics.DrawString(linha.Cells(3).Value.ToString(), FonteNormal, System.Drawing.Brushes.Black, margemEsquerda + 357, PosicaoDaLinha + 70, New StringFormat)
+                e.Graphics.DrawString(linha.Cells(2).Value.ToString(), FonteNormal, System.Drawing.Brushes.Black, margemEsquerda + 357, PosicaoDaLinha + 70, New StringFormat)
                 e.Graphics.DrawString(linha.Cells(4).Value.ToString(), FonteNormal, System.Drawing.Brushes.Black, margemEsquerda + 600, PosicaoDaLinha + 70, New StringFormat)
 
                 e.Graphics.DrawLine(CanetaDaImpressora, margemEsquerda - 40, PosicaoDaLinha + 65, margemDireita + 20, PosicaoDaLinha + 65)
@@ -170,7 +171,7 @@ Public Class FrmConsultaContasPagasPORDataPagamento
             End While
         Next
         PaginaActual += 1
-        If LinhaAtual > LinhasPorPagina Then
+        If gv.Rows.Cast(Of DataGridViewRow)().Any(Function(r) r.Cells(0).Tag = 0) Then
             e.HasMorePages = True
         Else
             e.HasMorePages = False

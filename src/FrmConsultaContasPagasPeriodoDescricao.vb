@@ -85,6 +85,7 @@ Public Class FrmConsultaContasPagasPeriodoDescricao
             Dim ct As New Configuracoes
             Dim id As String
             ' The record id is read from column 7 of the selected row.
+            If gv.CurrentRow Is Nothing Then Exit Sub
             id = gv.CurrentRow.Cells(7).Value.ToString
             Dim v As Boolean
             v = ct.DeletaContasPagar(id)
@@ -243,7 +244,7 @@ Public Class FrmConsultaContasPagasPeriodoDescricao
 
                 e.Graphics.DrawString(vencimento, FonteNormal, Brushes.Black, EsquerdaDaPagina - 33, PosicaoDaLinha + 70, New StringFormat())
                 e.Graphics.DrawString(LinhaDaGrid.Cells(1).Value.ToString, FonteNormal, Brushes.Black, EsquerdaDaPagina + 70, PosicaoDaLinha + 70, New StringFormat())
-                e.Graphics.DrawString(LinhaDaGrid.Cells(3).Value.ToString, FonteNormal, Brushes.Black, EsquerdaDaPagina + 357, PosicaoDaLinha + 70, New StringFormat())
+                e.Graphics.DrawString(LinhaDaGrid.Cells(2).Value.ToString, FonteNormal, Brushes.Black, EsquerdaDaPagina + 357, PosicaoDaLinha + 70, New StringFormat())
                 e.Graphics.DrawString(LinhaDaGrid.Cells(4).Value.ToString, FonteNormal, Brushes.Black, EsquerdaDaPagina + 600, PosicaoDaLinha + 70, New StringFormat())
                 e.Graphics.DrawLine(CanetaDaImpressora, EsquerdaDaPagina - 40, PosicaoDaLinha + 65, DireitoDaPagina + 20, PosicaoDaLinha + 65)
 
@@ -257,7 +258,7 @@ Public Class FrmConsultaContasPagasPeriodoDescricao
         ' the next number. The count restarts at 1 in Inicio_Impressao.
         PaginaActual += 1 'Incrementa o valor da página
 
-        If (LinhaAtual > LinhasPorPagina) Then
+        If gv.Rows.Cast(Of DataGridViewRow)().Any(Function(r) r.Cells(0).Tag = 0) Then
             e.HasMorePages = True 'Força mais uma página
         Else
             e.HasMorePages = False

@@ -124,6 +124,7 @@ Public Class FrmConsultaContasPagasTipoPagamento
             Dim codigo As String
             Dim confirmado As Boolean
             ' This needs a selected row. With an empty grid, CurrentRow is Nothing.
+            If gv.CurrentRow Is Nothing Then Exit Sub
             codigo = gv.CurrentRow.Cells(7).Value.ToString
 
             confirmado = cr.DeletaContasPagas(codigo)
@@ -260,8 +261,7 @@ Public Class FrmConsultaContasPagasTipoPagamento
 
                 e.Graphics.DrawString(linha.Cells(1).Value.ToString, FonteNormal, Brushes.Black, MargemEsquerda + 70, PosicaoDaLinha + 70, New StringFormat)
 
-                ' The report's "Plano de Contas" column prints cell 3 (Ct Cont.), not cell 2.
-                e.Graphics.DrawString(linha.Cells(3).Value.ToString, FonteNormal, Brushes.Black, MargemEsquerda + 357, PosicaoDaLinha + 70, New StringFormat)
+                e.Graphics.DrawString(linha.Cells(2).Value.ToString, FonteNormal, Brushes.Black, MargemEsquerda + 357, PosicaoDaLinha + 70, New StringFormat)
                 e.Graphics.DrawString(linha.Cells(4).Value.ToString, FonteNormal, Brushes.Black, MargemEsquerda + 600, PosicaoDaLinha + 70, New StringFormat)
 
                 e.Graphics.DrawLine(CanetaDaImpressora, MargemEsquerda - 40, PosicaoDaLinha + 65, MargemDireita + 20, PosicaoDaLinha + 65)
@@ -273,7 +273,7 @@ Public Class FrmConsultaContasPagasTipoPagamento
         Next
         PaginaActual += 1
 
-        If LinhaAtual > LinhasPorPagina Then
+        If gv.Rows.Cast(Of DataGridViewRow)().Any(Function(r) r.Cells(0).Tag = 0) Then
             e.HasMorePages = True
         Else
             e.HasMorePages = False

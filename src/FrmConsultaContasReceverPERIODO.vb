@@ -214,7 +214,7 @@ Public Class FrmConsultaContasReceverPERIODO
         PaginaActual += 1
 
         'Preparar a próxima página
-        If LinhaAtual > LinhasPorPagina Then
+        If gv.Rows.Cast(Of DataGridViewRow)().Any(Function(r) r.Cells(0).Tag = 0) Then
             e.HasMorePages = True
 
         Else

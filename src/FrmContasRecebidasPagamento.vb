@@ -199,9 +199,8 @@ Public Class FrmContasRecebidasPagamento
 
         ' Incrementar o número de páginas.
         PaginaActual += 1
-        ' LinhasPorPagina is a Single and LinhaAtual stops at the first whole number not below it.
-        ' For 40.5, the loop stops at 41, 41 > 40.5, and another page is requested.
-        If LinhaAtual >= LinhasPorPagina Then
+        ' Another page is requested only while a row is still unprinted.
+        If gv.Rows.Cast(Of DataGridViewRow)().Any(Function(r) r.Cells(0).Tag = 0) Then
             ' Ainda há linhas para imprimir, activar flag.
             e.HasMorePages = True
         Else
@@ -221,6 +220,7 @@ Public Class FrmContasRecebidasPagamento
             Dim l As New Configuracoes
             ' This uses the same id column as Button5 and needs a current row once the user
             ' confirms.
+            If gv.CurrentRow Is Nothing Then Exit Sub
             Dim ID = gv.CurrentRow.Cells(7).Value.ToString
             Dim Result As Boolean = l.DeletaContasReceber(ID)
             If Result = True Then

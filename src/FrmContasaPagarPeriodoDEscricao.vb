@@ -103,6 +103,7 @@ Public Class FrmContasaPagarPeriodoDEscricao
             Dim Numero As String
             Dim ok As Boolean
             ' Deletes the row that has focus, keyed by column 7 (IdNumero).
+            If gv.CurrentRow Is Nothing Then Exit Sub
             Numero = gv.CurrentRow.Cells(7).Value.ToString ' deleta baseado no idnumero
 
             ok = cr.DeletaContasPagar(Numero)   'Deleta no banco'
@@ -228,7 +229,7 @@ Public Class FrmContasaPagarPeriodoDEscricao
 
                 e.Graphics.DrawString(data, FonteNormal, Brushes.Black, SuperiorDaMargemImpressao - 33, PosicaoDaLinha + 70, New StringFormat)
                 e.Graphics.DrawString(linha.Cells(1).Value.ToString, FonteNormal, Brushes.Black, SuperiorDaMargemImpressao + 70, PosicaoDaLinha + 70, New StringFormat)
-                e.Graphics.DrawString(linha.Cells(3).Value.ToString, FonteNormal, Brushes.Black, SuperiorDaMargemImpressao + 357, PosicaoDaLinha + 70, New StringFormat)
+                e.Graphics.DrawString(linha.Cells(2).Value.ToString, FonteNormal, Brushes.Black, SuperiorDaMargemImpressao + 357, PosicaoDaLinha + 70, New StringFormat)
                 e.Graphics.DrawString(linha.Cells(4).Value.ToString, FonteNormal, Brushes.Black, SuperiorDaMargemImpressao + 600, PosicaoDaLinha + 70, New StringFormat)
                 e.Graphics.DrawLine(CanetaDaImpressora, SuperiorDaMargemImpressao - 40, PosicaoDaLinha + 65, DireitaDaMargemImpressao + 20, PosicaoDaLinha + 65)
 
@@ -238,7 +239,7 @@ Public Class FrmContasaPagarPeriodoDEscricao
         Next
         ' HasMorePages decides whether PrintPage is called again for the rows still at Tag 0.
         PaginaActual += 1
-        If LinhaAtual > LinhasPorPagina Then
+        If gv.Rows.Cast(Of DataGridViewRow)().Any(Function(r) r.Cells(0).Tag = 0) Then
             e.HasMorePages = True
         Else
             e.HasMorePages = False

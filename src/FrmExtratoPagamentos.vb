@@ -87,6 +87,7 @@ Public Class FrmExtratoPagamentos
             Dim cr As New Configuracoes
 
             ' Column 0 holds the record id.
+            If gv.CurrentRow Is Nothing Then Exit Sub
             Dim iddoitem = gv.CurrentRow.Cells(0).Value.ToString
 
             Dim tit = cr.DeletaPagamentosExtrato(iddoitem)
@@ -172,7 +173,7 @@ Public Class FrmExtratoPagamentos
             End While
         Next
         PaginaActual += 1
-        If LinhaAtual > LinhasPorPagina Then
+        If gv.Rows.Cast(Of DataGridViewRow)().Any(Function(r) r.Cells(0).Tag = 0) Then
             e.HasMorePages = True
         Else
             e.HasMorePages = False

@@ -248,9 +248,9 @@ Public NotInheritable Class FrmExtratoPeriodoBanco
         End If
 
         PaginaActualReceber += 1
-        ' This replaces the value set above, so either count decides whether another page
-        ' follows.
-        If CDbl(linhaAtual2) > LinhasPorPagina OrElse LinhaAtual > LinhasPorPagina Then
+        ' This replaces the value set above: another page follows while either grid still has an
+        ' unprinted row.
+        If gvPagar.Rows.Cast(Of DataGridViewRow)().Any(Function(r) r.Cells(0).Tag = 0) OrElse gvReceber.Rows.Cast(Of DataGridViewRow)().Any(Function(r) r.Cells(0).Tag = 0) Then
             e.HasMorePages = True
         Else
             e.HasMorePages = False

@@ -130,7 +130,7 @@ Public Class FrmLembreteReceber
             End While
         Next
         PaginaActual += 1
-        If LinhaAtual > LinhasPorPagina Then
+        If gv.Rows.Cast(Of DataGridViewRow)().Any(Function(r) r.Cells(0).Tag = 0) Then
             e.HasMorePages = True
         Else
             e.HasMorePages = False

@@ -193,9 +193,8 @@ Public Class FrmTitulosVencimosaReceber
             End While
         Next
         PaginaActual += 1
-        ' More pages are requested only when the counter reached the limit. With a fractional limit
-        ' such as 34.3, the loop stops at 35.
-        If LinhaAtual >= LinhasPorPagina Then
+        ' More pages are requested only while a row is still unprinted.
+        If gv.Rows.Cast(Of DataGridViewRow)().Any(Function(r) r.Cells(0).Tag = 0) Then
             e.HasMorePages = True
         Else
             e.HasMorePages = False

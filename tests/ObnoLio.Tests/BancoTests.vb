@@ -55,6 +55,8 @@ Public Class BancoTests
 
         ' The print button opens the statement's print preview.
         CollectionAssert.AreEqual({"Visualizar: "}, Programa.Mensagens(Sub() f.Button3.PerformClick()))
+        ' Payments that exactly fill a page print on one page.
+        Assert.AreEqual(1, Programa.PaginasDeUmaPaginaCheia(f, f.gvPagar, f.Button3, Sub(i) cr.CadastraExtratoBanco(#4/3/2027#, "Banco Teste", "P" & i, 1D, "Pago", "Conta " & i, "1"), Sub() f.Button1.PerformClick()))
     End Sub
 
     <Test>

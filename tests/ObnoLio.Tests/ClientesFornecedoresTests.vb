@@ -1,6 +1,5 @@
 ' Customers, defaulters, envelopes, the CNPJ look-up, suppliers, employees, banks and the setup
 ' screens, each opened from its menu.
-Imports System.IO
 Imports System.Reflection
 Imports ObnoLio
 
@@ -31,39 +30,10 @@ Public Class ClientesFornecedoresTests
         f.txtmail.Text = "contato@padaria.example"
     End Sub
 
-    ' Focus leaves the control, as when the user tabs on.
-    Private Sub Sair(c As Control)
-        c.GetType().GetMethod("OnLostFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
-    End Sub
-
     ' The user clicks row linha of the grid.
     Private Sub Clicar(gv As DataGridView, linha As Integer)
         Programa.Clicar(gv, linha, gv.Columns.Count - 1)
     End Sub
-
-    ' The text of the PDF that the CUPS PDF queue (default printer) writes after antes and that
-    ' holds procura; the file is removed once read.
-    Private Function Impresso(antes As DateTime, procura As String) As String
-        Dim pasta = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
-        Dim lidos As New HashSet(Of String)
-        For i = 1 To 300
-            Application.DoEvents()
-            Threading.Thread.Sleep(100)
-            If Not Directory.Exists(pasta) Then Continue For
-            For Each a In New DirectoryInfo(pasta).GetFiles("*.pdf").Where(Function(x) x.LastWriteTimeUtc >= antes.AddSeconds(-1) AndAlso Not lidos.Contains(x.FullName))
-                If a.Length = 0 OrElse (DateTime.UtcNow - a.LastWriteTimeUtc).TotalSeconds < 1 Then Continue For
-                lidos.Add(a.FullName)
-                Dim p = Process.Start(New ProcessStartInfo("pdftotext", "-raw -enc ASCII7 """ & a.FullName & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
-                Dim texto = p.StandardOutput.ReadToEnd()
-                p.WaitForExit()
-                If texto.Contains(procura) Then
-                    a.Delete()
-                    Return texto
-                End If
-            Next
-        Next
-        Return ""
-    End Function
 
     <Test>
     Public Sub CadastroDeClienteGravaOClienteDoCNPJ()
@@ -165,7 +135,7 @@ Public Class ClientesFornecedoresTests
         Dim msgs = Programa.Mensagens(Sub() f.Button1.PerformClick())
 
         CollectionAssert.IsEmpty(msgs)
-        Dim texto = Impresso(antes, "Carla Envelope")
+        Dim texto = Programa.Impresso(antes, "Carla Envelope")
         StringAssert.Contains("Carla Envelope", texto)
         StringAssert.Contains("Rua das Flores 120", texto)
     End Sub
@@ -182,7 +152,7 @@ Public Class ClientesFornecedoresTests
         Dim msgs = Programa.Mensagens(Sub() f.Button2.PerformClick())
 
         CollectionAssert.IsEmpty(msgs)
-        Dim texto = Impresso(antes, "Sistema Administrativo")
+        Dim texto = Programa.Impresso(antes, "Sistema Administrativo")
         StringAssert.Contains("Sistema Administrativo", texto)
         Assert.AreEqual(2, texto.Split(ChrW(12)).Count(Function(p) p.Contains("Sistema Administrativo")))
     End Sub

@@ -28,15 +28,22 @@ Public Class ConsultasExtratosEFaturasTests
         Assert.AreEqual("Aluguel atrasado", f.gv.Rows(0).Cells(1).Value)
         Assert.AreEqual("150,00", f.TextBox1.Text)
         CollectionAssert.Contains(Programa.Mensagens(Sub() f.Button4.PerformClick()), "Visualizar: Titulos Vencidos a Pagar")
+        ' Bills that exactly fill a page print on one page.
+        Assert.AreEqual(1, Programa.PaginasDeUmaPaginaCheia(f, f.gv, f.Button4, Sub(i) cr.CadastroContasaPagar("Imobiliária", Hoje.AddDays(-5), "Conta " & i, "Despesas", 10D, Hoje.ToShortDateString, "Aberto", "Aluguel", "1", "Boleto", "1"), Sub() f.Button1.PerformClick()))
+    End Sub
+
+    ' A receivable due on data, received today.
+    Private Sub Recebida(data As Date, descricao As String)
+        cr.PlanoRecebimento(data, descricao, "Boleto", "Serviços", "Boleto", 300D, "Aberto", "Receitas", "1", "1")
+        Dim id As Integer = Banco.Ler("SELECT IdNumero FROM TbReceber WHERE Descricao=@p0", descricao).Rows(0)(0)
+        cr.BaixaContaReceber(id, "123", "Banco", "0001", "L1", 300D, "Pago", Hoje.ToShortDateString, "1")
     End Sub
 
     <Test>
     Public Sub ContasRecebidasPorPeriodoListaEExcluiLancamento()
         Banco.Limpar("TbReceber")
         cr = New Configuracoes
-        cr.PlanoRecebimento(Hoje.AddDays(-2), "Consultoria", "Boleto", "Serviços", "Boleto", 300D, "Aberto", "Receitas", "1", "1")
-        Dim id As Integer = Banco.Ler("SELECT IdNumero FROM TbReceber WHERE IdAdmin=@p0", 1).Rows(0)(0)
-        cr.BaixaContaReceber(id, "123", "Banco", "0001", "L1", 300D, "Pago", Hoje.ToShortDateString, "1")
+        Recebida(Hoje.AddDays(-2), "Consultoria")
         Programa.Entrar()
         Dim f = Programa.Abrir(Of ConsultasContasRecebidasPeriodo)(Telas.MdiPrincipal.ConsultaPeriodoToolStripMenuItem1)
 
@@ -49,6 +56,10 @@ Public Class ConsultasExtratosEFaturasTests
         CollectionAssert.Contains(Programa.Mensagens(Sub() f.Button3.PerformClick(), botao:=0), "Cadastro Excluido com Sucesso")
         Assert.AreEqual(0, f.gv.Rows.Count)
         Assert.AreEqual(0, Banco.Ler("SELECT * FROM TbReceber WHERE IdAdmin=@p0", 1).Rows.Count)
+        ' Confirming the delete again on the empty list deletes nothing and stays open.
+        CollectionAssert.AreEqual({"Deseja Excluir este item ?"}, Programa.Mensagens(Sub() f.Button3.PerformClick(), botao:=0))
+        ' Receipts that exactly fill a page print on one page.
+        Assert.AreEqual(1, Programa.PaginasDeUmaPaginaCheia(f, f.gv, f.Button4, Sub(i) Recebida(Hoje.AddDays(-2), "Conta " & i), Sub() f.Button1.PerformClick()))
     End Sub
 
     Private Sub ExtratoDoBanco()
@@ -76,6 +87,10 @@ Public Class ConsultasExtratosEFaturasTests
         CollectionAssert.Contains(Programa.Mensagens(Sub() f.Button3.PerformClick(), botao:=0), "Cadastro Excluido com Sucesso")
         Assert.AreEqual(0, f.gv.Rows.Count)
         Assert.AreEqual("Recebido", Banco.Ler("SELECT Status FROM TbExtratoBanco WHERE IdAdmin=@p0", 1).Rows.Cast(Of DataRow).Single()(0))
+        ' Confirming the delete again on the empty list deletes nothing and stays open.
+        CollectionAssert.AreEqual({"Deseja Excluir este item ?"}, Programa.Mensagens(Sub() f.Button3.PerformClick(), botao:=0))
+        ' Payments that exactly fill a page print on one page.
+        Assert.AreEqual(1, Programa.PaginasDeUmaPaginaCheia(f, f.gv, f.Button4, Sub(i) cr.CadastraExtratoBanco(Hoje.AddDays(-1), "Banco do Brasil", "L" & i, 10D, "Pago", "Conta " & i, "1"), Sub() f.Button1.PerformClick()))
     End Sub
 
     <Test>
@@ -92,6 +107,8 @@ Public Class ConsultasExtratosEFaturasTests
         Assert.AreEqual(1, f.gv.Rows.Count)
         Assert.AreEqual("Consultoria", f.gv.Rows(0).Cells(0).Value)
         Assert.AreEqual("300,00", f.TextBox1.Text)
+        ' Receipts that exactly fill a page print on one page.
+        Assert.AreEqual(1, Programa.PaginasDeUmaPaginaCheia(f, f.gv, f.Button4, Sub(i) cr.CadastraExtratoBanco(Hoje.AddDays(-1), "Banco do Brasil", "L" & i, 10D, "Recebido", "Conta " & i, "1"), Sub() f.Button1.PerformClick()))
     End Sub
 
     <Test>
@@ -129,6 +146,8 @@ Public Class ConsultasExtratosEFaturasTests
         Assert.AreEqual("Mensalidade", f.gv.Rows(0).Cells(1).Value)
         Assert.AreEqual("200,00", f.TextBox1.Text)
         CollectionAssert.Contains(Programa.Mensagens(Sub() f.Button4.PerformClick()), "Visualizar: Lembrete de Contas a Receber")
+        ' Receivables that exactly fill a page print on one page.
+        Assert.AreEqual(1, Programa.PaginasDeUmaPaginaCheia(f, f.gv, f.Button4, Sub(i) cr.PlanoRecebimento(Hoje.AddDays(-3), "Conta " & i, "Boleto", "Serviços", "Boleto", 10D, "Aberto", "Receitas", "1", "1"), Sub() f.Button1.PerformClick()))
     End Sub
 
     <Test>

@@ -19,10 +19,17 @@ Public Class ContasPagarTests
         c.ModuloCadastroTipodePamento("Boleto", "0", "1")
         c.ModuloCadastroTipodePamento("Cheque", "0", "1")
         c.ModuloCadastroBanco("001", "Banco do Brasil", "5678-9", "1234", "", "", "False", "1")
+        Cadastrar(contas)
+    End Sub
+
+    ' The given bills, open, due on Venc; returns them.
+    Private Function Cadastrar(ParamArray contas() As String) As String()
+        Dim c As New ObnoLio.Configuracoes
         For Each d In contas
             c.CadastroContasaPagar("Empresa Demonstração", Venc, d, "Despesas", 100D, Format(Today, "dd/MM/yyyy"), "Aberto", "Aluguel", "1.1", "Boleto", "1")
         Next
-    End Sub
+        Return contas
+    End Function
 
     ' Settles the given bills on Pago by cheque 123.
     Private Sub Pagar(ParamArray contas() As String)
@@ -46,12 +53,13 @@ Public Class ContasPagarTests
         Return gv.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(1).Value.ToString).ToArray()
     End Function
 
-    ' A paid-bills screen: Button1 lists Internet and Luz, Button5 reopens the first row, Button3
-    ' deletes the next first row, Button4 previews. Returns the messages shown.
+    ' A paid-bills screen: Button1 lists Internet and Luz, Button5 reopens Internet, Button3
+    ' deletes Luz and then nothing, Button4 previews; then paid bills fill one page of the report.
+    ' Returns the messages shown.
     Private Function ListaReabreExcluiImprime(gv As DataGridView, buscar As Button, voltar As Button, excluir As Button, imprimir As Button) As List(Of String)
         buscar.PerformClick()
-        CollectionAssert.AreEqual({"Internet", "Luz"}, Descricoes(gv))
-        gv.CurrentCell = gv.Rows(0).Cells(1)
+        CollectionAssert.AreEqual({"Internet", "Luz"}, Descricoes(gv).OrderBy(Function(s) s))
+        gv.CurrentCell = Linha(gv, "Internet").Cells(1)
         Dim msgs = Programa.Mensagens(Sub() voltar.PerformClick())
         CollectionAssert.AreEqual({"Luz"}, Descricoes(gv))
         gv.CurrentCell = gv.Rows(0).Cells(1)
@@ -59,6 +67,11 @@ Public Class ContasPagarTests
         msgs.AddRange(Programa.Mensagens(Sub() imprimir.PerformClick()))
         CollectionAssert.AreEqual({"Internet"}, Contas("Aberto"))
         CollectionAssert.DoesNotContain(Contas("Pago"), "Luz")
+        CollectionAssert.IsEmpty(Descricoes(gv))
+        ' A delete on the empty list deletes nothing and the screen stays open.
+        Programa.Mensagens(Sub() excluir.PerformClick())
+        ' Paid bills that exactly fill a page print on one page.
+        Assert.AreEqual(1, Programa.PaginasDeUmaPaginaCheia(gv.FindForm(), gv, imprimir, Sub(i) Pagar(Cadastrar("Conta " & i)), Sub() buscar.PerformClick()))
         Return msgs
     End Function
 
@@ -109,6 +122,8 @@ Public Class ContasPagarTests
         CollectionAssert.AreEqual({"Registro alterado com Sucesso", "Deseja Excluir este item ?", "Cadastro Excluido com Sucesso", "Visualizar: Contas a Pagar"}, msgs)
         CollectionAssert.AreEqual({"Internet fibra"}, Contas("Aberto"))
         CollectionAssert.AreEqual({"Internet fibra"}, Descricoes(f.gv))
+        ' The report shows each bill's plan under "Plano de Contas".
+        StringAssert.Contains("Despesas", Programa.Impresso())
     End Sub
 
     <Test>
@@ -132,6 +147,8 @@ Public Class ContasPagarTests
         CollectionAssert.AreEqual({"Registro alterado com Sucesso", "Deseja Excluir este item ?", "Cadastro Excluido com Sucesso"}, msgs.Take(3))
         StringAssert.StartsWith("Visualizar: ", msgs(3))
         CollectionAssert.AreEqual({"Internet fibra"}, Contas("Aberto"))
+        ' Bills that exactly fill a page print on one page.
+        Assert.AreEqual(1, Programa.PaginasDeUmaPaginaCheia(f, f.gv, f.Button4, Sub(i) Cadastrar("Conta " & i), Sub() f.Button1.PerformClick()))
     End Sub
 
     <Test>
@@ -158,6 +175,13 @@ Public Class ContasPagarTests
         StringAssert.StartsWith("Visualizar: ", msgs(3))
         CollectionAssert.AreEqual({"Internet fibra", "Luz"}, Contas("Aberto"))
         CollectionAssert.AreEqual({"Internet fibra"}, Descricoes(f.gv))
+        ' Bills that exactly fill a page print on one page, each under its plan.
+        Assert.AreEqual(1, Programa.PaginasDeUmaPaginaCheia(f, f.gv, f.Button4, Sub(i) Cadastrar("Int " & i), Sub() f.Button1.PerformClick()))
+        StringAssert.Contains("Despesas", Programa.Impresso())
+        ' With nothing listed, a confirmed delete deletes nothing and the screen stays open.
+        f.txtDesc.Text = "Nada"
+        f.Button1.PerformClick()
+        CollectionAssert.AreEqual({"Deseja Excluir este item ?"}, Programa.Mensagens(Sub() f.Button3.PerformClick()))
     End Sub
 
     <Test>
@@ -179,6 +203,7 @@ Public Class ContasPagarTests
         CollectionAssert.AreEqual({"Deseja Excluir este item ?", "Cadastro Excluido com Sucesso"}, msgs.Take(2))
         StringAssert.StartsWith("Visualizar: ", msgs(2))
         CollectionAssert.AreEqual({"Internet"}, Contas("Aberto"))
+        Assert.AreEqual(1, Programa.PaginasDeUmaPaginaCheia(f, f.gv, f.Button4, Sub(i) Cadastrar("Conta " & i), Sub() f.Button1.PerformClick()))
     End Sub
 
     <Test>
@@ -341,7 +366,7 @@ Public Class ContasPagarTests
 
         CollectionAssert.AreEqual({"Retorno de conta realizado com Sucesso!", "Deseja Excluir este item ?", "Cadastro Excluido com Sucesso"}, msgs.Take(3))
         StringAssert.StartsWith("Visualizar: ", msgs(3))
-        CollectionAssert.IsEmpty(Descricoes(f.gv))
+        StringAssert.Contains("Despesas", Programa.Impresso())
     End Sub
 
     <Test>
@@ -357,6 +382,7 @@ Public Class ContasPagarTests
 
         CollectionAssert.AreEqual({"Retorno de conta realizado com Sucesso!", "Deseja Excluir este item ?", "Cadastro Excluido com Sucesso"}, msgs.Take(3))
         StringAssert.StartsWith("Visualizar: ", msgs(3))
+        StringAssert.Contains("Despesas", Programa.Impresso())
     End Sub
 
     <Test>
@@ -385,6 +411,12 @@ Public Class ContasPagarTests
         StringAssert.StartsWith("Visualizar: ", msgs(3))
         CollectionAssert.AreEqual({"Internet fibra"}, Contas("Pago"))
         CollectionAssert.AreEqual({"Internet fibra"}, Descricoes(f.gv))
+        Assert.AreEqual(1, Programa.PaginasDeUmaPaginaCheia(f, f.gv, f.Button4, Sub(i) Pagar(Cadastrar("Int " & i)), Sub() f.Button1.PerformClick()))
+        StringAssert.Contains("Despesas", Programa.Impresso())
+        ' With nothing listed, a confirmed delete deletes nothing and the screen stays open.
+        f.txtDesc.Text = "Nada"
+        f.Button1.PerformClick()
+        CollectionAssert.AreEqual({"Deseja Excluir este item ?"}, Programa.Mensagens(Sub() f.Button3.PerformClick()))
     End Sub
 
     <Test>

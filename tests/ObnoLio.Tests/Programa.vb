@@ -1,5 +1,6 @@
 ' Test helper: drives the program as a person does, through its own start, its forms and the
 ' message boxes it shows.
+Imports System.IO
 Imports System.Reflection
 
 <Assembly: Apartment(Threading.ApartmentState.STA)>
@@ -76,6 +77,11 @@ Friend Module Programa
         Application.DoEvents()
     End Sub
 
+    ' Focus leaves the control, as when the user tabs on.
+    Public Sub Sair(c As Control)
+        c.GetType().GetMethod("OnLostFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+    End Sub
+
     ' Clicks the cell (linha, coluna) of a grid, as the mouse does.
     Public Sub Clicar(gv As DataGridView, linha As Integer, coluna As Integer)
         gv.CurrentCell = gv.Rows(linha).Cells(coluna)
@@ -100,6 +106,7 @@ Friend Module Programa
                                        botoes(botao).PerformClick()
                                    ElseIf TypeOf f Is PrintPreviewDialog Then
                                        textos.Add("Visualizar: " & f.Text)
+                                       Relatorio = CType(f, PrintPreviewDialog).Document
                                        f.Close()
                                    Else
                                        Dim caixa = f.Controls.OfType(Of TextBox)().First()
@@ -119,6 +126,64 @@ Friend Module Programa
             t.Dispose()
         End Try
         Return textos
+    End Function
+
+    ' The text of the PDF that the CUPS PDF queue (default printer) writes after antes and that
+    ' holds procura; the file is removed once read.
+    Public Function Impresso(antes As DateTime, procura As String) As String
+        Dim pasta = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
+        Dim lidos As New HashSet(Of String)
+        For i = 1 To 300
+            Application.DoEvents()
+            Threading.Thread.Sleep(100)
+            If Not Directory.Exists(pasta) Then Continue For
+            For Each a In New DirectoryInfo(pasta).GetFiles("*.pdf").Where(Function(x) x.LastWriteTimeUtc >= antes.AddSeconds(-1) AndAlso Not lidos.Contains(x.FullName))
+                If a.Length = 0 OrElse (DateTime.UtcNow - a.LastWriteTimeUtc).TotalSeconds < 1 Then Continue For
+                lidos.Add(a.FullName)
+                Dim p = Process.Start(New ProcessStartInfo("pdftotext", "-raw -enc ASCII7 """ & a.FullName & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+                Dim texto = p.StandardOutput.ReadToEnd()
+                p.WaitForExit()
+                If texto.Contains(procura) Then
+                    a.Delete()
+                    Return texto
+                End If
+            Next
+        Next
+        Return ""
+    End Function
+
+    ' The report that the last print preview showed.
+    Private Relatorio As Printing.PrintDocument
+
+    ' Prints the last previewed report on the default printer; returns the text of its pages.
+    Public Function Impresso() As String
+        Dim antes = DateTime.UtcNow
+        Relatorio.PrintController = New Printing.StandardPrintController()
+        Relatorio.Print()
+        Return Impresso(antes, "")
+    End Function
+
+    ' Lays the last previewed report out again on the default printer's pages; returns how many.
+    Public Function Paginas() As Integer
+        Dim controle As New Printing.PreviewPrintController()
+        Relatorio.PrintController = controle
+        Relatorio.Print()
+        Return controle.GetPreviewPageInfo().Length
+    End Function
+
+    ' Brings the report of form f, previewed by imprimir, to exactly the rows that fill one page
+    ' (LinhasPorPagina): acrescentar(i) stores the i-th row more and listar shows them. Returns
+    ' the number of pages the report then takes.
+    Public Function PaginasDeUmaPaginaCheia(f As Form, gv As DataGridView, imprimir As Button, acrescentar As Action(Of Integer), listar As Action) As Integer
+        Mensagens(Sub() imprimir.PerformClick())
+        Paginas()
+        Dim cheia = CInt(Math.Ceiling(CSng(f.GetType().GetField("LinhasPorPagina", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f))))
+        For i = 1 To cheia - gv.Rows.Count
+            acrescentar(i)
+        Next
+        listar()
+        Mensagens(Sub() imprimir.PerformClick())
+        Return Paginas()
     End Function
 
     ' Closes every window the program left open, so that the next test starts as the program does.

@@ -25,6 +25,12 @@ Public Class ReceberTests
         cr.PlanoRecebimento(data, descricao, "Boleto", "Serviços", "Boleto", valor, "Aberto", "Receitas", "101", "1")
     End Sub
 
+    ' The receivable "Conta i" due on data, received into the bank when recebida.
+    Private Shared Sub Conta(cr As Configuracoes, data As Date, i As Integer, Optional recebida As Boolean = False)
+        Receber(cr, data, "Conta " & i, 10D)
+        If recebida Then cr.BaixaContaReceber(Id("Conta " & i), "12345", "Banco Teste", "0001", "1", 10D, "Pago", "07/08/2027", "1")
+    End Sub
+
     Private Shared Function Id(descricao As String) As Integer
         Return CInt(Banco.Ler("SELECT IdNumero FROM TbReceber WHERE Descricao=@p0", descricao).Rows(0)(0))
     End Function
@@ -80,6 +86,8 @@ Public Class ReceberTests
         Assert.AreEqual(1, f.gv.Rows.Count)
 
         Assert.AreEqual({"Visualizar: Contas a Receber"}, Programa.Mensagens(Sub() f.Button4.PerformClick()).ToArray())
+        ' Receivables that exactly fill a page print on one page.
+        Assert.AreEqual(1, Programa.PaginasDeUmaPaginaCheia(f, f.gv, f.Button4, Sub(i) Conta(cr, #5/20/2027#, i), Sub() f.Button1.PerformClick()))
     End Sub
 
     <Test>
@@ -105,6 +113,7 @@ Public Class ReceberTests
         Assert.AreEqual(0, Banco.Ler("SELECT * FROM TbReceber WHERE Descricao='Aluguel'").Rows.Count)
 
         Assert.AreEqual(1, Programa.Mensagens(Sub() f.Button4.PerformClick()).Count)
+        Assert.AreEqual(1, Programa.PaginasDeUmaPaginaCheia(f, f.gv, f.Button4, Sub(i) Conta(cr, #6/1/2027#, i), Sub() f.Button1.PerformClick()))
     End Sub
 
     <Test>
@@ -125,6 +134,7 @@ Public Class ReceberTests
         Assert.AreEqual(80D, Banco.Ler("SELECT Valor FROM TbReceber WHERE Descricao='Atrasada renegociada'").Rows(0)(0))
 
         Assert.AreEqual(1, Programa.Mensagens(Sub() f.Button4.PerformClick()).Count)
+        Assert.AreEqual(1, Programa.PaginasDeUmaPaginaCheia(f, f.gv, f.Button4, Sub(i) Conta(cr, Today.AddDays(-10), i), Sub() f.Button1.PerformClick()))
     End Sub
 
     <Test>
@@ -178,6 +188,7 @@ Public Class ReceberTests
         Assert.AreEqual(1, f.gv.Rows.Count)
 
         Assert.AreEqual(1, Programa.Mensagens(Sub() f.Button4.PerformClick()).Count)
+        Assert.AreEqual(1, Programa.PaginasDeUmaPaginaCheia(f, f.gv, f.Button4, Sub(i) Conta(cr, #8/5/2027#, i, recebida:=True), Sub() f.Button1.PerformClick()))
     End Sub
 
     <Test>
@@ -225,8 +236,12 @@ Public Class ReceberTests
         Linha(f.gv, 0)
         Programa.Mensagens(Sub() f.Button5.PerformClick())
         Assert.AreEqual("Aberto", Banco.Ler("SELECT StatusConta FROM TbReceber WHERE Descricao='Recebida 1'").Rows(0)(0))
+        ' With nothing left listed, a confirmed delete deletes nothing and the screen stays open.
+        Assert.AreEqual(0, f.gv.Rows.Count)
+        CollectionAssert.AreEqual({"Deseja Excluir este item ?"}, Programa.Mensagens(Sub() f.Button3.PerformClick()))
 
         Assert.AreEqual(1, Programa.Mensagens(Sub() f.Button4.PerformClick()).Count)
+        Assert.AreEqual(1, Programa.PaginasDeUmaPaginaCheia(f, f.gv, f.Button4, Sub(i) Conta(cr, #8/5/2027#, i, recebida:=True), Sub() f.Button1.PerformClick()))
     End Sub
 
     <Test>
