@@ -179,11 +179,7 @@ Public Class FrmConsultaChequeEmitidos
         ' printed.
         PaginaActual += 1
         ' Se faltam mais linhas para imprimir 
-        Dim Restam As Boolean = False
-        For Each dvrow As DataGridViewRow In gv.Rows
-            If dvrow.Cells(0).Tag = 0 Then Restam = True
-        Next
-        If Restam Then
+        If gv.Rows.Cast(Of DataGridViewRow)().Any(Function(r) r.Cells(0).Tag = 0) Then
             e.HasMorePages = True
         Else
             e.HasMorePages = False

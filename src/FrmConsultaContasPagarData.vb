@@ -246,8 +246,8 @@ Public Class FrmConsultaContasPagarData
             End While
         Next
         PaginaActual += 1
-        ' More pages are requested only when the page is full and the last row is still pending.
-        If LinhaAtual >= LinhasPorPagina AndAlso gv.Rows.Count > 0 AndAlso gv.Rows(gv.Rows.Count - 1).Cells(0).Tag = 0 Then
+        ' More pages are requested only while a row is still unprinted.
+        If gv.Rows.Cast(Of DataGridViewRow)().Any(Function(r) r.Cells(0).Tag = 0) Then
             e.HasMorePages = True
         Else
             e.HasMorePages = False

@@ -236,11 +236,7 @@ Public Class FrmConsultaContasPagasContaContabil
         ' Incremetar Variável PaginaActual p/ controle no final da página...
         PaginaActual += 1
 
-        Dim restam As Boolean = False
-        For Each Registro As DataGridViewRow In gv.Rows
-            If Registro.Cells(0).Tag = 0 Then restam = True
-        Next
-        If restam Then
+        If gv.Rows.Cast(Of DataGridViewRow)().Any(Function(Registro) Registro.Cells(0).Tag = 0) Then
             e.HasMorePages = True
         Else
             e.HasMorePages = False
