@@ -192,5 +192,9 @@ Friend Module Programa
             f.Dispose()
         Next
         Application.DoEvents()
+        ' libgdiplus is not thread-safe: the fonts of the closed forms are finalized now, while no
+        ' form draws, and not on the finalizer thread in the middle of the next test.
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
     End Sub
 End Module
