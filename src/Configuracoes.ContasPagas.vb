@@ -4,8 +4,8 @@ Partial Public Class Configuracoes
 
     ''' <summary>
     ''' Returns paid bills whose DataPagamento equals the value passed, time part included. If the
-    ''' connection fails, a message is shown and the query then fails, so the result is Nothing
-    ''' rather than an empty DataSet.
+    ''' connection fails, a message is shown and the query then fails; its error goes on to the
+    ''' caller.
     ''' </summary>
     Public Function BuscaContasaPagasDATA(DataPagamento As Date, IdAdmin As String) As DsContasPagas
         Dim ds As New DsContasPagas
@@ -26,6 +26,7 @@ Partial Public Class Configuracoes
             Return ds
 
         Catch ex As Exception
+            Throw
         Finally
             conex.Close()
             conex.Dispose()

@@ -215,6 +215,8 @@ Partial Public Class Configuracoes
             Return ds
         Catch ex As Exception
 
+        Finally
+            conection.Close()
         End Try
     End Function
     ''' <summary>
@@ -237,6 +239,8 @@ Partial Public Class Configuracoes
             Return ds
         Catch ex As Exception
 
+        Finally
+            conection.Close()
         End Try
     End Function
     Function BuscaClientePorNomeConsertado(Nome As String, IdAdmin As String) As DsCliente
@@ -259,6 +263,8 @@ Partial Public Class Configuracoes
             Return ds
         Catch ex As Exception
 
+        Finally
+            conection.Close()
         End Try
     End Function
     Function BuscaClientePorNomeConsertadoStatus(Status As String, IdAdmin As String) As DsCliente
@@ -280,6 +286,8 @@ Partial Public Class Configuracoes
             Return ds
         Catch ex As Exception
 
+        Finally
+            conection.Close()
         End Try
     End Function
     Function DeletaCliente(idnumero As String) As Boolean
@@ -297,6 +305,8 @@ Partial Public Class Configuracoes
             Return True
         Catch ex As Exception
 
+        Finally
+            conection.Close()
         End Try
     End Function
 
@@ -321,6 +331,8 @@ Partial Public Class Configuracoes
             Return ds
         Catch ex As Exception
 
+        Finally
+            conection.Close()
         End Try
     End Function
 
@@ -354,6 +366,8 @@ Partial Public Class Configuracoes
             Return ds
         Catch ex As Exception
 
+        Finally
+            conection.Close()
         End Try
     End Function
     ''' <summary>
@@ -380,6 +394,8 @@ Partial Public Class Configuracoes
             Return ds
         Catch ex As Exception
 
+        Finally
+            conection.Close()
         End Try
     End Function
     ''' <summary>
@@ -425,6 +441,8 @@ Partial Public Class Configuracoes
             End If
         Catch ex As Exception
 
+        Finally
+            conection.Close()
         End Try
     End Function
     ''' <summary>
@@ -470,6 +488,8 @@ Partial Public Class Configuracoes
             End If
         Catch ex As Exception
 
+        Finally
+            conection.Close()
         End Try
     End Function
 

@@ -156,10 +156,10 @@ Public Class FrmCalculoFundoPromocao
         Dim vencedia As String = Mid(txtdata.Text, 1, 2)
         Dim vence_mes As String = Mid(txtdata.Text, 4, 2)
         Dim vence_ano As String = Mid(txtdata.Text, 7, 4)
-        ' The nosso numero is the client ID followed by a two-digit year and a two-digit month
-        ' ("MM" is the month in Format). With ID "12", it is "12" plus four digits. It repeats for
-        ' every slip issued to the same ID within one calendar month.
-        soma1 = ID & ano & minutos
+        ' The nosso numero is the client ID followed by a two-digit year and month ("MM" is the
+        ' month in Format), the day and the time of issue, so each slip issued to an ID gets its
+        ' own number.
+        soma1 = ID & ano & minutos & dia & Format(Now, "HHmmss")
         Dim segundo As String = Format(Now, "sss")
         soma2 = ID & ano & minutos & vencedia
         ' The seu numero adds today's day to the same prefix.
@@ -545,8 +545,8 @@ Public Class FrmCalculoFundoPromocao
                 Dim vence_mes As String = Mid(txtdata.Text, 4, 2)
                 Dim vence_ano As String = Mid(txtdata.Text, 7, 4)
                 ' The day digits come from txtdata on the single-slip panel, not from the client's
-                ' due day used for the bulk date.
-                soma1 = seunumero & ano & minutos & vencedia
+                ' due day used for the bulk date; the time of issue makes each run's number its own.
+                soma1 = seunumero & ano & minutos & vencedia & Format(Now, "HHmmss")
                 Dim segundo As String = Format(Now, "sss")
                 soma2 = seunumero & ano & minutos & vencedia
                 soma3 = seunumero & ano & minutos & vencedia
@@ -557,9 +557,11 @@ Public Class FrmCalculoFundoPromocao
                 Dim mes_vencimento As String = cbomes.Text
 
                 ' The bulk due date is built as the client's stored day, then the month chosen in
-                ' cbomes, then the current two-digit year. For example, day "10" with month "05"
-                ' gives "10/05/" followed by the year digits. This string is parsed as a Date
+                ' cbomes, then the two-digit year: the current one, or the next for a month before
+                ' the current one (January chosen in December). For example, day "10" with month
+                ' "05" gives "10/05/" followed by the year digits. This string is parsed as a Date
                 ' below.
+                If CInt(mes_vencimento) < Now.Month Then ano = Format(Now.AddYears(1), "yy")
                 vencimento = vencimento + "/" + mes_vencimento + "/" + ano
 
                 Dim relat3 As String = relat

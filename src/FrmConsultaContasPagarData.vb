@@ -292,8 +292,9 @@ Public Class FrmConsultaContasPagarData
     End Sub
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
-        ' The IdNumero text is converted to Integer; nothing is saved while it is empty.
-        If txtidnumero.Text = "" Then Exit Sub
+        ' The IdNumero text is converted to Integer; nothing is saved while it is empty, or with a
+        ' date or value that doesn't convert.
+        If txtidnumero.Text = "" OrElse Not IsDate(txtdata.Text) OrElse Not IsNumeric(txtValor.Text) Then Exit Sub
         Dim idnumero As Integer = txtidnumero.Text
         Dim data As String = txtdata.Text
         Dim descricao As String = txtDescricao.Text

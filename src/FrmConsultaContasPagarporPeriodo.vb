@@ -362,7 +362,7 @@ Public Class FrmConsultaContasPagarporPeriodo
     End Sub
 
     Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
-        If Not IsNumeric(txtidnumero.Text) Then Exit Sub
+        If Not IsNumeric(txtidnumero.Text) OrElse Not IsDate(txtdata.Text) OrElse Not IsNumeric(txtValor.Text) Then Exit Sub
         Dim idnumero As Integer = txtidnumero.Text
         Dim data1 As String = txtdata.Text
         Dim descr As String = txtDescricao.Text

@@ -191,7 +191,8 @@ Public Class FrmConsultaContasPagasPORDataPagamento
     End Sub
 
     Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
-        ' A non-numeric IdNumero makes this conversion throw.
+        ' A non-numeric IdNumero makes this conversion throw; with an empty grid nothing is done.
+        If gv.CurrentRow Is Nothing Then Exit Sub
         Dim IdNumero As Integer = CType(gv.CurrentRow.Cells(7).Value.ToString(), Integer)
 
         Dim status As String = "Aberto"

@@ -116,13 +116,13 @@ Public Class FrmConsultaContasPagasPeriodoDescricao
 
 
             .Columns(3).Width = 80
-            .Columns(3).HeaderText = "Valor"
+            .Columns(3).HeaderText = "Ct Cont."
 
             .Columns(4).Width = 90
-            .Columns(4).HeaderText = "Cadastro"
+            .Columns(4).HeaderText = "Valor"
 
-            .Columns(5).Width = 80
-            .Columns(5).HeaderText = "Status"
+            .Columns(6).Width = 80
+            .Columns(6).HeaderText = "Status"
         End With
         SomaProdução()
         lbltotal.Text = gv.Rows.Count.ToString
@@ -307,6 +307,8 @@ Public Class FrmConsultaContasPagasPeriodoDescricao
     End Sub
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
+        ' Nothing is saved without a chosen bill, or with a date or value that doesn't convert.
+        If Not IsNumeric(txtidnumero.Text) OrElse Not IsDate(txtdata.Text) OrElse Not IsNumeric(txtValor.Text) Then Exit Sub
         Dim idnumero As Integer = txtidnumero.Text
         Dim data As String = txtdata.Text
         Dim descri As String = txtDescricao.Text
@@ -314,6 +316,7 @@ Public Class FrmConsultaContasPagasPeriodoDescricao
         Dim v As Boolean
         Dim idcli As String
         idcli = MdiPrincipal.lblIdCliente.Text
+        ' An empty description disables the save button until a description is typed.
         If txtDescricao.Text = "" Then
             Button5.Enabled = False
         Else
@@ -346,6 +349,10 @@ Public Class FrmConsultaContasPagasPeriodoDescricao
 
     Private Sub txtValor_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtValor.TextChanged
 
+    End Sub
+
+    Private Sub txtDescricao_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtDescricao.TextChanged
+        If txtDescricao.Text <> "" Then Button5.Enabled = True
     End Sub
 
 End Class

@@ -293,8 +293,9 @@ Public Class FrmConsultaContasPagasTipoPagamento
         Dim CodCliente As Integer
         Dim confirmado As Boolean
 
-        ' The IdNumero text is converted to Integer on assignment, so it must be numeric. A
-        ' selected row is also required.
+        ' The IdNumero text is converted to Integer on assignment, so it must be numeric. Without
+        ' a selected row nothing is done.
+        If gv.CurrentRow Is Nothing Then Exit Sub
         CodCliente = gv.CurrentRow.Cells.Item(7).Value.ToString
 
         Dim status As String

@@ -272,7 +272,7 @@ Public Class FrmConsultaContasReceverPERIODO
     End Sub
 
     Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
-        If txtidnumero.Text = "" Then Exit Sub
+        If txtidnumero.Text = "" OrElse Not IsDate(txtdata.Text) OrElse Not IsNumeric(txtValor.Text) Then Exit Sub
         Dim txtid As Integer = txtidnumero.Text
         Dim txtdat As String = txtdata.Text
         Dim txtDesc As String = txtDescricao.Text
@@ -284,8 +284,8 @@ Public Class FrmConsultaContasReceverPERIODO
         If txtDescricao.Text = "" Then
             Button5.Enabled = False
         Else
-            ' CDate and CDec parse the text in the current culture, so text that does not parse
-            ' throws here.
+            ' CDate and CDec parse the text in the current culture; text that does not parse was
+            ' turned away above.
             result = cr.AlteraContasReceber(CDate(txtdat), txtDesc, CDec(txtVal), CStr(txtid), cliente)
             If result = True Then
                 MsgBox("Registro alterado com Sucesso", MsgBoxStyle.Exclamation, "Alterar")

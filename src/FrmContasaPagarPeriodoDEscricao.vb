@@ -123,8 +123,8 @@ Public Class FrmContasaPagarPeriodoDEscricao
         Dim Idcliente As String = MdiPrincipal.lblIdCliente.Text
         'Realiza a consulta na classe Configuracoes com as datas e o resultado é utilizado para preencher o DTGdados'
         With gv
-            ' This reload labels six columns. The column indexes differ from those set in
-            ' Button1_Click.
+            ' This reload labels six columns as Button1_Click does; columns 5 and 7 keep their
+            ' names, Lancamento and IdNumero.
             .DataSource = cr.BuscaContasaPagarPeriodoDescricaoPAGO(Datainicial, Datafinal, txtDesc.Text, Idcliente).TbContasPagar
             .Columns(0).Width = 90
             .Columns(0).HeaderText = "Vencimento"
@@ -133,11 +133,11 @@ Public Class FrmContasaPagarPeriodoDEscricao
             .Columns(2).Width = 220
             .Columns(2).HeaderText = "Plano de Contas"
             .Columns(3).Width = 80
-            .Columns(3).HeaderText = "Valor"
+            .Columns(3).HeaderText = "Ct Cont."
             .Columns(4).Width = 90
-            .Columns(4).HeaderText = "Cadastro"
-            .Columns(5).Width = 80
-            .Columns(5).HeaderText = "Status"
+            .Columns(4).HeaderText = "Valor"
+            .Columns(6).Width = 80
+            .Columns(6).HeaderText = "Status"
         End With
         SomaProdução() ' somar coluna valor
         lbltotal.Text = gv.Rows.Count.ToString
@@ -306,7 +306,9 @@ Public Class FrmContasaPagarPeriodoDEscricao
         Dim localIdNumero As String
         localIdNumero = txtidnumero.Text
         ' txtidnumero must hold a whole number. It is filled only by gv_CellEnter and cleared
-        ' after a successful save.
+        ' after a successful save; without it, or with a date or value that doesn't convert,
+        ' nothing is saved.
+        If Not IsNumeric(localIdNumero) OrElse Not IsDate(txtdata.Text) OrElse Not IsNumeric(txtValor.Text) Then Exit Sub
         IdNumero = CInt(localIdNumero)
 
         Vencimento = txtdata.Text
@@ -315,7 +317,7 @@ Public Class FrmContasaPagarPeriodoDEscricao
 
         Idcliente = MdiPrincipal.lblIdCliente.Text
 
-        ' An empty description disables Button5 instead of saving.
+        ' An empty description disables Button5 instead of saving, until a description is typed.
         If txtDescricao.Text = "" Then
 
             Button5.Enabled = False
@@ -347,5 +349,9 @@ Public Class FrmContasaPagarPeriodoDEscricao
 
     Private Sub txtValor_TextChanged(sender As Object, e As EventArgs) Handles txtValor.TextChanged
 
+    End Sub
+
+    Private Sub txtDescricao_TextChanged(sender As Object, e As EventArgs) Handles txtDescricao.TextChanged
+        If txtDescricao.Text <> "" Then Button5.Enabled = True
     End Sub
 End Class

@@ -176,7 +176,8 @@ Public Class FrmTarefasSolucionadas
     ''' </summary>
     Public Sub atualizaStatus()
         ' This needs a current row whose first cell holds numeric text, or the implicit
-        ' String-to-Integer conversion throws. An empty grid leaves CurrentRow as Nothing.
+        ' String-to-Integer conversion throws. With an empty grid nothing is done.
+        If gv.CurrentRow Is Nothing Then Exit Sub
         Dim idchat As Integer = gv.CurrentRow.Cells(0).Value.ToString()
         Dim status As String = cboStatus.Text
         Dim idempresa As Integer = "1"

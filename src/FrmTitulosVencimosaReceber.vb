@@ -211,9 +211,9 @@ Public Class FrmTitulosVencimosaReceber
     Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
 
         ' The id comes from column 6 of the selected row via gv_CellEnter. If the field is empty,
-        ' nothing is saved.
+        ' or the date or value doesn't convert, nothing is saved.
         Dim idnumero As Integer
-        If Not Integer.TryParse(txtidnumero.Text, idnumero) Then Exit Sub
+        If Not Integer.TryParse(txtidnumero.Text, idnumero) OrElse Not IsDate(txtdata.Text) OrElse Not IsNumeric(txtValor.Text) Then Exit Sub
         Dim data As String = txtdata.Text
         Dim descricao As String = txtDescricao.Text
         Dim valor As String = txtValor.Text

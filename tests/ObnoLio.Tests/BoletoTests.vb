@@ -37,7 +37,8 @@ Public Class BoletoTests
         Dim f = Telas.FrmCalculoFundoPromocao
         ' The "Massa" box, as a click on it (it enables the bulk panel).
         Programa.Clicar(f.CheckBox2)
-        f.cbomes.Text = "07"
+        ' Last month's number falls due next year, as January chosen in December does.
+        f.cbomes.Text = Format(Now.AddMonths(-1), "MM")
         ' Ticks everyone ("+"), then unticks Ana Paula Ferreira.
         f.Button6.PerformClick()
         f.gvCliente.Rows.Cast(Of DataGridViewRow).Single(Function(r) Equals(r.Cells(4).Value, "Ana Paula Ferreira")).Cells(0).Value = False
@@ -48,7 +49,7 @@ Public Class BoletoTests
         f.txttarifa2.Text = "3,50"
         f.Button5.PerformClick()
 
-        Dim vence = New Date(Now.Year, 7, 10)
+        Dim vence = New Date(Now.AddMonths(11).Year, Now.AddMonths(11).Month, 10)
         Dim boleto = Banco.Ler("SELECT Sacado, Valor, Status, Data FROM TbBoletoFundoPromocao WHERE IdAdmin=@p0", 1)
         Assert.AreEqual(1, boleto.Rows.Count)
         Assert.AreEqual(New Object() {"Mercado Bom Preço Ltda", "123,50", "Pendente", vence}, boleto.Rows(0).ItemArray)
@@ -56,6 +57,10 @@ Public Class BoletoTests
         Assert.AreEqual(1, receber.Rows.Count)
         Assert.AreEqual(New Object() {vence, "Cobr. Banc.- Mercado Bom Preço Ltda", 123.5D, "Aberto"}, receber.Rows(0).ItemArray)
         Assert.AreEqual(1, f.gv.Rows.Count)
+        ' Another run this month gives the customer's new boleto its own nosso numero.
+        Threading.Thread.Sleep(1000)
+        f.Button5.PerformClick()
+        Assert.AreEqual(2, Banco.Ler("SELECT DISTINCT NossoNumero FROM TbBoletoFundoPromocao").Rows.Count)
     End Sub
 
     <Test>

@@ -49,13 +49,29 @@ Public Class ContasPagarTests
         Return gv.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(1).Value.ToString = descricao)
     End Function
 
+    ' Right after a save has cleared the edit panel: a save with no bill chosen saves nothing; on
+    ' a chosen bill, an empty description disables save until one is typed, and a date that isn't
+    ' one saves nothing.
+    Private Sub SalvarSoComContaEDadosValidos(gv As DataGridView, data As TextBox, descricao As TextBox, salvar As Button)
+        descricao.Text = "Outra"
+        CollectionAssert.IsEmpty(Programa.Mensagens(Sub() salvar.PerformClick()))
+        gv.CurrentCell = Nothing
+        gv.CurrentCell = gv.Rows(0).Cells(1)
+        descricao.Text = ""
+        salvar.PerformClick()
+        Assert.IsFalse(salvar.Enabled)
+        descricao.Text = "Outra"
+        Assert.IsTrue(salvar.Enabled)
+        Programa.SalvarComDataInvalida(gv, data, salvar)
+    End Sub
+
     Private Function Descricoes(gv As DataGridView) As String()
         Return gv.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(1).Value.ToString).ToArray()
     End Function
 
     ' A paid-bills screen: Button1 lists Internet and Luz, Button5 reopens Internet, Button3
-    ' deletes Luz and then nothing, Button4 previews; then paid bills fill one page of the report.
-    ' Returns the messages shown.
+    ' deletes Luz, Button4 previews, and on the empty list Button3 and Button5 do nothing; then
+    ' paid bills fill one page of the report. Returns the messages shown.
     Private Function ListaReabreExcluiImprime(gv As DataGridView, buscar As Button, voltar As Button, excluir As Button, imprimir As Button) As List(Of String)
         buscar.PerformClick()
         CollectionAssert.AreEqual({"Internet", "Luz"}, Descricoes(gv).OrderBy(Function(s) s))
@@ -68,8 +84,9 @@ Public Class ContasPagarTests
         CollectionAssert.AreEqual({"Internet"}, Contas("Aberto"))
         CollectionAssert.DoesNotContain(Contas("Pago"), "Luz")
         CollectionAssert.IsEmpty(Descricoes(gv))
-        ' A delete on the empty list deletes nothing and the screen stays open.
+        ' A delete or a reopen on the empty list does nothing and the screen stays open.
         Programa.Mensagens(Sub() excluir.PerformClick())
+        voltar.PerformClick()
         ' Paid bills that exactly fill a page print on one page.
         Assert.AreEqual(1, Programa.PaginasDeUmaPaginaCheia(gv.FindForm(), gv, imprimir, Sub(i) Pagar(Cadastrar("Conta " & i)), Sub() buscar.PerformClick()))
         Return msgs
@@ -115,6 +132,7 @@ Public Class ContasPagarTests
         f.gv.CurrentCell = f.gv.Rows(0).Cells(1)
         f.txtDescricao.Text = "Internet fibra"
         Dim msgs = Programa.Mensagens(Sub() f.Button5.PerformClick())
+        Programa.SalvarComDataInvalida(f.gv, f.txtdata, f.Button5)
         f.gv.CurrentCell = Linha(f.gv, "Luz").Cells(1)
         msgs.AddRange(Programa.Mensagens(Sub() f.Button3.PerformClick()))
         msgs.AddRange(Programa.Mensagens(Sub() f.Button4.PerformClick()))
@@ -140,6 +158,7 @@ Public Class ContasPagarTests
         f.gv.CurrentCell = f.gv.Rows(0).Cells(1)
         f.txtDescricao.Text = "Internet fibra"
         Dim msgs = Programa.Mensagens(Sub() f.Button5.PerformClick())
+        Programa.SalvarComDataInvalida(f.gv, f.txtdata, f.Button5)
         f.gv.CurrentCell = Linha(f.gv, "Luz").Cells(1)
         msgs.AddRange(Programa.Mensagens(Sub() f.Button3.PerformClick()))
         msgs.AddRange(Programa.Mensagens(Sub() f.Button4.PerformClick()))
@@ -167,6 +186,7 @@ Public Class ContasPagarTests
         f.gv.CurrentCell = f.gv.Rows(0).Cells(1)
         f.txtDescricao.Text = "Internet fibra"
         Dim msgs = Programa.Mensagens(Sub() f.Button5.PerformClick())
+        SalvarSoComContaEDadosValidos(f.gv, f.txtdata, f.txtDescricao, f.Button5)
         f.gv.CurrentCell = Linha(f.gv, "Internet 2").Cells(1)
         msgs.AddRange(Programa.Mensagens(Sub() f.Button3.PerformClick()))
         msgs.AddRange(Programa.Mensagens(Sub() f.Button4.PerformClick()))
@@ -175,6 +195,8 @@ Public Class ContasPagarTests
         StringAssert.StartsWith("Visualizar: ", msgs(3))
         CollectionAssert.AreEqual({"Internet fibra", "Luz"}, Contas("Aberto"))
         CollectionAssert.AreEqual({"Internet fibra"}, Descricoes(f.gv))
+        ' The reloads label the sub-account and the value as the search does.
+        CollectionAssert.AreEqual({"Ct Cont.", "Valor"}, {f.gv.Columns(3).HeaderText, f.gv.Columns(4).HeaderText})
         ' Bills that exactly fill a page print on one page, each under its plan.
         Assert.AreEqual(1, Programa.PaginasDeUmaPaginaCheia(f, f.gv, f.Button4, Sub(i) Cadastrar("Int " & i), Sub() f.Button1.PerformClick()))
         StringAssert.Contains("Despesas", Programa.Impresso())
@@ -403,6 +425,7 @@ Public Class ContasPagarTests
         f.txtDescricao.Text = "Internet fibra"
         Dim msgs = Programa.Mensagens(Sub() f.Button5.PerformClick())
         CollectionAssert.AreEqual({"Internet 2", "Internet fibra"}, Descricoes(f.gv).OrderBy(Function(s) s))
+        SalvarSoComContaEDadosValidos(f.gv, f.txtdata, f.txtDescricao, f.Button5)
         f.gv.CurrentCell = Linha(f.gv, "Internet 2").Cells(1)
         msgs.AddRange(Programa.Mensagens(Sub() f.Button3.PerformClick()))
         msgs.AddRange(Programa.Mensagens(Sub() f.Button4.PerformClick()))
@@ -411,6 +434,7 @@ Public Class ContasPagarTests
         StringAssert.StartsWith("Visualizar: ", msgs(3))
         CollectionAssert.AreEqual({"Internet fibra"}, Contas("Pago"))
         CollectionAssert.AreEqual({"Internet fibra"}, Descricoes(f.gv))
+        CollectionAssert.AreEqual({"Ct Cont.", "Valor"}, {f.gv.Columns(3).HeaderText, f.gv.Columns(4).HeaderText})
         Assert.AreEqual(1, Programa.PaginasDeUmaPaginaCheia(f, f.gv, f.Button4, Sub(i) Pagar(Cadastrar("Int " & i)), Sub() f.Button1.PerformClick()))
         StringAssert.Contains("Despesas", Programa.Impresso())
         ' With nothing listed, a confirmed delete deletes nothing and the screen stays open.

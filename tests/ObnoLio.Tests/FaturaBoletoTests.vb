@@ -73,6 +73,7 @@ Public Class FaturaBoletoTests
         Assert.AreEqual("Cliente Um", boleto.Rows(0)(0))
         Assert.AreEqual(New Object() {#6/15/2027#, "Cobr. Banc.- Cliente Um", 203.5D, "Aberto"}, Banco.Ler("SELECT Data, Descricao, Valor, StatusConta FROM TbReceber WHERE IdAdmin=@p0", 1).Rows(0).ItemArray)
         Assert.AreEqual(1, f.gv.Rows.Count)
+        Dim nosso = Banco.Ler("SELECT NossoNumero FROM TbBoletoFundoPromocao").Rows(0)(0)
 
         f.gv.CurrentCell = f.gv.Rows(0).Cells(0)
         Assert.Contains("Cadastro Excluido com Sucesso", Programa.Mensagens(Sub() f.Button4.PerformClick()))
@@ -80,5 +81,9 @@ Public Class FaturaBoletoTests
         ' Confirming the delete again on the empty list deletes nothing and stays open.
         CollectionAssert.AreEqual({"Deseja Excluir este item ?"}, Programa.Mensagens(Sub() f.Button4.PerformClick()))
         Assert.AreEqual(0, f.gv.Rows.Count)
+        ' Another boleto for the same customer this month gets its own nosso numero.
+        Threading.Thread.Sleep(1000)
+        f.Button1.PerformClick()
+        Assert.AreNotEqual(nosso, Banco.Ler("SELECT NossoNumero FROM TbBoletoFundoPromocao").Rows(0)(0))
     End Sub
 End Class

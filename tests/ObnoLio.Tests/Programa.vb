@@ -82,6 +82,15 @@ Friend Module Programa
         c.GetType().GetMethod("OnLostFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
     End Sub
 
+    ' Enters the grid's first row, which fills the edit panel, and types a date that isn't one: the
+    ' save then saves nothing and says nothing.
+    Public Sub SalvarComDataInvalida(gv As DataGridView, data As TextBox, salvar As Button)
+        gv.CurrentCell = Nothing
+        gv.CurrentCell = gv.Rows(0).Cells.Cast(Of DataGridViewCell).First(Function(c) c.Visible)
+        data.Text = "31/02/2030"
+        CollectionAssert.IsEmpty(Mensagens(Sub() salvar.PerformClick()))
+    End Sub
+
     ' Clicks the cell (linha, coluna) of a grid, as the mouse does.
     Public Sub Clicar(gv As DataGridView, linha As Integer, coluna As Integer)
         gv.CurrentCell = gv.Rows(linha).Cells(coluna)

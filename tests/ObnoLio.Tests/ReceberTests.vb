@@ -107,6 +107,7 @@ Public Class ReceberTests
         f.txtValor.Text = "250,00"
         Programa.Mensagens(Sub() f.Button5.PerformClick())
         Assert.AreEqual(250D, Banco.Ler("SELECT Valor FROM TbReceber WHERE Descricao='Consultoria'").Rows(0)(0))
+        Programa.SalvarComDataInvalida(f.gv, f.txtdata, f.Button5)
 
         Linha(f.gv, 0)
         Programa.Mensagens(Sub() f.Button3.PerformClick())
@@ -132,6 +133,7 @@ Public Class ReceberTests
         f.txtDescricao.Text = "Atrasada renegociada"
         Programa.Mensagens(Sub() f.Button5.PerformClick())
         Assert.AreEqual(80D, Banco.Ler("SELECT Valor FROM TbReceber WHERE Descricao='Atrasada renegociada'").Rows(0)(0))
+        Programa.SalvarComDataInvalida(f.gv, f.txtdata, f.Button5)
 
         Assert.AreEqual(1, Programa.Mensagens(Sub() f.Button4.PerformClick()).Count)
         Assert.AreEqual(1, Programa.PaginasDeUmaPaginaCheia(f, f.gv, f.Button4, Sub(i) Conta(cr, Today.AddDays(-10), i), Sub() f.Button1.PerformClick()))
